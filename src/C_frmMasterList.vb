@@ -68,7 +68,7 @@ Public Class C_frmMasterList
 
             '===================================
             '名前を持つ場合
-            If TypeOf Me.parameterClsMaster Is clsUnit3 Or _
+            If TypeOf Me.parameterClsMaster Is clsUnit2 Or _
                TypeOf Me.parameterClsMaster Is clsMagic2 Or _
                TypeOf Me.parameterClsMaster Is clsItemC Then
                 L_intLastIndex = 0

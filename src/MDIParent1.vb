@@ -16,11 +16,13 @@ Public Class MDIParent1
         If Dir(Application.StartupPath & "\GameData", FileAttribute.Directory) = "" Then
             MsgBox("GameDataフォルダがありません。GameDataフォルダとStartGame.exeを同じフォルダにおいてください。")
             Me.Close()
+            Exit Sub
         End If
 
         If PrevInstance() Then
             MsgBox("SimuTak is still running. You can't run more than one instance of SimuTak.")
             Me.Close()
+            Exit Sub
         End If
 
 

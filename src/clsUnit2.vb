@@ -437,5 +437,34 @@ Public Class clsUnit2
         getLatestIndex = LatestIndex
     End Function
 
+    Public Function getLastIndex() As Integer
+        getLastIndex = LatestIndex
+    End Function
+
+    ''' <summary>
+    ''' Brings the unit's current HP, MP and rounds up to its maxima, after a script changed them.
+    ''' </summary>
+    Public Sub SumStatus1(ByVal i As Integer)
+        HP(i) = MaxHP(i)
+        MP(i) = MaxMP(i)
+        Round(i) = MaxRound(i)
+    End Sub
+
+    ''' <summary>
+    ''' Copies the unit's row from clsUnitMaster into this list, once: a unit already here, or one
+    ''' the master does not hold, changes nothing.
+    ''' </summary>
+    Public Sub AddRecord(ByVal unitID As String)
+        Dim iMaster As Integer = clsUnitMaster.getIndexFromID(unitID)
+        If ID_Index.Contains(Trim(unitID)) Or clsUnitMaster.ID(iMaster) <> Trim(unitID) Then Exit Sub
+        ' An empty file leaves LatestIndex at 0 with no unit in it.
+        Dim i As Integer = If(ID(0) Is Nothing, 0, LatestIndex + 1)
+        For Each f In GetType(clsUnit2).GetFields()
+            f.GetValue(Me)(i) = f.GetValue(clsUnitMaster)(iMaster)
+        Next
+        ID_Index.Add(ID(i), i)
+        LatestIndex = i
+    End Sub
+
 End Class
 End Namespace

@@ -4,7 +4,7 @@ Namespace SimuTukuReru
 ''' </summary>
 Public Class frmCampe
 
-    Dim oScriptFile As clsScriptFile
+    Dim oScriptFile As clsDramaScriptFile
 
     ''' <summary>
     ''' The target form, script and animation for btnGoNext, taken from the Campe_NE row and used
@@ -69,7 +69,7 @@ Public Class frmCampe
             frmSaveLoad.SaveFiles(PATH_FILE_SAVED_AUTO, "CA", sNextScriptFile, "")
         End If
         ' The script named by the shared sNextScriptFile decides everything DrawForm builds.
-        oScriptFile = New clsScriptFile(PATH_CAMPE_SCRIPT & sNextScriptFile, 42)
+        oScriptFile = New clsDramaScriptFile(PATH_CAMPE_SCRIPT & sNextScriptFile, 42)
 
         DrawForm()
         DrowNextDramaScript(lblNextScriptFile)

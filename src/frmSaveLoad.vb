@@ -20,7 +20,7 @@ Public Class frmSaveLoad
     Public parameterStartIndex As String
     Public parameterIsPrev = False
 
-    Dim oScriptFile As clsScriptFile
+    Dim oScriptFile As clsDramaScriptFile
     Dim sListSE As String
     Dim sBtnSaveSE As String
     Dim sBtnLoadSE As String
@@ -77,7 +77,7 @@ Public Class frmSaveLoad
 
 #Region "init script file"
 
-        Me.oScriptFile = New clsScriptFile(FILE_SAVE_LOAD_SCRIPT, 5)
+        Me.oScriptFile = New clsDramaScriptFile(FILE_SAVE_LOAD_SCRIPT, 5)
 
         With Me.oScriptFile
             ' The loop variable is the script object's own inx, which DrawForm reads to pick the

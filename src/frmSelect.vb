@@ -1,6 +1,6 @@
 Namespace SimuTukuReru
 Public Class frmSelect
-    Private oScriptFile As clsScriptFile
+    Private oScriptFile As clsDramaScriptFile
     Private Buttons As strctur_Buttons
     ''' <summary>
     ''' Parallel arrays indexed by button slot 0-4, filled from BU records in script order.
@@ -50,7 +50,7 @@ Public Class frmSelect
 
         WindowState = FormWindowState.Maximized
 
-        oScriptFile = New clsScriptFile(PATH_SELECT_SCRIPT & sNextScriptFile, 7)
+        oScriptFile = New clsDramaScriptFile(PATH_SELECT_SCRIPT & sNextScriptFile, 7)
 
         DrawForm()
 

@@ -201,9 +201,9 @@ Module modCom
 
     Public Sub MsgFrm(ByRef sMsg As String, ByRef FrmOwner As Form)
         ' KAIGYO_CODE marks line breaks in message text and becomes CRLF here.
-        frmMsg.parameterMsg = Replace(sMsg, KAIGYO_CODE, vbCrLf)
-        frmMsg.Owner = FrmOwner
-        frmMsg.ShowDialog()
+        frmCampeMsg.parameterMsg = Replace(sMsg, KAIGYO_CODE, vbCrLf)
+        frmCampeMsg.Owner = FrmOwner
+        frmCampeMsg.ShowDialog()
     End Sub
 
     Public Function EndGame(ByRef NextForm As String, ByRef NextScriptFile As String, ByRef oFrmClosing As Form) As Boolean

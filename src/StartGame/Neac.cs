@@ -26,6 +26,14 @@ namespace StartGame
             MsgId_Tcp_Server_Sucess = 4,
         }
 
+        public enum NeacError
+        {
+            NeacE_Init_Msg_Succ = 0,
+            NeacE_Init_StartListen_Error = 1,
+            NeacE_Init_StartNeac_Succ = 2,
+            NeacE_Init_StartNeac_Error = 3,
+        }
+
         #region  NeacInterface导出函数
         /// <summary>
         /// Keep the callback referenced while the library may still invoke it, or the garbage
@@ -39,7 +47,7 @@ namespace StartGame
         //开启本地的Tcp服务器
 
         [DllImport("NeacInterface.dll", EntryPoint = "StartNeac", CallingConvention = CallingConvention.StdCall)]
-        public static extern void StartNeac();
+        public static extern bool StartNeac();
 
         /// <summary>
         /// No CharSet is set, so src crosses as ANSI text; for non-ASCII text its byte count

@@ -11,6 +11,7 @@ using System.Text;
 using System.Windows.Forms;
 using System.Xml;
 using System.Collections.Generic;
+using LitJson;
 
 namespace StartGame
 {
