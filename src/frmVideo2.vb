@@ -4,7 +4,8 @@ Public Class frmVideo2
     Private iVolume As Object = 50
 
     Public Sub FormLoad2(ByRef NextForm As String, ByRef PathAnime As String)
-        ' The movie screen takes over from the loading screen here.
+        ' The movie screen takes over from the loading screen here; Skip Movie opens NextForm.
+        parameterNextForm = NextForm
         Me.WindowState = FormWindowState.Maximized
         frmLoadingData.CloseFrm()
     End Sub

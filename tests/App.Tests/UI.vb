@@ -24,3 +24,20 @@ Public Module UI
         Assert.True(Condition())
     End Sub
 End Module
+
+''' <summary>Writes the script lines that the tests play, tab-separated as the screens read them.</summary>
+Public Module Scripts
+    ''' <summary>A drama line: its kind, then field number and value pairs.</summary>
+    Public Function DramaLine(ByVal Kind As String, ByVal ParamArray Fields() As Object) As String
+        Dim Cols(55) As String
+        Cols(0) = Kind
+        For i As Integer = 0 To UBound(Fields) Step 2
+            Cols(Fields(i)) = Fields(i + 1)
+        Next
+        Return String.Join(vbTab, Cols)
+    End Function
+
+    Public Sub WriteScript(ByVal Path As String, ByVal ParamArray Lines() As String)
+        IO.File.WriteAllText(Path, String.Join(vbNewLine, Lines) & vbNewLine)
+    End Sub
+End Module
