@@ -2,7 +2,8 @@ Namespace SimuTukuReru
 Public Class MDIParent1
 
     Private Sub MDIParent1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' Both lists are written back to file when the window closes.
+        ' Both lists are written back to file when the window closes, once they have been read.
+        If clsReadedScriptFileList Is Nothing Then Exit Sub
         clsReadedScriptFileList.HashToFile()
         clsSystemInit.HashToFile()
     End Sub
