@@ -2,12 +2,7 @@ Imports F = SimuTukuReru.clsDramaScriptFile
 
 <Collection("UI")>
 Public Class PlayTests
-    Private ReadOnly Forms As My.MyProject.MyForms
-
-    Public Sub New()
-        StartProgram()
-        Forms = My.MyProject.Forms
-    End Sub
+    Inherits ProgramTest
 
     Private Function Drama(ByVal No As String) As String
         Return MakeScriptFileName("DO", "1", "1", No)

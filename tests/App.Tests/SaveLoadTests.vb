@@ -2,12 +2,7 @@ Imports F = SimuTukuReru.clsDramaScriptFile
 
 <Collection("UI")>
 Public Class SaveLoadTests
-    Private ReadOnly Forms As My.MyProject.MyForms
-
-    Public Sub New()
-        StartProgram()
-        Forms = My.MyProject.Forms
-    End Sub
+    Inherits ProgramTest
 
     Private Function StatusOf(ByVal Slot As Integer) As String()
         Return Split(IO.File.ReadAllLines(aryPATH_FILE_SAVED(Slot) & FILE_SYSTEM_STATUS)(0), vbTab)

@@ -25,6 +25,16 @@ Public Module UI
     End Sub
 End Module
 
+''' <summary>A test of the running program: starts it once and reaches its forms.</summary>
+Public MustInherit Class ProgramTest
+    Friend ReadOnly Forms As My.MyProject.MyForms
+
+    Public Sub New()
+        StartProgram()
+        Forms = My.MyProject.Forms
+    End Sub
+End Class
+
 ''' <summary>Writes the script lines that the tests play, tab-separated as the screens read them.</summary>
 Public Module Scripts
     ''' <summary>A drama line: its kind, then field number and value pairs.</summary>
