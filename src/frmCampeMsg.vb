@@ -48,6 +48,8 @@ Public Class frmCampeMsg
         lblMsg.BackColor = System.Drawing.Color.White
         lblMsg.AutoSize = False
         btnOK.AutoSize = True
+        ' FormClosing disabled the button when the dialog last closed.
+        btnOK.Enabled = True
 
         lblMsg.BorderStyle = BORDER_STYLE
 

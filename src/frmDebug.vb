@@ -5,8 +5,15 @@ Namespace SimuTukuReru
 ''' </summary>
 Public Class frmDebug
 
-    Private Sub frmDebug_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    ''' <summary>
+    ''' Drawn when the window opens, and again each time it comes to the front.
+    ''' </summary>
+    Private Sub DrawForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load, MyBase.Activated
         Dim s As String = ""
+
+        Me.Text = "Debug"
+        btnClose.Text = "Close"
+        txtDebug.Font = getDefaulFont()
 
         s &= "NextScriptFile" & vbTab & sNextScriptFile & vbCrLf
         s &= "Money" & vbTab & clsMoneyPlayres.Money & vbCrLf
@@ -28,12 +35,6 @@ Public Class frmDebug
         Next
         Return s
     End Function
-
-    Private Sub frmDebug_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.Text = "Debug"
-        btnClose.Text = "Close"
-        txtDebug.Font = getDefaulFont()
-    End Sub
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
