@@ -2,7 +2,7 @@ Namespace SimuTukuReru
 Partial Public Class C_frmDrama
     Inherits System.Windows.Forms.Form
 
-    Private Sub C_frmDrama_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub C_frmDrama_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim sGoOtherKbn As String
         Dim sGoOtherNo As String
         If cmbGoOther.SelectedIndex >= 0 Then
@@ -118,7 +118,7 @@ Partial Public Class C_frmDrama
         C_frmScenarioMain.subLoad()
     End Sub
 
-    Private Sub C_frmDrama_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub C_frmDrama_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblScenario.Text = Pad0(parameterScenario, 4)
         lblEpisode.Text = Pad0(parameterEpisode, 4)
         ' getNext compares lblNo with "01" to "06", so it must keep this two-digit form.

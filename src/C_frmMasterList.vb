@@ -51,9 +51,9 @@ Public Class C_frmMasterList
                 For i = L_intLastIndex To Me.parameterClsMaster.getLastIndex()
 
 
-                    ' Only entries whose slot matches the caller's position after trimming spaces
-                    ' are listed; parameterEquipmentPosition is read only here.
-                    If Trim(Me.parameterEquipmentPosition) = Trim(Me.parameterClsMaster.EquipmentPlace(i)) Then
+                    ' With a position given, only entries whose slot matches it after trimming
+                    ' spaces are listed; without one (the drama editor) every entry is.
+                    If Trim(Me.parameterEquipmentPosition) = "" Or Trim(Me.parameterEquipmentPosition) = Trim(Me.parameterClsMaster.EquipmentPlace(i)) Then
                         itmX = New ListViewItem()
 
                         '列自動挿入

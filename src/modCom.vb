@@ -271,8 +271,8 @@ Module modCom
         C_frmMenu.ofd.CheckFileExists = True
         If C_frmMenu.ofd.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim a() As String
-            a = Split(C_frmMenu.ofd.FileName, "\")
-            ' Keeps only the part after the last backslash, which is the bare file name.
+            a = Split(Replace(C_frmMenu.ofd.FileName, "/", "\"), "\")
+            ' Keeps only the part after the last backslash or slash, which is the bare file name.
             con.Text = a(UBound(a))
         End If
     End Sub
