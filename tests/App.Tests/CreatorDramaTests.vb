@@ -136,4 +136,25 @@ Public Class CreatorDramaTests
         Editor.Close()
         Forms.C_frmScenarioMain.Close()
     End Sub
+
+    <Fact>
+    Public Sub SelectFileKeepsTheBareNameOfTheChosenFile()
+        IO.File.WriteAllText(PATH_FACE & "face.gif", "")
+        Dim Target As New Label
+        ' The file dialog is answered as the author would: the file's whole path typed, then Open.
+        Dim Answer As New Timer With {.Interval = 300}
+        AddHandler Answer.Tick, Sub()
+                                    For Each Dialog As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                        If Dialog.Modal Then
+                                            Answer.Stop()
+                                            Dim All = Dialog.Controls.Cast(Of Control)
+                                            All.Where(Function(C) C.GetType() Is GetType(ComboBox)).First(Function(C) C.Text = "").Text = PATH_FACE & "face.gif"
+                                            All.OfType(Of Button).First(Function(B) B.Text = "Open").PerformClick()
+                                        End If
+                                    Next
+                                End Sub
+        Answer.Start()
+        SelectFile(PATH_FACE, Target)
+        Assert.Equal("face.gif", Target.Text)
+    End Sub
 End Class
