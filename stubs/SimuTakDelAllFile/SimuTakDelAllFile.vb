@@ -4,7 +4,8 @@
 ' read records, and leaves the settings and masters so that the program still starts.
 Module SimuTakDelAllFile
     Sub Main()
-        Dim GameData As String = AppDomain.CurrentDomain.BaseDirectory
+        ' The program starts it by a path written with "\", which mono keeps in the location.
+        Dim GameData As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly().Location.Replace("\", IO.Path.DirectorySeparatorChar))
         ' The program writes the read records as it closes: let it finish first.
         Threading.Thread.Sleep(2000)
         For Each Folder In {"DramaScript", "SelectScript", "CampeScript", "Saved"}
