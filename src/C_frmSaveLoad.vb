@@ -15,8 +15,7 @@ Public Class C_frmSaveLoad
     Private Sub C_frmSaveLoad_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         oScriptFile = New clsDramaScriptFile(FILE_SAVE_LOAD_SCRIPT, MAX_LINE_ON_SAVE_LOAD_FILE)
         For i As Integer = 0 To oScriptFile.LastIndex
-            Dim val() As String = Split(oScriptFile.Line(i), vbTab)
-            ReDim Preserve val(CAPTION)
+            Dim val() As String = Columns(i)
             If Me.Controls("txtImg" & val(0)) IsNot Nothing Then
                 Me.Controls("txtImg" & val(0)).Text = val(IMG)
                 Me.Controls("txtSE" & val(0)).Text = val(SE)
@@ -27,10 +26,18 @@ Public Class C_frmSaveLoad
         Next
     End Sub
 
+    ''' <summary>
+    ''' The columns of script line i, at least up to the caption.
+    ''' </summary>
+    Private Function Columns(ByVal i As Integer) As String()
+        Dim val() As String = Split(oScriptFile.Line(i), vbTab)
+        If UBound(val) < CAPTION Then ReDim Preserve val(CAPTION)
+        Return val
+    End Function
+
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         For i As Integer = 0 To oScriptFile.LastIndex
-            Dim val() As String = Split(oScriptFile.Line(i), vbTab)
-            ReDim Preserve val(CAPTION)
+            Dim val() As String = Columns(i)
             If Me.Controls("txtImg" & val(0)) IsNot Nothing Then
                 val(IMG) = Me.Controls("txtImg" & val(0)).Text
                 val(SE) = Me.Controls("txtSE" & val(0)).Text
