@@ -59,6 +59,34 @@ Public MustInherit Class clsBase01File
     End Sub
 
     ''' <summary>
+    ''' Appends an empty row for the ID (the master editors' add) and returns its index.
+    ''' </summary>
+    Public Function AddRow(ByVal sID As String) As Integer
+        LastIndex += 1
+        subReDimPreserve()
+        ID(LastIndex) = Trim(sID)
+        ID_Index(ID(LastIndex)) = LastIndex
+        Return LastIndex
+    End Function
+
+    ''' <summary>
+    ''' Removes the ID's row; the rows after it move up one.
+    ''' </summary>
+    Public Sub DelRow(ByVal sID As String)
+        Dim i As Integer = getIndexFromID(sID)
+        If i < 0 Then Exit Sub
+        For Each Col In Columns(False).Concat({Lines})
+            Array.Copy(Col, i + 1, Col, i, LastIndex - i)
+            Col(LastIndex) = Nothing
+        Next
+        LastIndex -= 1
+        ID_Index.Clear()
+        For r As Integer = 0 To LastIndex
+            ID_Index(Trim(ID(r))) = r
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Adds pAmount (text from a script, blank as 0) to the item's amount, never below 0. Returns 1
     ''' when changed, -1 for an unknown ID.
     ''' </summary>

@@ -85,14 +85,33 @@ Public Class clsUnit2
     ''' </summary>
     Private LatestIndex As Integer
 
-    Public Sub AddUnit()
+    ''' <summary>
+    ''' Appends an empty unit with the ID and returns its index. An empty file leaves LatestIndex
+    ''' at 0 with no unit in it.
+    ''' </summary>
+    Public Function AddUnit(ByVal unitID As String) As Integer
+        Dim i As Integer = If(ID(0) Is Nothing, 0, LatestIndex + 1)
+        ID(i) = Trim(unitID)
+        ID_Index.Add(ID(i), i)
+        LatestIndex = i
+        Return i
+    End Function
 
-
-    End Sub
-
-    Public Sub DelUnit()
-
-
+    ''' <summary>
+    ''' Removes the unit with the ID; the units after it move up one.
+    ''' </summary>
+    Public Sub DelUnit(ByVal unitID As String)
+        If Not ID_Index.Contains(Trim(unitID)) Then Exit Sub
+        Dim i As Integer = ID_Index(Trim(unitID))
+        For Each f In GetType(clsUnit2).GetFields()
+            Array.Copy(f.GetValue(Me), i + 1, f.GetValue(Me), i, 99 - i)
+            f.GetValue(Me)(99) = Nothing
+        Next
+        LatestIndex -= 1
+        ID_Index.Clear()
+        For r As Integer = 0 To LatestIndex
+            ID_Index.Add(ID(r), r)
+        Next
     End Sub
 
 
@@ -457,13 +476,10 @@ Public Class clsUnit2
     Public Sub AddRecord(ByVal unitID As String)
         Dim iMaster As Integer = clsUnitMaster.getIndexFromID(unitID)
         If ID_Index.Contains(Trim(unitID)) Or clsUnitMaster.ID(iMaster) <> Trim(unitID) Then Exit Sub
-        ' An empty file leaves LatestIndex at 0 with no unit in it.
-        Dim i As Integer = If(ID(0) Is Nothing, 0, LatestIndex + 1)
+        Dim i As Integer = AddUnit(unitID)
         For Each f In GetType(clsUnit2).GetFields()
             f.GetValue(Me)(i) = f.GetValue(clsUnitMaster)(iMaster)
         Next
-        ID_Index.Add(ID(i), i)
-        LatestIndex = i
     End Sub
 
 End Class
