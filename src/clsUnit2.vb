@@ -269,7 +269,7 @@ Public Class clsUnit2
 
             Sally(iIndex) = sData(47)
 
-            ' LatestIndex is only assigned here. An empty file leaves it at its previous value,
+            ' An empty file leaves LatestIndex at its previous value,
             ' which is 0 on the first load.
             LatestIndex = iIndex
 
