@@ -64,8 +64,7 @@ Public Class frmEquipment
         lblArm.Text = parameterPlace
         lblNE.Text = clsUnitPlayres.Name(iUnit)
         lblEquippedItemID.Text = sEquipped
-        i = clsItemEquipmentMaster.getIndexFromID(sEquipped)
-        lblNameEquipped.Text = If(i < 0, "", clsItemEquipmentMaster.Name(i))
+        lblNameEquipped.Text = frmUnit.ItemName(sEquipped)
 
         ' The player's items for this place, of which at least one is not worn.
         lv_ItemList.Items.Clear()
@@ -103,8 +102,7 @@ Public Class frmEquipment
             lblImg.Text = .Img(i)
             lblNote.Text = Replace(.Note(i), KAIGYO_CODE, vbCrLf)
             lblAmount.Text = "Amount " & .Amount(i)
-            Dim iEquipped As Integer = clsItemEquippedPlayres.getIndexFromID(.ID(i))
-            lblEquAmount.Text = "Equipped " & If(iEquipped < 0, "0", clsItemEquippedPlayres.Amount(iEquipped))
+            lblEquAmount.Text = "Equipped " & frmShop.AmountOf(clsItemEquippedPlayres, .ID(i))
             lblAttribution.Text = .EquipmentPlace(i)
         End With
         frmShop.DrowStatus(lv_Status, clsItemEPlayres, i)

@@ -67,7 +67,7 @@ Public Class frmShop
             If oGoods.ID(i) Is Nothing Then Exit For
             oItem = lv_ItemList.Items.Add(Trim(oGoods.ID(i)), oGoods.Name(i), "")
             oItem.SubItems.Add(oGoods.Price(i))
-            oItem.SubItems.Add(OwnedAmount(oGoods.ID(i)))
+            oItem.SubItems.Add(AmountOf(oOwned, oGoods.ID(i)))
         Next
 
         lblM.Text = "Money"
@@ -80,10 +80,14 @@ Public Class frmShop
         End If
     End Sub
 
-    Private Function OwnedAmount(ByVal ItemID As String) As Integer
-        Dim i As Integer = oOwned.getIndexFromID(ItemID)
+    ''' <summary>
+    ''' The amount of ItemID in a list of items; 0 when the list does not hold it. The equipment
+    ''' screen counts the worn items with it too.
+    ''' </summary>
+    Friend Shared Function AmountOf(ByVal oItems As clsBase01, ByVal ItemID As String) As Integer
+        Dim i As Integer = oItems.getIndexFromID(ItemID)
         If i < 0 Then Return 0
-        Return toNum(oOwned.Amount(i))
+        Return toNum(oItems.Amount(i))
     End Function
 
     ''' <summary>
@@ -109,24 +113,18 @@ Public Class frmShop
         lblImg.Text = oGoods.Img(i)
         lblNote.Text = Replace(oGoods.Note(i), KAIGYO_CODE, vbCrLf)
         lblPrice.Text = "Price " & oGoods.Price(i)
-        lblAmount.Text = "Amount " & OwnedAmount(oGoods.ID(i))
+        lblAmount.Text = "Amount " & AmountOf(oOwned, oGoods.ID(i))
         DrowStatus(lv_Status, oGoods, i)
 
         ' Equipment also shows where it is worn and how many are worn.
         If TypeOf oGoods Is clsItemE Then
             lblAttribution.Text = CType(oGoods, clsItemE).EquipmentPlace(i)
-            lblEquAmount.Text = "Equipped " & EquippedAmount(oGoods.ID(i))
+            lblEquAmount.Text = "Equipped " & AmountOf(clsItemEquippedPlayres, oGoods.ID(i))
         Else
             lblAttribution.Text = ""
             lblEquAmount.Text = ""
         End If
     End Sub
-
-    Private Function EquippedAmount(ByVal ItemID As String) As Integer
-        Dim i As Integer = clsItemEquippedPlayres.getIndexFromID(ItemID)
-        If i < 0 Then Return 0
-        Return toNum(clsItemEquippedPlayres.Amount(i))
-    End Function
 
     ''' <summary>
     ''' Lists an item's non-blank status columns. The equipment screen shows its items the same way.
@@ -159,7 +157,7 @@ Public Class frmShop
     ''' Adds the price to the money and takes one from the owned list. False when none is owned.
     ''' </summary>
     Private Function Sell(ByVal ItemID As String) As Boolean
-        If OwnedAmount(ItemID) < 1 Then Return False
+        If AmountOf(oOwned, ItemID) < 1 Then Return False
         oOwned.AddAmount(ItemID, -1)
         clsMoneyPlayres.Money += toNum(oGoods.Price(oGoods.getIndexFromID(ItemID)))
         Return True

@@ -133,9 +133,10 @@ Public Class frmUnit
     End Sub
 
     ''' <summary>
-    ''' The equipment master's name for an item ID; blank for none.
+    ''' The equipment master's name for an item ID; blank for none. The equipment screen shows
+    ''' the worn item's name with it too.
     ''' </summary>
-    Private Function ItemName(ByVal ItemID As String) As String
+    Friend Shared Function ItemName(ByVal ItemID As String) As String
         Dim i As Integer = clsItemEquipmentMaster.getIndexFromID(ItemID & "")
         If i < 0 Then Return ""
         Return clsItemEquipmentMaster.Name(i)
