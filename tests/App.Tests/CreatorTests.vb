@@ -21,16 +21,6 @@ Public Class CreatorTests
         End Try
     End Sub
 
-    ''' <summary>Runs Act and then puts the file back as it was.</summary>
-    Private Sub Keeping(ByVal Path As String, ByVal Act As Action)
-        Dim Before As Byte() = IO.File.ReadAllBytes(Path)
-        Try
-            Act()
-        Finally
-            IO.File.WriteAllBytes(Path, Before)
-        End Try
-    End Sub
-
     Private Function Line(ByVal Path As String, ByVal Key As String) As String
         Return IO.File.ReadAllLines(Path).FirstOrDefault(Function(L) L.StartsWith(Key & vbTab))
     End Function

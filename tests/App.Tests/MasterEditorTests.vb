@@ -6,19 +6,10 @@
 Public Class MasterEditorTests
     Inherits ProgramTest
 
-    Private Sub Edit(ByVal Path As String, ByVal Steps As Action)
-        Dim Before As String = IO.File.ReadAllText(Path)
-        Try
-            Steps()
-        Finally
-            IO.File.WriteAllText(Path, Before)
-        End Try
-    End Sub
-
     <Fact>
     Public Sub MasterEditsTheChosenKeyValueMaster()
         Dim Path As String = PATH_MASTER & "MasterJob.txt"
-        Edit(Path, Sub()
+        Keeping(Path, Sub()
                        With Forms.C_frmMaster
                            .Show()
                            .cmbMaster.SelectedIndex = 1
@@ -40,7 +31,7 @@ Public Class MasterEditorTests
     <Fact>
     Public Sub ItemCRowIsAddedChosenFromTheListChangedAndDeleted()
         Dim Path As String = PATH_MASTER & "ItemConsumableMaster.txt"
-        Edit(Path, Sub()
+        Keeping(Path, Sub()
                        With Forms.C_frmItemC
                            .Show()
                            .txtID.Text = "I900"
@@ -71,7 +62,7 @@ Public Class MasterEditorTests
     <Fact>
     Public Sub ItemEKeepsTheEquipmentPlace()
         Dim Path As String = PATH_MASTER & "ItemEquipmentMaster.txt"
-        Edit(Path, Sub()
+        Keeping(Path, Sub()
                        With Forms.C_frmItemE
                            .Show()
                            .txtID.Text = "E900"
@@ -94,7 +85,7 @@ Public Class MasterEditorTests
     <Fact>
     Public Sub MagicEditsTheMasterItsKindNames()
         Dim Path As String = PATH_MASTER & "MagicRecoveryMaster.txt"
-        Edit(Path, Sub()
+        Keeping(Path, Sub()
                        With Forms.C_frmMagic
                            .parameterKbn = 3
                            .Show()
@@ -117,7 +108,7 @@ Public Class MasterEditorTests
     <Fact>
     Public Sub UnitDeletedFromTheMiddleLeavesTheUnitsAfterIt()
         Dim Path As String = PATH_MASTER & "UnitMaster.txt"
-        Edit(Path, Sub()
+        Keeping(Path, Sub()
                        With Forms.C_frmUnit
                            .Show()
                            For Each ID As String In {"U900", "U901"}

@@ -23,6 +23,16 @@ Public Module UI
         Loop
         Assert.True(Condition())
     End Sub
+
+    ''' <summary>Runs Act and then puts the file back as it was.</summary>
+    Public Sub Keeping(ByVal Path As String, ByVal Act As Action)
+        Dim Before As Byte() = IO.File.ReadAllBytes(Path)
+        Try
+            Act()
+        Finally
+            IO.File.WriteAllBytes(Path, Before)
+        End Try
+    End Sub
 End Module
 
 ''' <summary>A test of the running program: starts it once and reaches its forms.</summary>
