@@ -101,8 +101,8 @@ Public Class clsUnit2
     ''' Removes the unit with the ID; the units after it move up one.
     ''' </summary>
     Public Sub DelUnit(ByVal unitID As String)
-        If Not ID_Index.Contains(Trim(unitID)) Then Exit Sub
-        Dim i As Integer = ID_Index(Trim(unitID))
+        Dim i As Integer = getIndexFromID(unitID)
+        If i < 0 Then Exit Sub
         For Each f In GetType(clsUnit2).GetFields()
             Array.Copy(f.GetValue(Me), i + 1, f.GetValue(Me), i, 99 - i)
             f.GetValue(Me)(99) = Nothing
@@ -438,12 +438,10 @@ Public Class clsUnit2
     ''' trimmed, but stored keys are not.
     ''' </summary>
     Public Function getIndexFromID(ByRef ID As String) As Integer
-        If Trim(ID) = "" Then
-            ' Only a blank or all-space ID gives -1.
+        If Trim(ID) = "" Or Not ID_Index.Contains(Trim(ID)) Then
+            ' A blank, all-space or unknown ID gives -1.
             getIndexFromID = -1
         Else
-            ' A missing key returns Nothing, which converts to 0. An unknown ID therefore gives
-            ' the same index as the first unit.
             getIndexFromID = ID_Index(Trim(ID))
         End If
     End Function
@@ -475,7 +473,7 @@ Public Class clsUnit2
     ''' </summary>
     Public Sub AddRecord(ByVal unitID As String)
         Dim iMaster As Integer = clsUnitMaster.getIndexFromID(unitID)
-        If ID_Index.Contains(Trim(unitID)) Or clsUnitMaster.ID(iMaster) <> Trim(unitID) Then Exit Sub
+        If ID_Index.Contains(Trim(unitID)) Or iMaster < 0 Then Exit Sub
         Dim i As Integer = AddUnit(unitID)
         For Each f In GetType(clsUnit2).GetFields()
             f.GetValue(Me)(i) = f.GetValue(clsUnitMaster)(iMaster)

@@ -506,6 +506,7 @@ Public Class frmCampe
 
                 If UnitIndex < 0 Then
                     ErrMsg("wrong UnitID at UnitCompulsorySally in CampeScriptFile. UNIT_COMPULSORY_SALLY:" & sUnitCompulsorySally, sNextScriptFile)
+                    Continue For
                 End If
 
                 If clsUnitPlayres.Sally(UnitIndex) <> "1" Then

@@ -22,17 +22,6 @@ Module modMasterEdit
         Return Master.GetType().GetField(Name).GetValue(Master)
     End Function
 
-    ''' <summary>
-    ''' The row of the ID, -1 when there is none. clsUnit2.getIndexFromID gives 0 for an unknown
-    ''' ID, so the rows are searched here.
-    ''' </summary>
-    Private Function MasterRow(ByVal Master As Object, ByVal sID As String) As Integer
-        For i As Integer = 0 To Master.getLastIndex()
-            If Master.ID(i) IsNot Nothing AndAlso Trim(Master.ID(i)) = Trim(sID) Then Return i
-        Next
-        Return -1
-    End Function
-
     Public Sub DrowMasterList(ByVal lv As ListView, ByVal Master As Object, ByVal Cols() As String)
         lv.Items.Clear()
         For i As Integer = 0 To Master.getLastIndex()
@@ -49,7 +38,7 @@ Module modMasterEdit
 
     Public Sub ShowMasterRow(ByVal lv As ListView, ByVal Master As Object, ByVal Cols() As String, ByVal Boxes() As Control)
         If lv.Items.Count <= 0 Or lv.FocusedItem Is Nothing Then Exit Sub
-        Dim i As Integer = MasterRow(Master, lv.FocusedItem.Text)
+        Dim i As Integer = Master.getIndexFromID(lv.FocusedItem.Text)
         For c As Integer = 0 To UBound(Cols)
             Boxes(c).Text = Col(Master, Cols(c))(i)
         Next
@@ -66,7 +55,7 @@ Module modMasterEdit
             Boxes(0).Focus()
             Return -1
         End If
-        Dim i As Integer = MasterRow(Master, sID)
+        Dim i As Integer = Master.getIndexFromID(sID)
         If i < 0 Then i = If(TypeOf Master Is clsUnit2, Master.AddUnit(sID), Master.AddRow(sID))
         For c As Integer = 1 To UBound(Cols)
             Col(Master, Cols(c))(i) = Boxes(c).Text

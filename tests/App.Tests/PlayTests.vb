@@ -9,24 +9,17 @@ Public Class PlayTests
     End Function
 
     <Fact>
-    Public Sub NewGamePlaysTheFirstPartAndItsEffectsChangeThePlayersData()
-        WriteScript(PATH_DRAMA_SCRIPT & Drama("1"),
-                    DramaLine("VO", F.NAME, "Alice", F.CONF_VOICE_ID, "001", F.TXT, "Hello<BR>there", F.ADD_MONEY, "500",
-                              F.ADD_ITEM_C, "I001", F.ADD_ITEM_C_AMOUNT, "2", F.ADD_UNIT, "U002"),
-                    DramaLine("NA", F.CONF_NOTE_ID, "001", F.TXT, "Narration"),
-                    DramaLine("EN"))
-        Dim Money As Long = clsMoneyPlayres.Money
-        Dim Amount As Integer = clsItemCPlayres.Amount(clsItemCPlayres.getIndexFromID("I001"))
+    Public Sub NewGamePlaysTheShippedFirstPartBackToTheTitle()
         Forms.frmTitle.btnNewGame.PerformClick()
         With Forms.frmDrama
             WaitFor(Function() .WindowState = FormWindowState.Maximized)
-            Assert.Equal("Alice", .lblForwardName.Text)
-            Assert.Equal("Hello" & vbCrLf & "there", .lblForwardFukidasi.Text)
-            Assert.Equal(Money + 500, clsMoneyPlayres.Money)
-            Assert.Equal(CStr(Amount + 2), clsItemCPlayres.Amount(clsItemCPlayres.getIndexFromID("I001")))
-            Assert.True(clsUnitPlayres.getIndexFromID("U002") > 0)
+            Assert.False(.lblForwardFukidasi.Visible)
             .DrawForm2()
-            Assert.Equal("Narration", .lblNarration.Text)
+            Assert.Equal("Alice", .lblForwardName.Text)
+            Assert.StartsWith("Welcome." & vbCrLf, .lblForwardFukidasi.Text)
+            Assert.NotNull(.picFace.Image)
+            .DrawForm2()
+            Assert.Equal("The story begins here.", .lblNarration.Text)
             ' The EN line names no next part: back to the title, the part marked as read.
             .DrawForm2()
             Assert.Equal(FormWindowState.Maximized, Forms.frmTitle.WindowState)
@@ -35,14 +28,41 @@ Public Class PlayTests
     End Sub
 
     <Fact>
+    Public Sub ScriptEffectsChangeThePlayersDataButNoUnitForAnIDThePlayerLacks()
+        clsUnitPlayres.FileToHash(PATH_FILE_INIT & FILE_UNIT_PLAYRES)
+        Dim Units As String = IO.Path.GetTempFileName()
+        clsUnitPlayres.HashToFile(Units)
+        Dim Before As String = IO.File.ReadAllText(Units)
+        Dim LV As Decimal = toNum(clsUnitPlayres.LV(0))
+        Dim Money As Long = clsMoneyPlayres.Money
+        Dim Amount As Integer = clsItemCPlayres.Amount(clsItemCPlayres.getIndexFromID("I001"))
+        sNextScriptFile = MakeScriptFileName("DO", "4", "1", "1")
+        WriteScript(PATH_DRAMA_SCRIPT & sNextScriptFile,
+                    DramaLine("NA", F.CHANGE_UNIT_ID, "U999", F.CHANGE_LV, "100"),
+                    DramaLine("NA", F.CHANGE_UNIT_ID, "U001", F.CHANGE_LV, "1", F.ADD_MONEY, "500",
+                              F.ADD_ITEM_C, "I001", F.ADD_ITEM_C_AMOUNT, "2", F.ADD_UNIT, "U002"),
+                    DramaLine("EN"))
+        Forms.frmDrama.FormLoad2(Nothing, "0", False)
+        clsUnitPlayres.HashToFile(Units)
+        Assert.Equal(Before, IO.File.ReadAllText(Units))
+        Forms.frmDrama.DrawForm2()
+        Assert.Equal(LV + 1, toNum(clsUnitPlayres.LV(0)))
+        Assert.Equal(Money + 500, clsMoneyPlayres.Money)
+        Assert.Equal(CStr(Amount + 2), clsItemCPlayres.Amount(clsItemCPlayres.getIndexFromID("I001")))
+        Assert.Equal(1, clsUnitPlayres.getIndexFromID("U002"))
+        Forms.frmDrama.DrawForm2()
+    End Sub
+
+    <Fact>
     Public Sub SelectButtonAndMovieLeadToTheNextPart()
         Dim SelectFile As String = MakeScriptFileName("SE", "1", "1", "2")
-        WriteScript(PATH_DRAMA_SCRIPT & Drama("1"), DramaLine("EN", F.NEXT_FORM, "SE", F.NEXT_SCRIPT_FILE, SelectFile))
+        sNextScriptFile = MakeScriptFileName("DO", "5", "1", "1")
+        WriteScript(PATH_DRAMA_SCRIPT & sNextScriptFile, DramaLine("EN", F.NEXT_FORM, "SE", F.NEXT_SCRIPT_FILE, SelectFile))
         WriteScript(PATH_SELECT_SCRIPT & SelectFile,
                     "FO" & vbTab & vbTab & vbTab,
                     String.Join(vbTab, "BU", "", "", "", "", "", "", "", "", "To the movie", "DO", Drama("3"), "movie.avi"))
         WriteScript(PATH_DRAMA_SCRIPT & Drama("3"), DramaLine("TI"), DramaLine("EN"))
-        Forms.frmTitle.btnNewGame.PerformClick()
+        Forms.frmDrama.FormLoad2(Nothing, "0", False)
         WaitFor(Function() Forms.frmSelect.WindowState = FormWindowState.Maximized)
         Assert.Equal("To the movie", Forms.frmSelect.btn0.Text)
         Assert.False(Forms.frmSelect.btn1.Visible)
