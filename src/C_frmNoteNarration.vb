@@ -164,22 +164,22 @@ Public Class C_frmNoteNarration
     ' * *      位置調整ボタン処理           * *
     '-------------------------------------------------------------------------------
     Private Sub btnUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUp.Click
-        ' This relies on converting the text to a number. "12" becomes "11". Up lowers Y because
+        ' toNum takes the box's number, 0 for an empty box: "12" becomes "11". Up lowers Y because
         ' screen Y grows downward.
-        txtLocationY.Text = txtLocationY.Text - 1
+        txtLocationY.Text = toNum(txtLocationY.Text) - 1
     End Sub
 
     Private Sub btnDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click
-        ' Because one operand is numeric, this adds rather than joins strings: "12" becomes "13".
-        txtLocationY.Text = txtLocationY.Text + 1
+        ' toNum takes the box's number, so this adds rather than joins strings: "12" becomes "13".
+        txtLocationY.Text = toNum(txtLocationY.Text) + 1
     End Sub
 
     Private Sub btnLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLeft.Click
-        txtLocationX.Text = txtLocationX.Text - 1
+        txtLocationX.Text = toNum(txtLocationX.Text) - 1
     End Sub
 
     Private Sub btnRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRight.Click
-        txtLocationX.Text = txtLocationX.Text + 1
+        txtLocationX.Text = toNum(txtLocationX.Text) + 1
     End Sub
 
     '-------------------------------------------------------------------------------

@@ -35,6 +35,9 @@ Public Class C_frmTitle
 
     Private Sub btnPrev_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrev.Click
         SetData()
+        ' Minimised first, as ChangeFrm leaves a screen, so that FormLoad2's maximising brings the
+        ' title in front of a screen that a bubble or note preview maximised.
+        frmTitle.WindowState = FormWindowState.Minimized
         frmTitle.FormLoad2()
         frmTitle.Activate()
     End Sub
@@ -65,6 +68,7 @@ Public Class C_frmTitle
 
     Private Sub C_frmTitle_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         clsTitleScript.Data = Saved
+        frmTitle.WindowState = FormWindowState.Minimized
         frmTitle.FormLoad2()
         C_frmMenu.Show()
     End Sub

@@ -152,6 +152,20 @@ Public Class CreatorTests
     End Sub
 
     <Fact>
+    Public Sub NoteArrowsOnAnEmptyBoxStepFromZero()
+        Forms.C_frmNoteNarration.parameterKbn = 1
+        With Forms.C_frmNoteNarration
+            .Show()
+            .txtLocationX.Text = ""
+            .txtLocationY.Text = ""
+            .btnUp.PerformClick()
+            .btnRight.PerformClick()
+            Assert.Equal({"1", "-1"}, {.txtLocationX.Text, .txtLocationY.Text})
+            .Button1.PerformClick()
+        End With
+    End Sub
+
+    <Fact>
     Public Sub NarrationLayoutsAreWrittenAndPreviewedOnTheNarrationPreview()
         Dim Path As String = PATH_MASTER & "MasterConfNarration.txt"
         Keeping(Path,

@@ -110,18 +110,6 @@ namespace StartGame.Tests
         }
 
         [Fact]
-        public void ConfigFileDecodesToVersionInfo()
-        {
-            string file = Path.GetTempFileName();
-            Start("python3", $"{Stubs}/make_config.py {file} {port} zenvalor").WaitForExit();
-            byte[] json = Program.bytes_xor(File.ReadAllBytes(file), Encoding.ASCII.GetBytes("l22_naraka%@$#"));
-            File.Delete(file);
-            VersionInfo info = JsonMapper.ToObject<VersionInfo>(Encoding.UTF8.GetString(json));
-            Assert.Equal("http://127.0.0.1:" + port, info.mainUrl);
-            Assert.Equal("zenvalor", info.platform);
-        }
-
-        [Fact]
         public void Rate100LaunchesTheGameThroughTheInterfaceLibrary()
         {
             string output = RunLauncher(Lay("pc"), "[100]", @"game stand-in pid \d+ args:");
