@@ -45,6 +45,7 @@ Public Class PlayTests
         Forms.frmDrama.FormLoad2(Nothing, "0", False)
         clsUnitPlayres.HashToFile(Units)
         Assert.Equal(Before, IO.File.ReadAllText(Units))
+        IO.File.Delete(Units)
         Forms.frmDrama.DrawForm2()
         Assert.Equal(LV + 1, toNum(clsUnitPlayres.LV(0)))
         Assert.Equal(Money + 500, clsMoneyPlayres.Money)
