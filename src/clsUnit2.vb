@@ -473,7 +473,7 @@ Public Class clsUnit2
     ''' </summary>
     Public Sub AddRecord(ByVal unitID As String)
         Dim iMaster As Integer = clsUnitMaster.getIndexFromID(unitID)
-        If ID_Index.Contains(Trim(unitID)) Or iMaster < 0 Then Exit Sub
+        If getIndexFromID(unitID) >= 0 Or iMaster < 0 Then Exit Sub
         Dim i As Integer = AddUnit(unitID)
         For Each f In GetType(clsUnit2).GetFields()
             f.GetValue(Me)(i) = f.GetValue(clsUnitMaster)(iMaster)
