@@ -717,6 +717,9 @@ Partial Public Class C_frmDrama
         ' not been saved to the list yet.
         FileLine.Line(0) = MakeLine()
 
+        ' Minimised first, as ChangeFrm leaves a screen, so that FormLoad2's maximising brings the
+        ' drama screen in front of a screen that a bubble or note preview maximised.
+        frmDrama.WindowState = FormWindowState.Minimized
         frmDrama.FormLoad2(FileLine, "0", False)
 
     End Sub

@@ -172,6 +172,9 @@ Public Class frmDrama
     Public Sub PrevFukidasi(ByRef ImgFukidasi As String, ByRef ImgName As String, ByRef ImgForwardFukidasi As String, ByRef ImgForwardName As String, ByRef LocationFukidasiX As String, ByRef LocationFukidasiY As String, ByRef FukidasiWidth As String, ByRef FukidasiHeight As String, ByRef LocationNameX As String, ByRef LocationNameY As String, ByRef NameWidth As String, ByRef NameHeight As String, ByRef LocationForwardFukidasiX As String, ByRef LocationForwardFukidasiY As String, ByRef ForwardFukidasiWidth As String, ByRef ForwardFukidasiHeight As String, ByRef LocationForwardNameX As String, ByRef LocationForwardNameY As String, ByRef ForwardNameWidth As String, ByRef ForwardNameHeight As String, ByRef TextAlign As String)
 
         isPrevFukidasi = True
+        ' Minimised first, as ChangeFrm leaves a screen, so that maximising brings the drama screen
+        ' in front of a screen that another preview maximised.
+        Me.WindowState = FormWindowState.Minimized
         Me.WindowState = FormWindowState.Maximized
 
         Call SetBGI(Me.picFace, PATH_IMG_SYSTEM, "SampleFace01.gif")

@@ -67,6 +67,9 @@ Public Class frmSelect
     ''' </summary>
     Public Sub PrevNote(ByRef Img As String, ByRef ImgForward As String, ByRef LocationX As String, ByRef LocationY As String, ByRef Width As String, ByRef Height As String)
 
+        ' Minimised first, as ChangeFrm leaves a screen, so that maximising brings the select screen
+        ' in front of a screen that another preview maximised.
+        WindowState = FormWindowState.Minimized
         WindowState = FormWindowState.Maximized
 
         btn0.Hide()
