@@ -64,9 +64,10 @@ namespace StartGame.Tests
 
         /// <summary>
         /// Serves random.txt as rate (none when null), runs the launcher until its output matches
-        /// done, and then ends, by process id, the launcher, the game stand-in and the server.
+        /// done or poll, asked each second, gives false, and then ends, by process id, the launcher,
+        /// the game stand-in and the server.
         /// </summary>
-        string RunLauncher(string dir, string rate, string done, Action poll = null)
+        string RunLauncher(string dir, string rate, string done, Func<bool> poll = null)
         {
             var output = new StringBuilder();
             var pids = new List<int>();
@@ -86,7 +87,7 @@ namespace StartGame.Tests
                 for (int i = 0; i < 60 && !Regex.IsMatch(Text(output), done); i++)
                 {
                     Thread.Sleep(1000);
-                    poll?.Invoke();
+                    if (poll != null && !poll()) break;
                 }
                 return Text(output);
             }
@@ -129,18 +130,32 @@ namespace StartGame.Tests
         [Fact]
         public void MissingClientFileStartsTheRepairTool()
         {
-            string dir = Lay("zenvalor");
-            Directory.CreateDirectory(Path.Combine(dir, "tool/cache/l22"));
-            File.WriteAllText(Path.Combine(dir, "tool/cache/l22/data.xml"),
-                "<Root><file><item path=\"program/GameLauncher.exe\" md5=\"0\"/><item path=\"program/data/missing.bin\" md5=\"0\"/></file></Root>");
             var xvfb = Start("Xvfb", "-displayfd 1", readOutput: true);
             string display = Environment.GetEnvironmentVariable("DISPLAY");
             try
             {
                 Environment.SetEnvironmentVariable("DISPLAY", ":" + xvfb.StandardOutput.ReadLine());
-                // The launcher asks with a message box before it starts the tool: answer OK.
-                string output = RunLauncher(dir, null, @"repair tool stand-in args:", () =>
-                    Start("xdotool", "search --name ^Tip$ windowfocus --sync key Return").WaitForExit(10000));
+                // The launcher asks with a message box before it starts the tool: answer OK. Under
+                // mono that box, the launcher's first WinForms call and made on a thread-pool thread,
+                // now and then never appears (mono's XplatUI fails to open the display there), so a
+                // launcher with no "Tip" window 15 s after its start is ended and run again on a fresh
+                // layout, three runs at most.
+                string output = null;
+                bool tipSeen = false;
+                for (int run = 0; run < 3 && !tipSeen; run++)
+                {
+                    string dir = Lay("zenvalor");
+                    Directory.CreateDirectory(Path.Combine(dir, "tool/cache/l22"));
+                    File.WriteAllText(Path.Combine(dir, "tool/cache/l22/data.xml"),
+                        "<Root><file><item path=\"program/GameLauncher.exe\" md5=\"0\"/><item path=\"program/data/missing.bin\" md5=\"0\"/></file></Root>");
+                    int seconds = 0;
+                    output = RunLauncher(dir, null, @"repair tool stand-in args:", () =>
+                    {
+                        var answer = Start("xdotool", "search --name ^Tip$ windowfocus --sync key Return");
+                        tipSeen |= answer.WaitForExit(10000) && answer.ExitCode == 0;
+                        return tipSeen || ++seconds < 15;
+                    });
+                }
                 Assert.Contains("program/data/missing.bin", output);
                 Assert.Contains("repair tool stand-in args: [--url=http://loot-hoarder/ui/l22html/main.html]", output);
             }
