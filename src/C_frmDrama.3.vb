@@ -717,9 +717,11 @@ Partial Public Class C_frmDrama
         ' not been saved to the list yet.
         FileLine.Line(0) = MakeLine()
 
-        ' Minimised first, as ChangeFrm leaves a screen, so that FormLoad2's maximising brings the
-        ' drama screen in front of a screen that a bubble or note preview maximised.
-        frmDrama.WindowState = FormWindowState.Minimized
+        ' The screen in front is restored and the drama screen made the active one first, so that
+        ' FormLoad2's maximising sizes the drama screen at once, before the line is drawn, whichever
+        ' screen a bubble, note or title preview left in front.
+        MDIParent1.ActiveMdiChild.WindowState = FormWindowState.Normal
+        frmDrama.Activate()
         frmDrama.FormLoad2(FileLine, "0", False)
 
     End Sub
