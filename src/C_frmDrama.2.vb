@@ -490,6 +490,8 @@ Partial Public Class C_frmDrama
     End Sub
 
     Private Sub lv_List_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lv_List.SelectedIndexChanged
+        ' Rebuilding the list clears the selection, which fires this with no focused row.
+        If lv_List.FocusedItem Is Nothing Then Exit Sub
         With lv_List.FocusedItem
             DrowDetail(.Text)
         End With

@@ -194,10 +194,10 @@ Public Class C_frmFukidasi
         End If
 
 
-        ' Every field is keyed by the trimmed ID, so saving under an ID already in the list
-        ' replaces that entry's values.
+        ' Every field is keyed by the trimmed ID, and the trimmed ID is stored as the row's ID, so
+        ' saving under an ID already in the list replaces that entry's values.
         With clsMasterConfVoice
-            .ID.Item(strID) = txtID.Text
+            .ID.Item(strID) = strID
             .ImgFukidasi.Item(strID) = lblImgFukidasi.Text
             .ImgName.Item(strID) = lblImgName.Text
             .ImgForwardFukidasi.Item(strID) = lblImgForwardFukidasi.Text

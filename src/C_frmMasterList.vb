@@ -126,12 +126,13 @@ Public Class C_frmMasterList
     End Sub
 
     ''' <summary>
-    ''' If no row was ever selected, sID and sData are still Nothing when they are copied to the
-    ''' caller's fields.
+    ''' If no row was ever selected, sID is still Nothing and the caller's fields keep their values.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
-        Me.parameterObjID.Text = Me.sID
-        Me.parameterObjData.Text = Me.sData
+        If Me.sID IsNot Nothing Then
+            Me.parameterObjID.Text = Me.sID
+            Me.parameterObjData.Text = Me.sData
+        End If
         Me.Close()
     End Sub
 End Class

@@ -19,6 +19,7 @@ Public Class C_frmMenu
     Private Sub btnNarration_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNarration.Click
         C_frmNoteNarration.parameterKbn = 2
         C_frmNoteNarration.Show()
+        Me.Close()
     End Sub
 
     Private Sub btnShutDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShutDown.Click

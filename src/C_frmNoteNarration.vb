@@ -339,9 +339,9 @@ Public Class C_frmNoteNarration
 
         '内容のセット
         With clsC
-            ' Rows are keyed by the trimmed ID, but the untrimmed text is what gets stored as the
-            ' ID value. Writing through Item is used for both update and register.
-            .ID.Item(id) = txtID.Text
+            ' Rows are keyed by the trimmed ID, which is also stored as the ID value, so the row's
+            ' text finds its entry. Writing through Item is used for both update and register.
+            .ID.Item(id) = id
             .Img.Item(id) = lblImg.Text
             .ImgForward.Item(id) = lblImgForward.Text
             .LocationX.Item(id) = txtLocationX.Text

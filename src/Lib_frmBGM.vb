@@ -42,8 +42,10 @@ Public Class Lib_frmBGM
     End Sub
     Public Sub StopBGM()
         clsBGM.Close()
-        ' Stopping the timer keeps the tick from restarting the track.
+        ' Stopping the timer keeps the tick from restarting the track, and forgetting it lets
+        ' PlayBGM start the same track again.
         tmrBGM.Stop()
+        PathPlayingFile = ""
     End Sub
     Public Sub setVolume(ByVal Vol As Integer)
         clsBGM.setVolume(Vol)

@@ -18,7 +18,7 @@ Module Lib_mod
         Dim lngMinutes As Integer
         Dim lngSec As Integer
 
-        Dim lngSecTemp As Decimal = DateDiff(DateInterval.Second, datetimeStart, dtEnd)
+        Dim lngSecTemp As Decimal = DateDiff(DateInterval.Second, dtStart, dtEnd)
 
         ' Splits the seconds into hours, then minutes, then what is left. For example, 3725
         ' seconds gives 1 hour, then 2 minutes from the remaining 125, then 5 seconds, so the

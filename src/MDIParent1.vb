@@ -69,8 +69,11 @@ Public Class MDIParent1
         SimuTukuReru.Lib_frmBGM.tmrBGM.Enabled = True
 
         ' Converts seconds to milliseconds, so 3 becomes 3000. toNum turns a missing, non-numeric
-        ' or under-1 value into 0, and Timer.Interval rejects 0.
-        SimuTukuReru.frmDrama.Timer1.Interval = toNum(clsSystemInit.Data("SecondsAuto")) * 1000
+        ' or under-1 value into 0, which Timer.Interval rejects, so such a value keeps the drama
+        ' screen's own wait.
+        If toNum(clsSystemInit.Data("SecondsAuto")) >= 1 Then
+            SimuTukuReru.frmDrama.Timer1.Interval = toNum(clsSystemInit.Data("SecondsAuto")) * 1000
+        End If
 
     End Sub
 

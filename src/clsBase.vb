@@ -247,23 +247,26 @@ Public Class clsDramaScriptFile
 
         Dim cnt As Integer = 0
         Dim Buf As String
-        Do While EOF(1) = False
-            Buf = LineInput(1)
-            ' Blank lines and lines whose first non-space character is ' are dropped, so they are
-            ' gone when the file is written back. Kept lines are stored untrimmed.
-            If Trim(Buf) = "" Then
-            ElseIf Left(Trim(Buf), 1) = "'" Then
-            Else
-                Me.Line(cnt) = Buf
-                cnt = cnt + 1
-            End If
-        Loop
+        ' File number 1 is closed even when a line overflows Line, so it can be opened again.
+        Try
+            Do While EOF(1) = False
+                Buf = LineInput(1)
+                ' Blank lines and lines whose first non-space character is ' are dropped, so they are
+                ' gone when the file is written back. Kept lines are stored untrimmed.
+                If Trim(Buf) = "" Then
+                ElseIf Left(Trim(Buf), 1) = "'" Then
+                Else
+                    Me.Line(cnt) = Buf
+                    cnt = cnt + 1
+                End If
+            Loop
+        Finally
+            FileClose(1)
+        End Try
 
         ' An empty file, or one holding only comments, gives LastIndex = -1.
         Me.LastIndex = cnt - 1
         Me.inx = 0
-
-        FileClose(1)
 
     End Sub
 

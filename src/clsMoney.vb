@@ -26,9 +26,10 @@ Public Class clsMoney
             sLine = LineInput(iFreeFile)
             If Not isNum(sLine) Then
                 ErrMsg("money must numeric at money file.", FilePath)
+            Else
+                ' The string is converted implicitly to Long.
+                Money = sLine
             End If
-            ' The string is converted implicitly to Long.
-            Money = sLine
         End If
         FileClose(iFreeFile)
     End Sub

@@ -13,13 +13,16 @@ Public Class clsReadedScriptFileList2
         iFreeFile = FreeFile()
         Data = New Hashtable
         FileOpen(iFreeFile, sFilePath, OpenMode.Input)
-        Do Until EOF(iFreeFile)
-            sLine = LineInput(iFreeFile)
-            If sLine <> "" Then
-                Data.Add(sLine, "")
-            End If
-        Loop
-        FileClose(iFreeFile)
+        Try
+            Do Until EOF(iFreeFile)
+                sLine = LineInput(iFreeFile)
+                If sLine <> "" Then
+                    Data.Add(sLine, "")
+                End If
+            Loop
+        Finally
+            FileClose(iFreeFile)
+        End Try
         FilePath = sFilePath
     End Sub
     Public Sub DelRecord(ByRef FileName As String)

@@ -87,7 +87,7 @@ Public Class clsUnit2
 
     ''' <summary>
     ''' Appends an empty unit with the ID and returns its index. An empty file leaves LatestIndex
-    ''' at 0 with no unit in it.
+    ''' at -1 with no unit in it.
     ''' </summary>
     Public Function AddUnit(ByVal unitID As String) As Integer
         Dim i As Integer = If(ID(0) Is Nothing, 0, LatestIndex + 1)
@@ -201,83 +201,87 @@ Public Class clsUnit2
         ' FreeFile gives an unused file number for the FileOpen/LineInput calls below.
         oFile = FreeFile()                ' ファイル番号取得
         FileOpen(oFile, sFilePath, OpenMode.Input)
-        While Not EOF(oFile)             ' ファイル終端までループ
-            sInData = LineInput(oFile)   ' データ読み込み
-            ' Each line needs at least 48 tab-separated fields (0..47). A shorter line, including
-            ' a blank one, throws IndexOutOfRangeException at the first missing field. A tab
-            ' inside a value shifts every later field.
-            sData = Split(sInData, vbTab)    ' 行単位で読み込み
-            sId = sData(0)
+        ' An empty file leaves LatestIndex at -1, no unit.
+        LatestIndex = -1
+        ' The file is closed even when a short line, a repeated ID or a 101st line stops the load.
+        Try
+            While Not EOF(oFile)             ' ファイル終端までループ
+                sInData = LineInput(oFile)   ' データ読み込み
+                ' Each line needs at least 48 tab-separated fields (0..47). A shorter line, including
+                ' a blank one, throws IndexOutOfRangeException at the first missing field. A tab
+                ' inside a value shifts every later field.
+                sData = Split(sInData, vbTab)    ' 行単位で読み込み
+                sId = sData(0)
 
-            ' Hashtable.Add throws ArgumentException on a duplicate ID. That stops the load, and
-            ' the rows read before it stay stored.
-            ID_Index.Add(sId, iIndex)
+                ' Hashtable.Add throws ArgumentException on a duplicate ID. That stops the load, and
+                ' the rows read before it stay stored.
+                ID_Index.Add(sId, iIndex)
 
-            'ユニットデータ配置
-            Lines(iIndex) = sInData
-            ' Lines keeps the raw row, but HashToFile rebuilds each row from the fields. Edits
-            ' made to the fields are saved, and Lines is not written.
-            ID(iIndex) = sData(0)            'ユニットID(戦闘・マップ上）
-            Name(iIndex) = sData(1)           'ユニット名
-            Position(iIndex) = sData(2)       '名前を表示する画像の位置（左上 中央上 右上 左下 中央下 右下）
-            Note(iIndex) = sData(3)            '説明
-            Img(iIndex) = sData(4)           '味方or敵
-            Sex(iIndex) = sData(5)           '性別
-            Price(iIndex) = sData(6)       '価格
-            dummey1(iIndex) = sData(7)     'ダミー（２桁機能仕込み用）
-            Job(iIndex) = sData(8)        '職業ID
-            Health(iIndex) = sData(9)         '状態（０、正常　１、やられ）
-            dummey2(iIndex) = sData(10)        'ダミー（全部配置するか or 配置できる数を決定し、逐次手動配置する　機能仕込み用）
+                'ユニットデータ配置
+                Lines(iIndex) = sInData
+                ' Lines keeps the raw row, but HashToFile rebuilds each row from the fields. Edits
+                ' made to the fields are saved, and Lines is not written.
+                ID(iIndex) = sData(0)            'ユニットID(戦闘・マップ上）
+                Name(iIndex) = sData(1)           'ユニット名
+                Position(iIndex) = sData(2)       '名前を表示する画像の位置（左上 中央上 右上 左下 中央下 右下）
+                Note(iIndex) = sData(3)            '説明
+                Img(iIndex) = sData(4)           '味方or敵
+                Sex(iIndex) = sData(5)           '性別
+                Price(iIndex) = sData(6)       '価格
+                dummey1(iIndex) = sData(7)     'ダミー（２桁機能仕込み用）
+                Job(iIndex) = sData(8)        '職業ID
+                Health(iIndex) = sData(9)         '状態（０、正常　１、やられ）
+                dummey2(iIndex) = sData(10)        'ダミー（全部配置するか or 配置できる数を決定し、逐次手動配置する　機能仕込み用）
 
-            LV(iIndex) = sData(11)       'レベル
-            Experience(iIndex) = sData(12)       '経験値
-            HP(iIndex) = sData(13)      '体力
-            MaxHP(iIndex) = sData(14)      '最大体力
-            MP(iIndex) = sData(15)      'MP
-            MaxMP(iIndex) = sData(16)      '最大MP
-            Powor(iIndex) = sData(17)     '攻撃力
-            MagicPowor(iIndex) = sData(18)      '魔法攻撃力
-            Guard(iIndex) = sData(19)      '防御力
-            MagicGuard(iIndex) = sData(20)      '魔法防御力
-            Instantaneous(iIndex) = sData(21)     '瞬発力
-            Tecnic(iIndex) = sData(22)      '技巧
-            Reflexes(iIndex) = sData(23)      '反射神経(回避率) 
-            Charm(iIndex) = sData(24)      '魅力
-            MovingRange(iIndex) = sData(25)     '移動範囲
-            Round(iIndex) = sData(26)         '現在の残りの行動回数
-            MaxRound(iIndex) = sData(27)         '行動回数（状態で上下）
-            TwoHanded(iIndex) = sData(28)         '両手持ちフラグ
-            UnitType(iIndex) = sData(29)         'ユニットタイプ
-            ImgPiece(iIndex) = sData(30)        '使用するイメージパーツのパーツナンバー
-            Anime(iIndex) = sData(31)        '表情アニメID
-            EquipmentRight(iIndex) = sData(32)        '装備（右手）
-            EquipmentLeft(iIndex) = sData(33)       '装備（左手）
-            EquipmentHead(iIndex) = sData(34)       '装備（頭）
-            EquipmentBody(iIndex) = sData(35)      '装備（体）
-            EquipmentFoot(iIndex) = sData(36)       '装備（足）
-            EquipmentAccessories(iIndex) = sData(37)        '装備（装飾品）
+                LV(iIndex) = sData(11)       'レベル
+                Experience(iIndex) = sData(12)       '経験値
+                HP(iIndex) = sData(13)      '体力
+                MaxHP(iIndex) = sData(14)      '最大体力
+                MP(iIndex) = sData(15)      'MP
+                MaxMP(iIndex) = sData(16)      '最大MP
+                Powor(iIndex) = sData(17)     '攻撃力
+                MagicPowor(iIndex) = sData(18)      '魔法攻撃力
+                Guard(iIndex) = sData(19)      '防御力
+                MagicGuard(iIndex) = sData(20)      '魔法防御力
+                Instantaneous(iIndex) = sData(21)     '瞬発力
+                Tecnic(iIndex) = sData(22)      '技巧
+                Reflexes(iIndex) = sData(23)      '反射神経(回避率) 
+                Charm(iIndex) = sData(24)      '魅力
+                MovingRange(iIndex) = sData(25)     '移動範囲
+                Round(iIndex) = sData(26)         '現在の残りの行動回数
+                MaxRound(iIndex) = sData(27)         '行動回数（状態で上下）
+                TwoHanded(iIndex) = sData(28)         '両手持ちフラグ
+                UnitType(iIndex) = sData(29)         'ユニットタイプ
+                ImgPiece(iIndex) = sData(30)        '使用するイメージパーツのパーツナンバー
+                Anime(iIndex) = sData(31)        '表情アニメID
+                EquipmentRight(iIndex) = sData(32)        '装備（右手）
+                EquipmentLeft(iIndex) = sData(33)       '装備（左手）
+                EquipmentHead(iIndex) = sData(34)       '装備（頭）
+                EquipmentBody(iIndex) = sData(35)      '装備（体）
+                EquipmentFoot(iIndex) = sData(36)       '装備（足）
+                EquipmentAccessories(iIndex) = sData(37)        '装備（装飾品）
 
-            LVUPHP(iIndex) = sData(38)
-            LVUMP(iIndex) = sData(39)
-            LVUPPowor(iIndex) = sData(40)
-            LVUPGuard(iIndex) = sData(41)
-            LVUPMagicGuard(iIndex) = sData(42)
-            LVUPInstantaneous(iIndex) = sData(43)
-            LVUPTecnic(iIndex) = sData(44)
-            LVUPReflexes(iIndex) = sData(45)
-            LVUPCharm(iIndex) = sData(46)
+                LVUPHP(iIndex) = sData(38)
+                LVUMP(iIndex) = sData(39)
+                LVUPPowor(iIndex) = sData(40)
+                LVUPGuard(iIndex) = sData(41)
+                LVUPMagicGuard(iIndex) = sData(42)
+                LVUPInstantaneous(iIndex) = sData(43)
+                LVUPTecnic(iIndex) = sData(44)
+                LVUPReflexes(iIndex) = sData(45)
+                LVUPCharm(iIndex) = sData(46)
 
-            Sally(iIndex) = sData(47)
+                Sally(iIndex) = sData(47)
 
-            ' An empty file leaves LatestIndex at its previous value,
-            ' which is 0 on the first load.
-            LatestIndex = iIndex
+                LatestIndex = iIndex
 
-            ' A 101st line reaches index 100 and throws on Lines(100), so the roster holds at most
-            ' 100 units.
-            iIndex = iIndex + 1
-        End While
-        FileClose(oFile)                 ' ファイルクローズ
+                ' A 101st line reaches index 100 and throws on Lines(100), so the roster holds at most
+                ' 100 units.
+                iIndex = iIndex + 1
+            End While
+        Finally
+            FileClose(oFile)                 ' ファイルクローズ
+        End Try
 
 
         ' The arrays are already 0..99, so these calls keep both the size and the loaded rows.

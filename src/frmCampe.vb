@@ -469,8 +469,8 @@ Public Class frmCampe
             ' instead of moving on.
             For UnitIndex = 0 To clsUnitPlayres.getLastIndex
                 If clsUnitPlayres.Sally(UnitIndex) = "1" Then
-                    ' A unit passes if its ID occurs anywhere within the allowed string.
-                    If InStr(sUnitAbleToSally, clsUnitPlayres.ID(UnitIndex)) = 0 Then
+                    ' A unit passes if its ID is one of the space-separated allowed IDs.
+                    If InStr(" " & sUnitAbleToSally & " ", " " & clsUnitPlayres.ID(UnitIndex) & " ") = 0 Then
                         MsgFrm(clsUnitPlayres.Name(UnitIndex) & clsMasterConvertTerms.Data.Item("frmCampe_Msg_CantSally"), Me)
                         CloseFrm(Me)
                         frmUnit.FormLoad9(clsUnitPlayres.ID(UnitIndex), True)
@@ -489,7 +489,8 @@ Public Class frmCampe
             If clsUnitPlayres.CountSallyUnit() > sMaxUnitAbleToSally Then
                 MsgFrm(clsMasterConvertTerms.Data.Item("frmCampe_Msg_ToManyUnit"), Me)
                 CloseFrm(Me)
-                frmUnit.FormLoad9(clsUnitPlayres.ID(UnitIndex), True)
+                ' No one unit fails this check, so the unit screen opens at the first unit.
+                frmUnit.FormLoad9(clsUnitPlayres.ID(0), True)
                 Exit Sub
             End If
         End If

@@ -96,13 +96,13 @@ Public Class frmSaveLoad
         End If
 
         Dim lviNewest As ListViewItem = Nothing
-        ' Dates are compared as text, not parsed. Unused slots leave this column blank, so they
-        ' never beat the starting value, and with no saved slot nothing is preselected.
-        Dim sDateTimeNewest As String = "0000/00/00 00:00:00"
+        ' Dates are parsed in the culture that wrote them. Unused slots leave this column blank, so
+        ' they are no date, and with no saved slot nothing is preselected.
+        Dim dDateTimeNewest As Date = Date.MinValue
 
         For Each Item In lv_List.Items
-            If (Item.SubItems(2).text > sDateTimeNewest) Then
-                sDateTimeNewest = Item.SubItems(2).text
+            If IsDate(Item.SubItems(2).text) AndAlso CDate(Item.SubItems(2).text) > dDateTimeNewest Then
+                dDateTimeNewest = CDate(Item.SubItems(2).text)
                 lviNewest = Item
             End If
         Next
@@ -434,10 +434,10 @@ Public Class frmSaveLoad
 #End Region
 
     ''' <summary>
-    ''' A mouse-up in the list marks a slot as chosen for Save and Load.
+    ''' A mouse-up in the list marks a slot as chosen for Save and Load, once a slot has the focus.
     ''' </summary>
     Private Sub lv_SavedSystemStatusList_MouseUp(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lv_List.MouseUp
-        Me.lvSelected = True
+        Me.lvSelected = lv_List.FocusedItem IsNot Nothing
     End Sub
 
     Private Sub lv_SavedSystemStatusList_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lv_List.SelectedIndexChanged

@@ -213,6 +213,8 @@ Public Class frmSelect
                 If Trim(sAry(9)) <> "" Or Trim(sAry(1)) <> "" Then
                     lblNote.Font = getFont(sAry(7))
                     lblNote.Text = Replace(sAry(9), "<BR>", vbNewLine)
+                    ' A note an earlier script hid is shown again.
+                    lblNote.Show()
                     With clsMasterConfNote
                         sStr = sAry(8)
                         ' An ID not found in clsMasterConfNote still sets the text and font, but
@@ -239,6 +241,7 @@ Public Class frmSelect
                 ' the script, leaving the first five buttons as already set.
                 If Buttons.inx > 4 Then
                     ErrMsg("button records on ScriptFile is to meny.", sNextScriptFile)
+                    Me.ResumeLayout()
                     Exit Sub
                 End If
 
@@ -257,6 +260,7 @@ Public Class frmSelect
             Case Else
                 ErrMsg("division in ScriptFile is wrong. " & vbNewLine & vbNewLine & _
                        oScriptFile.Line(oScriptFile.inx), sNextScriptFile)
+                Me.ResumeLayout()
                 Exit Sub
 
             End Select

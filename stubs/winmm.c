@@ -25,12 +25,12 @@ static struct device *find(const char *alias, int create)
     return free_slot;
 }
 
-static void answer(char *ret, long len, const char *text)
+static void answer(char *ret, unsigned int len, const char *text)
 {
     if (ret && len > 0) snprintf(ret, (size_t)len, "%s", text);
 }
 
-long mciSendStringA(const char *command, char *ret, long len, long callback)
+int mciSendStringA(const char *command, char *ret, unsigned int len, void *callback)
 {
     char verb[32] = "", alias[128] = "", word[32] = "";
     int volume;

@@ -86,6 +86,7 @@ Public Class CampTests
         WriteCamp("U001 U002")
         OpenCamp()
         Assert.Equal(clsMasterConvertTerms.Data("frmCampe_Msg_ToManyUnit"), GoNextMessage())
+        Assert.Equal("U001", Forms.frmUnit.parameterUnitID)
 
         clsUnitPlayres.Sally(0) = "0"
         OpenCamp()

@@ -25,6 +25,13 @@ Public Class CreatorTests
         Return IO.File.ReadAllLines(Path).FirstOrDefault(Function(L) L.StartsWith(Key & vbTab))
     End Function
 
+    ''' <summary>Clicks the list's row for the ID, as a user does.</summary>
+    Private Sub Choose(ByVal List As ListView, ByVal ID As String)
+        Dim Row As ListViewItem = List.Items.Cast(Of ListViewItem).First(Function(R) Trim(R.Text) = ID)
+        Row.Focused = True
+        Row.Selected = True
+    End Sub
+
     <Fact>
     Public Sub TitleEditorPreviewsAndWritesTheTitleScript()
         Keeping(PATH_MASTER & "TitleScript.txt",
@@ -111,7 +118,7 @@ Public Class CreatorTests
             Sub()
                 With Forms.C_frmFukidasi
                     .Show()
-                    .txtID.Text = "009"
+                    .txtID.Text = " 009"
                     .txtLocationFukidasiX.Text = "123"
                     Assert.Equal(123, Forms.frmDrama.lblFukidasi.Left)
                     .btnAdd.PerformClick()
@@ -120,6 +127,9 @@ Public Class CreatorTests
                     .btnAdd.PerformClick()
                     Assert.Equal("124", Split(Line(Path, "009"), vbTab)(5))
                     Assert.Equal("124", clsMasterConfVoice.LocationFukidasiX("009"))
+                    Choose(.lv_List, "001")
+                    Choose(.lv_List, "009")
+                    Assert.Equal("124", .txtLocationFukidasiX.Text)
                     .btnDel.PerformClick()
                     Assert.Null(Line(Path, "009"))
                     Assert.NotNull(Line(Path, "001"))
@@ -136,7 +146,7 @@ Public Class CreatorTests
                 Forms.C_frmNoteNarration.parameterKbn = 1
                 With Forms.C_frmNoteNarration
                     .Show()
-                    .txtID.Text = "009"
+                    .txtID.Text = " 009"
                     .txtLocationX.Text = "77"
                     Assert.Equal(77, Forms.frmSelect.lblNote.Left)
                     .btnAdd.PerformClick()
@@ -144,6 +154,9 @@ Public Class CreatorTests
                     .txtWidth.Text = "300"
                     .btnAdd.PerformClick()
                     Assert.Equal("300", Split(Line(Path, "009"), vbTab)(5))
+                    Choose(.lv_List, "001")
+                    Choose(.lv_List, "009")
+                    Assert.Equal("300", .txtWidth.Text)
                     .btnDel.PerformClick()
                     Assert.Null(Line(Path, "009"))
                     .Button1.PerformClick()

@@ -79,6 +79,45 @@ Public Class PlayTests
     End Sub
 
     <Fact>
+    Public Sub ANoteAnEarlierSelectScriptHidShowsAgain()
+        sNextScriptFile = MakeScriptFileName("SE", "1", "1", "4")
+        For Each Txt As String In {"", "news"}
+            WriteScript(PATH_SELECT_SCRIPT & sNextScriptFile, String.Join(vbTab, "NO", "", "", "", "", "", "", "", "", Txt))
+            Forms.frmSelect.FormLoad2()
+            Assert.Equal(Txt <> "", Forms.frmSelect.lblNote.Visible)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub MusicStoppedPlaysAgainWhenItsTrackIsAskedFor()
+        Forms.Lib_frmBGM.PlayBGM("a.mp3")
+        Forms.Lib_frmBGM.StopBGM()
+        Forms.Lib_frmBGM.PlayBGM("a.mp3")
+        Assert.True(Forms.Lib_frmBGM.tmrBGM.Enabled)
+        Forms.Lib_frmBGM.StopBGM()
+    End Sub
+
+    <Fact>
+    Public Sub DataFilesThatFailToLoadAreClosedAndAnEmptyOneLoadsNothing()
+        Dim Path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(Path, "a" & vbNewLine & "b" & vbNewLine)
+        Assert.ThrowsAny(Of Exception)(Function() New clsDramaScriptFile(Path, 0))
+        Assert.Equal(1, New clsDramaScriptFile(Path, 1).LastIndex)
+        Assert.ThrowsAny(Of Exception)(Function() New clsUnit2(Path))
+        IO.File.WriteAllText(Path, "")
+        Dim Units As New clsUnit2(Path)
+        Assert.Equal(-1, Units.getLastIndex())
+        Units.HashToFile(Path)
+        Assert.Equal("", IO.File.ReadAllText(Path))
+        ' A money file with no number loads no money, the error shown only when debugging.
+        IO.File.WriteAllText(Path, "abc")
+        modCom.DEBUG = False
+        Assert.Equal(0, New clsMoney(Path).Money)
+        modCom.DEBUG = True
+        IO.File.Delete(Path)
+    End Sub
+
+    <Fact>
     Public Sub AddAmountClampsAtZeroAndRefusesAnUnknownID()
         Dim Items As New clsItemC(PATH_FILE_INIT & FILE_ITEM_C_PLAYRES)
         Assert.Equal(1, Items.AddAmount("I001", "-99"))
