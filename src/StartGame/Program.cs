@@ -83,10 +83,11 @@ namespace StartGame
                 File.Delete(file3);
             }
 
-            // Http is not awaited. This event is never set, so WaitOne keeps Main alive for the
-            // async work and the timer. The process ends only through Kill.
+            // Main waits for Http, so an error in it (such as a missing config file) ends the
+            // launcher with that error. This event is never set, so WaitOne keeps Main alive for the
+            // timer. The process ends only through Kill.
             AutoResetEvent autoResetEvent = new AutoResetEvent(false);
-            Http();
+            Http().GetAwaiter().GetResult();
             autoResetEvent.WaitOne();
         }
 
@@ -348,9 +349,9 @@ namespace StartGame
             string jsonstr = Encoding.UTF8.GetString(buffer);
             VersionInfo versionInfo = JsonMapper.ToObject<VersionInfo>(jsonstr);
 
-            // Only the first comma-separated baseDir is used here, and mainUrl is not split,
-            // unlike the URL built for the payload.
-            string randomUrl = string.Format("{0}/{1}/{2}/{3}/random.txt", versionInfo.mainUrl, versionInfo.baseDir.Split(',')[0], versionInfo.name, versionInfo.platform);
+            // Only the first comma-separated mainUrl and baseDir are used, as in the URL built for
+            // the payload.
+            string randomUrl = string.Format("{0}/{1}/{2}/{3}/random.txt", versionInfo.mainUrl.Split(',')[0], versionInfo.baseDir.Split(',')[0], versionInfo.name, versionInfo.platform);
             Debug.WriteLine($"{DateTime.Now} randomUrl:{randomUrl}");
             Console.Write("\r\n---------------randomUrl>>=========" + randomUrl);
             string requestData = "";
@@ -513,8 +514,8 @@ namespace StartGame
             request.Method = "GET";
             request.ContentType = "text/html;charset=UTF-8";
             request.UserAgent = null;
-            // HttpWebRequest.Timeout is in milliseconds.
-            request.Timeout = Timeout;
+            // Timeout is in seconds, and HttpWebRequest.Timeout in milliseconds.
+            request.Timeout = Timeout * 1000;
             Stream myResponseStream = ((HttpWebResponse)request.GetResponse()).GetResponseStream();
             StreamReader myStreamReader = new StreamReader(myResponseStream, Encoding.GetEncoding("utf-8"));
             string retString = myStreamReader.ReadToEnd();

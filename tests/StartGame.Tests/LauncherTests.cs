@@ -128,6 +128,34 @@ namespace StartGame.Tests
         }
 
         [Fact]
+        public void GetHttpResponseWaitsItsTimeoutInSeconds()
+        {
+            var listener = new TcpListener(IPAddress.Loopback, port);
+            listener.Start();
+            // The server answers 300 ms after the request, well within the default 5 s.
+            var server = System.Threading.Tasks.Task.Run(() =>
+            {
+                using (var client = listener.AcceptTcpClient())
+                {
+                    var stream = client.GetStream();
+                    stream.Read(new byte[4096], 0, 4096);
+                    Thread.Sleep(300);
+                    byte[] answer = Encoding.ASCII.GetBytes("HTTP/1.0 200 OK\r\nContent-Length: 2\r\n\r\nok");
+                    stream.Write(answer, 0, answer.Length);
+                }
+            });
+            try
+            {
+                var get = typeof(VersionInfo).Assembly.GetType("StartGame.Program").GetMethod("GetHttpResponse");
+                Assert.Equal("ok", get.Invoke(null, new object[] { $"http://127.0.0.1:{port}/random.txt", 5 }));
+            }
+            finally
+            {
+                listener.Stop();
+            }
+        }
+
+        [Fact]
         public void MissingClientFileStartsTheRepairTool()
         {
             var xvfb = Start("Xvfb", "-displayfd 1", readOutput: true);
