@@ -567,7 +567,8 @@ Partial Public Class C_frmDrama
             chkGoOther.Checked = False
             PanelGoOther.Enabled = False
         Else
-            PanelGoOther.Enabled = True
+            ' The panel follows "go to other", which may be unchecked as well.
+            PanelGoOther.Enabled = chkGoOther.Checked
         End If
 
     End Sub

@@ -19,17 +19,20 @@ Public Class clsMasterConf2
         Height = New Hashtable
         ' File number 1 is used directly, so it must not already be open.
         FileOpen(1, sFilePath, OpenMode.Input)
-        Do Until EOF(1)
-            vSpl = Split(LineInput(1), vbTab)
-            ID.Add(vSpl(0), vSpl(0))
-            Img.Add(vSpl(0), vSpl(1))
-            ImgForward.Add(vSpl(0), vSpl(2))
-            LocationX.Add(vSpl(0), vSpl(3))
-            LocationY.Add(vSpl(0), vSpl(4))
-            Width.Add(vSpl(0), vSpl(5))
-            Height.Add(vSpl(0), vSpl(6))
-        Loop
-        FileClose(1)
+        Try
+            Do Until EOF(1)
+                vSpl = Split(LineInput(1), vbTab)
+                ID.Add(vSpl(0), vSpl(0))
+                Img.Add(vSpl(0), vSpl(1))
+                ImgForward.Add(vSpl(0), vSpl(2))
+                LocationX.Add(vSpl(0), vSpl(3))
+                LocationY.Add(vSpl(0), vSpl(4))
+                Width.Add(vSpl(0), vSpl(5))
+                Height.Add(vSpl(0), vSpl(6))
+            Loop
+        Finally
+            FileClose(1)
+        End Try
     End Sub
     Public Sub addRecord(ByRef pID As String, ByRef pImg As String, ByRef pImgForward As String, ByRef pLocationX As String, ByRef pLocationY As String, ByRef pWidth As String, ByRef pHeight As String)
         '重複チェック

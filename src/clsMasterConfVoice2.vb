@@ -34,35 +34,38 @@ Public Class clsMasterConfVoice2
         TextAlign = New Hashtable
         ' File number 1 is used directly, so it must not already be open.
         FileOpen(1, sFilePath, OpenMode.Input)
-        Do Until EOF(1)
-            'ID,画像1,名前1,画像2,名前2
-            vSpl = Split(LineInput(1), vbTab)
-            ID.Add(vSpl(0), vSpl(0))
-            ImgFukidasi.Add(vSpl(0), vSpl(1))
-            ImgName.Add(vSpl(0), vSpl(2))
-            ImgForwardFukidasi.Add(vSpl(0), vSpl(3))
-            ImgForwardName.Add(vSpl(0), vSpl(4))
-            LocationFukidasiX.Add(vSpl(0), vSpl(5))
-            LocationFukidasiY.Add(vSpl(0), vSpl(6))
-            FukidasiWidth.Add(vSpl(0), vSpl(7))
-            FukidasiHeight.Add(vSpl(0), vSpl(8))
-            LocationNameX.Add(vSpl(0), vSpl(9))
-            LocationNameY.Add(vSpl(0), vSpl(10))
-            NameWidth.Add(vSpl(0), vSpl(11))
-            NameHeight.Add(vSpl(0), vSpl(12))
-            LocationForwardFukidasiX.Add(vSpl(0), vSpl(13))
-            LocationForwardFukidasiY.Add(vSpl(0), vSpl(14))
-            ForwardFukidasiWidth.Add(vSpl(0), vSpl(15))
-            ForwardFukidasiHeight.Add(vSpl(0), vSpl(16))
-            LocationForwardNameX.Add(vSpl(0), vSpl(17))
-            LocationForwardNameY.Add(vSpl(0), vSpl(18))
-            ForwardNameWidth.Add(vSpl(0), vSpl(19))
-            ForwardNameHeight.Add(vSpl(0), vSpl(20))
-            ' TextAlign is the last column read. Any fields after index 21 are ignored and lost on
-            ' save.
-            TextAlign.Add(vSpl(0), vSpl(21))
-        Loop
-        FileClose(1)
+        Try
+            Do Until EOF(1)
+                'ID,画像1,名前1,画像2,名前2
+                vSpl = Split(LineInput(1), vbTab)
+                ID.Add(vSpl(0), vSpl(0))
+                ImgFukidasi.Add(vSpl(0), vSpl(1))
+                ImgName.Add(vSpl(0), vSpl(2))
+                ImgForwardFukidasi.Add(vSpl(0), vSpl(3))
+                ImgForwardName.Add(vSpl(0), vSpl(4))
+                LocationFukidasiX.Add(vSpl(0), vSpl(5))
+                LocationFukidasiY.Add(vSpl(0), vSpl(6))
+                FukidasiWidth.Add(vSpl(0), vSpl(7))
+                FukidasiHeight.Add(vSpl(0), vSpl(8))
+                LocationNameX.Add(vSpl(0), vSpl(9))
+                LocationNameY.Add(vSpl(0), vSpl(10))
+                NameWidth.Add(vSpl(0), vSpl(11))
+                NameHeight.Add(vSpl(0), vSpl(12))
+                LocationForwardFukidasiX.Add(vSpl(0), vSpl(13))
+                LocationForwardFukidasiY.Add(vSpl(0), vSpl(14))
+                ForwardFukidasiWidth.Add(vSpl(0), vSpl(15))
+                ForwardFukidasiHeight.Add(vSpl(0), vSpl(16))
+                LocationForwardNameX.Add(vSpl(0), vSpl(17))
+                LocationForwardNameY.Add(vSpl(0), vSpl(18))
+                ForwardNameWidth.Add(vSpl(0), vSpl(19))
+                ForwardNameHeight.Add(vSpl(0), vSpl(20))
+                ' TextAlign is the last column read. Any fields after index 21 are ignored and lost on
+                ' save.
+                TextAlign.Add(vSpl(0), vSpl(21))
+            Loop
+        Finally
+            FileClose(1)
+        End Try
     End Sub
     Public Sub HashToFile()
         Dim iFreeFile As Integer

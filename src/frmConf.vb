@@ -64,14 +64,15 @@ Public Class frmConf
         tb_Anime.Hide()
     End Sub
 
-    Private Sub tb_BGM_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tb_BGM.MouseUp
-        ' The volume is applied only when the mouse button is released, scaled back up by 10.
+    Private Sub tb_BGM_Scroll(sender As Object, e As System.EventArgs) Handles tb_BGM.Scroll
+        ' The volume is applied whenever the user moves the slider, by mouse, wheel or keys, scaled
+        ' back up by 10.
         Lib_frmBGM.setVolume(tb_BGM.Value * 10)
     End Sub
-    Private Sub tb_SE_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tb_SE.MouseUp
+    Private Sub tb_SE_Scroll(sender As Object, e As System.EventArgs) Handles tb_SE.Scroll
         modSoundSE.setVolume(tb_SE.Value * 10)
     End Sub
-    Private Sub tb_Voice_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles tb_Voice.MouseUp
+    Private Sub tb_Voice_Scroll(sender As Object, e As System.EventArgs) Handles tb_Voice.Scroll
         modSoundVoice.setVolume(tb_Voice.Value * 10)
     End Sub
 

@@ -234,11 +234,13 @@ Public Class frmDrama
         ' While the bubble preview is shown, nothing advances. The timer was stopped just above
         ' and stays off.
         If isPrevFukidasi = True Then
+            Me.ResumeLayout()
             Exit Sub
         End If
         ' Past the last line, nothing is drawn and the timer stays stopped.
         If oScriptFile.inx > oScriptFile.LastIndex Then
             '最終行なら終了
+            Me.ResumeLayout()
             Exit Sub
         End If
         ' A non-EN line must have at least 56 tab-separated fields, because fields 0 to 55 are
@@ -262,6 +264,7 @@ Public Class frmDrama
             End If
 
             If EndGame(SplitLine(13), SplitLine(14), Me) = True Then
+                Me.ResumeLayout()
                 Exit Sub
             End If
             sNextScriptFile = Trim(SplitLine(14))
@@ -271,6 +274,7 @@ Public Class frmDrama
             Else
                 Call ChangeFrm(SplitLine(13), Me, SplitLine(15))
             End If
+            Me.ResumeLayout()
             Exit Sub
 
         End If
@@ -497,6 +501,7 @@ Public Class frmDrama
                 Me.lblName.Hide()
             Case Else
                 Call ErrMsg("division in ScriptFile is wrong. division：" & SplitLine(0), sNextScriptFile)
+                Me.ResumeLayout()
                 Exit Sub
         End Select
 

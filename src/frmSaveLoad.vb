@@ -375,6 +375,8 @@ Public Class frmSaveLoad
             ' The file is closed here so the same path can be reopened for writing below.
             FileClose(fileSystemStatus)
         Catch ex As Exception
+            ' A status file that opened but could not be read is closed, so it can be rewritten.
+            FileClose(fileSystemStatus)
             sConsumed = "00:00:00"
         End Try
 

@@ -95,12 +95,15 @@ Module modCom
                 Case "frm", "Lis", "MDI"
                     ' Cleared first, so an empty sP2 removes the image. A failed load also leaves
                     ' it empty, because the exception is swallowed.
+                    ' The replaced image is disposed, which releases its file.
+                    If oIn.BackgroundImage IsNot Nothing Then oIn.BackgroundImage.Dispose()
                     oIn.BackgroundImage = Nothing
                     If Trim(sP2) <> "" Then
                         ' Image.FromFile keeps the file locked while the image is in use.
                         oIn.BackgroundImage = System.Drawing.Image.FromFile(sPath, False)
                     End If
                 Case "But", "Lab", "Pic"
+                    If oIn.Image IsNot Nothing Then oIn.Image.Dispose()
                     oIn.Image = Nothing
                     If Trim(sP2) <> "" Then
                         oIn.Image = System.Drawing.Image.FromFile(sPath)
