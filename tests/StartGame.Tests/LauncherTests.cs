@@ -133,7 +133,7 @@ namespace StartGame.Tests
             var listener = new TcpListener(IPAddress.Loopback, port);
             listener.Start();
             // The server answers 300 ms after the request, well within the default 5 s.
-            var server = System.Threading.Tasks.Task.Run(() =>
+            System.Threading.Tasks.Task.Run(() =>
             {
                 using (var client = listener.AcceptTcpClient())
                 {
