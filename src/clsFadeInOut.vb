@@ -18,6 +18,7 @@ Public Class clsFadeInOut
         ' untrimmed request for the same file is faded in again.
         If Path & File = CurrentPathFile Then Exit Sub
         If File = "" Then
+            If Me.oControl.BackgroundImage IsNot Nothing Then Me.oControl.BackgroundImage.Dispose()
             Me.oControl.BackgroundImage = Nothing
             Me.CurrentPathFile = ""
             Exit Sub
@@ -26,12 +27,15 @@ Public Class clsFadeInOut
         ' _FadeIn disposes the image it is given, so the background is loaded from the file a
         ' second time.
         _FadeIn(img)
+        ' The image replaced or cleared is disposed, which releases its file.
+        If Me.oControl.BackgroundImage IsNot Nothing Then Me.oControl.BackgroundImage.Dispose()
         Me.oControl.BackgroundImage = System.Drawing.Image.FromFile(Path & File)
         Me.CurrentPathFile = Trim(Path & File)
         Exit Sub
 ' Any error, such as a missing file, reports it and leaves the control with no image.
 L0:
         Call modCom.ErrMsg("image file not found.", Path & File)
+        If Me.oControl.BackgroundImage IsNot Nothing Then Me.oControl.BackgroundImage.Dispose()
         Me.oControl.BackgroundImage = Nothing
         Me.CurrentPathFile = ""
     End Sub
@@ -47,6 +51,7 @@ L0:
     Public Sub FadeOutTatie(ByVal PathFormBackGround As String, ByVal FileFormBackGround As String)
         If Me.CurrentPathFile = "" Then Exit Sub
         If FileFormBackGround = "" Then
+            If Me.oControl.BackgroundImage IsNot Nothing Then Me.oControl.BackgroundImage.Dispose()
             Me.oControl.BackgroundImage = Nothing
             Me.CurrentPathFile = ""
             Exit Sub
@@ -64,6 +69,7 @@ L0:
         ' so that rectangle must lie inside it.
         bmpDest = bmpBase.Clone(rectSrc, bmpBase.PixelFormat)
         _FadeIn(bmpDest)
+        If Me.oControl.BackgroundImage IsNot Nothing Then Me.oControl.BackgroundImage.Dispose()
         Me.oControl.BackgroundImage = Nothing
         Me.CurrentPathFile = ""
         bmpBase.Dispose()
@@ -106,6 +112,7 @@ L0:
         g.DrawImage(canvas, 0, 0)
         'リソースを解放する
         g2.Dispose()
+        ia.Dispose()
         canvas.Dispose()
     End Sub
 

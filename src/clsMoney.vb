@@ -25,7 +25,7 @@ Public Class clsMoney
         If Not EOF(iFreeFile) Then
             sLine = LineInput(iFreeFile)
             If Not isNum(sLine) Then
-                ErrMsg("money must numeric at money file.", FilePath)
+                ErrMsg("money must numeric at money file.", sFP)
             Else
                 ' The string is converted implicitly to Long.
                 Money = sLine

@@ -222,6 +222,8 @@ Public Class frmSaveLoad
             hashStartIndex(lvi.Text) = val(START_INDEX)
 
         Catch ex As Exception
+            ' A fresh row, so no column a short status line filled stays.
+            lvi = New ListViewItem
             lvi.Text = inx
             lvi.SubItems.Add("未使用")
             lvi.SubItems.Add("")
