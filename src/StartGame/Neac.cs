@@ -1,7 +1,4 @@
-using System.Net.Http;
-using System.Net.Sockets;
 using System.Runtime.InteropServices;
-using System.Windows.Forms;
 
 namespace StartGame
 {

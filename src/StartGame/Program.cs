@@ -64,23 +64,23 @@ namespace StartGame
                 }
             }
 
-            string file = AppDomain.CurrentDomain.BaseDirectory.Replace("\\", "/") + "/NarakaBladepoint_Data/Plugins/x86_64/NeacClient.exe";
-            string file2 = AppDomain.CurrentDomain.BaseDirectory.Replace("\\", "/") + "/NarakaBladepoint_Data/Plugins/x86_64/NeacInterface.dll";
-            string file3 = AppDomain.CurrentDomain.BaseDirectory.Replace("\\", "/") + "/ExtraVars.unityargs";
+            string neacClientPath = AppDomain.CurrentDomain.BaseDirectory.Replace("\\", "/") + "/NarakaBladepoint_Data/Plugins/x86_64/NeacClient.exe";
+            string neacInterfacePath = AppDomain.CurrentDomain.BaseDirectory.Replace("\\", "/") + "/NarakaBladepoint_Data/Plugins/x86_64/NeacInterface.dll";
+            string unityArgsPath = AppDomain.CurrentDomain.BaseDirectory.Replace("\\", "/") + "/ExtraVars.unityargs";
 
             // These files are deleted on every start, before any launch path runs.
-            if (File.Exists(file))
+            if (File.Exists(neacClientPath))
             {
-                File.Delete(file);
+                File.Delete(neacClientPath);
             }
-            if (File.Exists(file2))
+            if (File.Exists(neacInterfacePath))
             {
-                File.Delete(file2);
+                File.Delete(neacInterfacePath);
             }
 
-            if (File.Exists(file3))
+            if (File.Exists(unityArgsPath))
             {
-                File.Delete(file3);
+                File.Delete(unityArgsPath);
             }
 
             // Main waits for Http, so an error in it (such as a missing config file) ends the
@@ -146,7 +146,7 @@ namespace StartGame
                 GlobalMemoryStatus(ref memInfo);
                 // The value is in bytes and is turned into MB. For example, 4294967296 bytes
                 // becomes 4096 MB.
-                long availableMemory = Convert.ToInt64(memInfo.dwAvailPhys.ToString()) / 1024 / 1024;
+                long availableMemory = Convert.ToInt64(memInfo.dwAvailPhys) / 1024 / 1024;
 
 
                 string tip = "您的可用内存低于3Gb,可能会造成游戏不稳定，是否继续启动游戏?";
@@ -185,7 +185,7 @@ namespace StartGame
                 MEMORY_INFO memInfo = new MEMORY_INFO();
                 GlobalMemoryStatus(ref memInfo);
                 // The available page file is compared against the same 3072 MB threshold.
-                long availableVirtualMemory = Convert.ToInt64(memInfo.dwAvailPageFile.ToString()) / 1024 / 1024;
+                long availableVirtualMemory = Convert.ToInt64(memInfo.dwAvailPageFile) / 1024 / 1024;
 
 
                 string tip = "您的可用虚拟内存低于3Gb,可能会造成游戏不稳定，是否继续启动游戏?";
@@ -261,7 +261,7 @@ namespace StartGame
                 title = "Tip";
             }
             string[] dirList = Directory.GetFiles(AppDomain.CurrentDomain.BaseDirectory, "*.*", SearchOption.AllDirectories);
-            Dictionary<string, string>  uninstallFileInfo = new Dictionary<string, string>();
+            Dictionary<string, string>  localFiles = new Dictionary<string, string>();
             for (int dl = 0; dl < dirList.Length; dl++)
             {
                 string localName = dirList[dl].Replace("\\", "/");
@@ -270,11 +270,11 @@ namespace StartGame
                 int pos = localName.LastIndexOf("program/");
                 if (pos != -1)
                 {
-                    string tempName = localName.Substring(pos,localName.Length-pos).ToLower();
+                    string relativeName = localName.Substring(pos,localName.Length-pos).ToLower();
                     // Any .tmp file under program/ counts as a damaged client. The OK-only box
                     // leads to deleting every .tmp under the base directory, opening the repair
                     // tool and exiting.
-                    if (tempName.EndsWith(".tmp"))
+                    if (relativeName.EndsWith(".tmp"))
                     {
                         if (MessageBox.Show(tip, title, MessageBoxButtons.OK) == DialogResult.OK)
                         {
@@ -287,24 +287,24 @@ namespace StartGame
                                 }
                             }
                             string fileName = AppDomain.CurrentDomain.BaseDirectory + "..\\tool\\LootHoarder.exe";
-                            var process = Process.Start(new ProcessStartInfo() { FileName = fileName, Arguments = "--url=http://loot-hoarder/ui/l22html/main.html", WindowStyle = ProcessWindowStyle.Normal });
+                            Process.Start(new ProcessStartInfo() { FileName = fileName, Arguments = "--url=http://loot-hoarder/ui/l22html/main.html", WindowStyle = ProcessWindowStyle.Normal });
                             Process.GetCurrentProcess().Kill();
                         }
                         else
                         { 
                             //删除临时文件
-                            if (File.Exists(tempName))
+                            if (File.Exists(relativeName))
                             {
-                                File.Delete(tempName);
+                                File.Delete(relativeName);
                             }
                             Process.GetCurrentProcess().Kill();
                         }
                     }
                     else
                     {
-                        if (!uninstallFileInfo.ContainsKey(tempName))
+                        if (!localFiles.ContainsKey(relativeName))
                         {
-                            uninstallFileInfo.Add(tempName, tempName);
+                            localFiles.Add(relativeName, relativeName);
                         }
                     }
                 }
@@ -315,14 +315,14 @@ namespace StartGame
             // and ends the launcher.
             foreach (KeyValuePair<string, string> kv in pkgFilesInfo)
             {
-                if (!uninstallFileInfo.ContainsKey(kv.Key))
+                if (!localFiles.ContainsKey(kv.Key))
                 {
                   Console.Write("\r\n------->>>"+ kv.Key);
                     if (MessageBox.Show(tip, title, MessageBoxButtons.OK,MessageBoxIcon.Warning) == DialogResult.OK)
                     {
                         string fileName = AppDomain.CurrentDomain.BaseDirectory + "..\\tool\\LootHoarder.exe";
                         //For参数，使用启动器启动
-                        var process = Process.Start(new ProcessStartInfo() { FileName = fileName, Arguments = "--url=http://loot-hoarder/ui/l22html/main.html", WindowStyle = ProcessWindowStyle.Normal });
+                        Process.Start(new ProcessStartInfo() { FileName = fileName, Arguments = "--url=http://loot-hoarder/ui/l22html/main.html", WindowStyle = ProcessWindowStyle.Normal });
                         Process.GetCurrentProcess().Kill();
                     }
                     else
@@ -342,8 +342,8 @@ namespace StartGame
         /// <returns></returns>
         private static async Task<string> Http()
         {
-            // The config file is XORed in place with a repeating ASCII key, then parsed as JSON
-            // into VersionInfo.
+            // The config file's bytes are XORed in place with a repeating ASCII key, then parsed as
+            // JSON into VersionInfo.
             byte[] xorbyte = System.IO.File.ReadAllBytes(AppDomain.CurrentDomain.BaseDirectory.Replace("\\", "/") + "/NarakaBladepoint_Data/StreamingAssets/GameInit");
             byte[] buffer = bytes_xor(xorbyte, Encoding.ASCII.GetBytes("l22_naraka%@$#"));
             string jsonstr = Encoding.UTF8.GetString(buffer);
@@ -357,10 +357,10 @@ namespace StartGame
             string requestData = "";
             try
             {
-                HttpClient wc = new HttpClient();
-                var resoult = await wc.GetAsync(randomUrl);
-                resoult.EnsureSuccessStatusCode();
-                requestData = await resoult.Content.ReadAsStringAsync();
+                HttpClient client = new HttpClient();
+                var response = await client.GetAsync(randomUrl);
+                response.EnsureSuccessStatusCode();
+                requestData = await response.Content.ReadAsStringAsync();
                 try
                 {
                     // The response is expected to be a JSON array of ints. A parse failure leaves
@@ -431,7 +431,6 @@ namespace StartGame
                 // The payload is the JSON object encoded as UTF-8 bytes, then Base64.
                 postInfo = Convert.ToBase64String(Encoding.UTF8.GetBytes(postData));
 
-                int postLength = postInfo.Length;
                 // The delegate is kept in a static field so it is not garbage collected while
                 // native code still holds the function pointer.
                 callback = new NeacCallback(CallBackFunction);
@@ -461,17 +460,7 @@ namespace StartGame
         /// </summary>
         private static void StartGameProcess()
         {
-            try
-            {
-                // Exceptions are rethrown unchanged.
-                Process.Start(new ProcessStartInfo() { FileName = gamePath, Arguments = cmdLine, WindowStyle = ProcessWindowStyle.Normal });
-
-            }
-            catch (Exception)
-            {
-
-                throw;
-            }
+            Process.Start(new ProcessStartInfo() { FileName = gamePath, Arguments = cmdLine, WindowStyle = ProcessWindowStyle.Normal });
         }
 
         /// <summary>
@@ -486,7 +475,7 @@ namespace StartGame
             Console.WriteLine("neac:" + str);
             if (hError == (int)Neac.NeacError.NeacE_Init_Msg_Succ)
             {
-                bool b = Neac.StartNeac();
+                Neac.StartNeac();
             }
             else if (hError == (int)Neac.NeacError.NeacE_Init_StartListen_Error)
             {
@@ -516,7 +505,7 @@ namespace StartGame
             request.UserAgent = null;
             // Timeout is in seconds, and HttpWebRequest.Timeout in milliseconds.
             request.Timeout = Timeout * 1000;
-            Stream myResponseStream = ((HttpWebResponse)request.GetResponse()).GetResponseStream();
+            Stream myResponseStream = request.GetResponse().GetResponseStream();
             StreamReader myStreamReader = new StreamReader(myResponseStream, Encoding.GetEncoding("utf-8"));
             string retString = myStreamReader.ReadToEnd();
             myStreamReader.Close();
