@@ -65,12 +65,12 @@ Public Class Lib_clsSound
     ''' drive the same MCI device.
     ''' </summary>
     Public Sub New()
-        Dim iNow As Date = Now
+        Dim dtNow As Date = Now
         sALIAS = "VB2010SimuTak" & GetHashCode() _
-                        & CStr(iNow.Hour) _
-                        & CStr(iNow.Minute) _
-                        & CStr(iNow.Second) _
-                        & CStr(iNow.Millisecond)
+                        & CStr(dtNow.Hour) _
+                        & CStr(dtNow.Minute) _
+                        & CStr(dtNow.Second) _
+                        & CStr(dtNow.Millisecond)
     End Sub
     Private Sub _open(ByVal Path As String)
         ' The quotes keep a path with spaces as a single argument.

@@ -31,7 +31,7 @@ Module Lib_mod
 
         lngSec = lngSecTemp
 
-        Return CStr(Pad0(lngHour, 2)) & ":" & CStr(Pad0(lngMinutes, 2)) & ":" & CStr(Pad0(lngSec, 2))
+        Return Pad0(lngHour, 2) & ":" & Pad0(lngMinutes, 2) & ":" & Pad0(lngSec, 2)
     End Function
 
     ''' <summary>
@@ -53,13 +53,13 @@ Module Lib_mod
     Public Function SecondToMinutes(ByVal Second As Decimal) As Decimal
         If Second < 60 Then Return 0
 
-        Dim H As Decimal = 0
+        Dim M As Decimal = 0
         Do While Second >= 60
-            H = H + 1
+            M = M + 1
             Second = Second - 60
         Loop
 
-        Return H
+        Return M
     End Function
 
     ''2つの時分秒を加算する
@@ -90,7 +90,7 @@ Module Lib_mod
             M = M - 60
         End If
 
-        Return CStr(Pad0(H, 2) & ":" & Pad0(M, 2) & ":" & Pad0(S, 2))
+        Return Pad0(H, 2) & ":" & Pad0(M, 2) & ":" & Pad0(S, 2)
     End Function
 
     Public Function toNum(ByVal num As Object) As Decimal

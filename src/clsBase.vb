@@ -2,7 +2,8 @@ Option Strict On
 Namespace SimuTukuReru
 ''' <summary>
 ''' Each public array is one attribute column; the same index refers to the same character or item
-''' across all of them. Every array holds 10000 slots, indexes 0 to 9999.
+''' across all of them. Every array starts with 10000 slots, indexes 0 to 9999; a load or an added row
+''' resizes them to LastIndex + 1.
 ''' </summary>
 Public Class clsBase01
 
@@ -148,7 +149,7 @@ Public Class clsBase01
                 Me.Amount(Inx) = CStr(CDbl(Me.Amount(Inx)) + pAmount)
                 ' The result is clamped at zero: "3" plus -5 gives "-2", which is stored as "0".
                 If CDbl(Me.Amount(Inx)) < 0 Then
-                    Me.Amount(Inx) = CStr(0)
+                    Me.Amount(Inx) = "0"
                 End If
                 ret = 1
             End If
@@ -279,7 +280,6 @@ Public Class clsDramaScriptFile
 
         FileOpen(iFreeFile, sPath, OpenMode.Output)
 
-        Dim cnt As Integer = 0
         Dim i As Integer
         For i = 0 To Me.LastIndex
             If Trim(Me.Line(i)) = "" Then
@@ -304,7 +304,6 @@ Public Class clsDramaScriptFile
         If InxIns < -1 Then Exit Sub
         FileOpen(iFreeFile, sPath, OpenMode.Output)
 
-        Dim cnt As Integer = 0
         Dim i As Integer
         For i = 0 To InxIns
             If Trim(Me.Line(i)) = "" Then

@@ -13,7 +13,7 @@ Public Class clsFadeInOut
         Me.SleepTime = Time
     End Sub
     Public Sub FadeIn(ByVal Path As String, File As String)
-        On Error GoTo L0
+        On Error GoTo ErrImage
         ' A request for the image already shown does nothing. The stored path is trimmed, so an
         ' untrimmed request for the same file is faded in again.
         If Path & File = CurrentPathFile Then Exit Sub
@@ -33,7 +33,7 @@ Public Class clsFadeInOut
         Me.CurrentPathFile = Trim(Path & File)
         Exit Sub
 ' Any error, such as a missing file, reports it and leaves the control with no image.
-L0:
+ErrImage:
         Call modCom.ErrMsg("image file not found.", Path & File)
         If Me.oControl.BackgroundImage IsNot Nothing Then Me.oControl.BackgroundImage.Dispose()
         Me.oControl.BackgroundImage = Nothing
@@ -92,7 +92,7 @@ L0:
         '描画先とするImageオブジェクトを作成する
         Dim canvas As New Bitmap(img.Width, img.Height)
         'ImageオブジェクトのGraphicsオブジェクトを作成する
-        Dim g2 As Graphics = Graphics.FromImage(canvas)
+        Dim gCanvas As Graphics = Graphics.FromImage(canvas)
         'ColorMatrixオブジェクトの作成
         Dim cm As New System.Drawing.Imaging.ColorMatrix()
         cm.Matrix00 = 1.0F
@@ -106,12 +106,12 @@ L0:
         'ColorMatrixを設定する
         ia.SetColorMatrix(cm)
         'ImageAttributesを使用して描画
-        g2.DrawImage(img, New Rectangle(0, 0, img.Width, img.Height),
+        gCanvas.DrawImage(img, New Rectangle(0, 0, img.Width, img.Height),
             0, 0, img.Width, img.Height, GraphicsUnit.Pixel, ia)
         ' Drawing through the finished canvas puts each step on the control in a single draw call.
         g.DrawImage(canvas, 0, 0)
         'リソースを解放する
-        g2.Dispose()
+        gCanvas.Dispose()
         ia.Dispose()
         canvas.Dispose()
     End Sub

@@ -72,22 +72,22 @@ Public Class clsMasterConf2
     End Sub
     Public Sub HashToFile()
         Dim iFreeFile As Integer
-        Dim s1 As String
+        Dim sLine As String
         Dim k As Object
 
         iFreeFile = FreeFile()
         FileOpen(iFreeFile, FilePath, OpenMode.Output)
         For Each k In ID.Keys
-            s1 = ""
-            s1 = s1 & ID(k) & vbTab
-            s1 = s1 & Img(k) & vbTab
-            s1 = s1 & ImgForward(k) & vbTab
-            s1 = s1 & LocationX(k) & vbTab
-            s1 = s1 & LocationY(k) & vbTab
-            s1 = s1 & Width(k) & vbTab
-            s1 = s1 & Height(k)
-            s1 = s1 & vbNewLine
-            Print(iFreeFile, s1)
+            sLine = ""
+            sLine = sLine & ID(k) & vbTab
+            sLine = sLine & Img(k) & vbTab
+            sLine = sLine & ImgForward(k) & vbTab
+            sLine = sLine & LocationX(k) & vbTab
+            sLine = sLine & LocationY(k) & vbTab
+            sLine = sLine & Width(k) & vbTab
+            sLine = sLine & Height(k)
+            sLine = sLine & vbNewLine
+            Print(iFreeFile, sLine)
         Next
         FileClose(iFreeFile)
 

@@ -69,7 +69,7 @@ Public Class clsMasterConfVoice2
     End Sub
     Public Sub HashToFile()
         Dim iFreeFile As Integer
-        Dim s1 As String
+        Dim sLine As String
         Dim k As Object
 
         iFreeFile = FreeFile()
@@ -78,33 +78,33 @@ Public Class clsMasterConfVoice2
         ' Rows are written in Hashtable key order, not load order. The column order matches the
         ' constructor so the file reads back.
         For Each k In ID.Keys
-            s1 = ""
-            s1 = s1 & ID(k) & vbTab
-            s1 = s1 & ImgFukidasi(k) & vbTab
-            s1 = s1 & ImgName(k) & vbTab
-            s1 = s1 & ImgForwardFukidasi(k) & vbTab
-            s1 = s1 & ImgForwardName(k) & vbTab
-            s1 = s1 & LocationFukidasiX(k) & vbTab
-            s1 = s1 & LocationFukidasiY(k) & vbTab
-            s1 = s1 & FukidasiWidth(k) & vbTab
-            s1 = s1 & FukidasiHeight(k) & vbTab
-            s1 = s1 & LocationNameX(k) & vbTab
-            s1 = s1 & LocationNameY(k) & vbTab
-            s1 = s1 & NameWidth(k) & vbTab
-            s1 = s1 & NameHeight(k) & vbTab
-            s1 = s1 & LocationForwardFukidasiX(k) & vbTab
-            s1 = s1 & LocationForwardFukidasiY(k) & vbTab
-            s1 = s1 & ForwardFukidasiWidth(k) & vbTab
-            s1 = s1 & ForwardFukidasiHeight(k) & vbTab
-            s1 = s1 & LocationForwardNameX(k) & vbTab
-            s1 = s1 & LocationForwardNameY(k) & vbTab
-            s1 = s1 & ForwardNameWidth(k) & vbTab
-            s1 = s1 & ForwardNameHeight(k) & vbTab
+            sLine = ""
+            sLine = sLine & ID(k) & vbTab
+            sLine = sLine & ImgFukidasi(k) & vbTab
+            sLine = sLine & ImgName(k) & vbTab
+            sLine = sLine & ImgForwardFukidasi(k) & vbTab
+            sLine = sLine & ImgForwardName(k) & vbTab
+            sLine = sLine & LocationFukidasiX(k) & vbTab
+            sLine = sLine & LocationFukidasiY(k) & vbTab
+            sLine = sLine & FukidasiWidth(k) & vbTab
+            sLine = sLine & FukidasiHeight(k) & vbTab
+            sLine = sLine & LocationNameX(k) & vbTab
+            sLine = sLine & LocationNameY(k) & vbTab
+            sLine = sLine & NameWidth(k) & vbTab
+            sLine = sLine & NameHeight(k) & vbTab
+            sLine = sLine & LocationForwardFukidasiX(k) & vbTab
+            sLine = sLine & LocationForwardFukidasiY(k) & vbTab
+            sLine = sLine & ForwardFukidasiWidth(k) & vbTab
+            sLine = sLine & ForwardFukidasiHeight(k) & vbTab
+            sLine = sLine & LocationForwardNameX(k) & vbTab
+            sLine = sLine & LocationForwardNameY(k) & vbTab
+            sLine = sLine & ForwardNameWidth(k) & vbTab
+            sLine = sLine & ForwardNameHeight(k) & vbTab
             ' A value containing a tab would shift every later column on reload.
-            s1 = s1 & TextAlign(k)
+            sLine = sLine & TextAlign(k)
             ' Print adds no line break, so each row ends with its own vbNewLine.
-            s1 = s1 & vbNewLine
-            Print(iFreeFile, s1)
+            sLine = sLine & vbNewLine
+            Print(iFreeFile, sLine)
         Next
         FileClose(iFreeFile)
 

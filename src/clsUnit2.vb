@@ -7,8 +7,8 @@ Public Class clsUnit2
 
 
     ''' <summary>
-    ''' Keys are IDs exactly as read from the file, so they are case-sensitive and untrimmed. Values
-    ''' are row indexes 0..99.
+    ''' Keys are IDs exactly as read from the file, so they are case-sensitive and untrimmed; AddUnit
+    ''' adds trimmed IDs. Values are row indexes 0..99.
     ''' </summary>
     Private ID_Index As Hashtable
 
@@ -423,17 +423,17 @@ Public Class clsUnit2
     ''
     Public Function CountSallyUnit()
         ' The function has no As clause, so the Integer count is returned as Object.
-        Dim num As Integer = 0
+        Dim iCnt As Integer = 0
 
         For i As Integer = 0 To LatestIndex     ' 配列の大きさだけループ
             ' The String is converted to a number for this comparison. Numeric text equal to 1,
             ' such as "1" or "1.0", counts. Non-numeric text throws InvalidCastException.
             If Sally(i) = 1 Then
-                num = num + 1
+                iCnt = iCnt + 1
             End If
         Next
 
-        CountSallyUnit = num
+        CountSallyUnit = iCnt
 
     End Function
 

@@ -49,7 +49,7 @@ Module modCom
         frmLoadingData.Close()
 
         Dim s As String = ""
-        s &= "SimuTak    Copyright(C) 2011 The Quadatix's Studio. All rights reserved. " & vbCrLf
+        s &= WINDOW_TITLE & vbCrLf
         s &= vbCrLf
         s &= "Error." & vbCrLf
         s &= vbCrLf
@@ -84,28 +84,28 @@ Module modCom
         lbl.BackColor = System.Drawing.Color.Transparent
     End Sub
 
-    Sub SetBGI(ByRef oIn As Object, ByRef sP1 As String, ByRef sP2 As String)
+    Sub SetBGI(ByRef oIn As Object, ByRef sFolder As String, ByRef sFile As String)
 
-        Dim sPath As String = Trim(sP1) & Trim(sP2)
+        Dim sPath As String = Trim(sFolder) & Trim(sFile)
         ' Dispatches on the first three letters of the runtime type name, so forms must keep names
         ' starting with "frm" or "MDI".
         Dim s As String = Left(Trim(oIn.GetType.Name()), 3)
         Try
             Select Case s
                 Case "frm", "Lis", "MDI"
-                    ' Cleared first, so an empty sP2 removes the image. A failed load also leaves
+                    ' Cleared first, so an empty sFile removes the image. A failed load also leaves
                     ' it empty, because the exception is swallowed.
                     ' The replaced image is disposed, which releases its file.
                     If oIn.BackgroundImage IsNot Nothing Then oIn.BackgroundImage.Dispose()
                     oIn.BackgroundImage = Nothing
-                    If Trim(sP2) <> "" Then
+                    If Trim(sFile) <> "" Then
                         ' Image.FromFile keeps the file locked while the image is in use.
                         oIn.BackgroundImage = System.Drawing.Image.FromFile(sPath, False)
                     End If
                 Case "But", "Lab", "Pic"
                     If oIn.Image IsNot Nothing Then oIn.Image.Dispose()
                     oIn.Image = Nothing
-                    If Trim(sP2) <> "" Then
+                    If Trim(sFile) <> "" Then
                         oIn.Image = System.Drawing.Image.FromFile(sPath)
                     End If
             End Select
@@ -186,11 +186,11 @@ Module modCom
         GetNoFromScriptFile = s
     End Function
 
-    Public Sub setLocation(ByRef oLbl As Control, ByVal iX As String, ByVal iY As String)
+    Public Sub setLocation(ByRef oLbl As Control, ByVal sX As String, ByVal sY As String)
         Dim s As Point
 
-        s.X = toNum(iX)
-        s.Y = toNum(iY)
+        s.X = toNum(sX)
+        s.Y = toNum(sY)
         oLbl.Location = s
     End Sub
 
@@ -224,7 +224,7 @@ Module modCom
 
     Public Sub InitForm(ByRef oFrm As Form)
 
-        Dim Fnt As Font = modFont.getDefaulFont()
+        Dim DefaultFnt As Font = modFont.getDefaulFont()
 
         oFrm.ControlBox = False
         oFrm.BackgroundImageLayout = ImageLayout.None
@@ -237,7 +237,7 @@ Module modCom
                 Case "Label"
                     c.BorderStyle = BORDER_STYLE
                     c.AutoSize = False
-                    c.Font = Fnt
+                    c.Font = DefaultFnt
                     ' Label and Button text is wiped here, so set text after InitForm.
                     c.Text = ""
                     c.TextAlign = ContentAlignment.MiddleLeft
@@ -250,11 +250,11 @@ Module modCom
 
 
                 Case "ListView"
-                    c.Font = Fnt
+                    c.Font = DefaultFnt
                     c.BorderStyle = BORDER_STYLE
 
                 Case "Button"
-                    c.Font = Fnt
+                    c.Font = DefaultFnt
                     c.AutoSize = False
                     c.Text = ""
                     c.TextAlign = ContentAlignment.MiddleCenter
@@ -362,8 +362,8 @@ Module modCom
 
 
     ''' <summary>
-    ''' Minimizes rather than closes, so the form instance survives and OpenFrm can maximize it
-    ''' again. Frm may be Nothing.
+    ''' Minimizes rather than closes, so the form instance survives and can be maximized again.
+    ''' Frm may be Nothing.
     ''' </summary>
     Sub CloseFrm(ByRef Frm As Form)
         frmLoadingData.Location = MDIParent1.Location

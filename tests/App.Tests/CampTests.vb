@@ -1,5 +1,3 @@
-Imports F = SimuTukuReru.clsDramaScriptFile
-
 <Collection("UI")>
 Public Class CampTests
     Inherits ProgramTest
@@ -42,17 +40,17 @@ Public Class CampTests
     ''' <summary>Clicks Go Next, answers the message dialog if it comes, and returns its message.</summary>
     Private Function GoNextMessage() As String
         Dim Msg As String = ""
-        Dim T As New Windows.Forms.Timer With {.Interval = 50}
-        AddHandler T.Tick, Sub()
+        Dim Answerer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler Answerer.Tick, Sub()
                                If Forms.frmCampeMsg.Visible Then
-                                   T.Stop()
+                                   Answerer.Stop()
                                    Msg = Forms.frmCampeMsg.lblMsg.Text
                                    Forms.frmCampeMsg.btnOK.PerformClick()
                                End If
                            End Sub
-        T.Start()
+        Answerer.Start()
         Forms.frmCampe.btnGoNext.PerformClick()
-        T.Stop()
+        Answerer.Stop()
         Return Msg
     End Function
 
@@ -60,8 +58,8 @@ Public Class CampTests
     Public Sub ADramaEndingInCAShowsTheCampWhoseGoNextOpensTheNextPart()
         datetimeStart = Now
         sNextScriptFile = MakeScriptFileName("DO", "3", "1", "1")
-        WriteScript(PATH_DRAMA_SCRIPT & sNextScriptFile, DramaLine("EN", F.NEXT_FORM, "CA", F.NEXT_SCRIPT_FILE, Camp))
-        WriteScript(PATH_DRAMA_SCRIPT & NextDrama, DramaLine("NA", F.TXT, "after"), DramaLine("EN"))
+        WriteScript(PATH_DRAMA_SCRIPT & sNextScriptFile, DramaLine("EN", Column.NEXT_FORM, "CA", Column.NEXT_SCRIPT_FILE, Camp))
+        WriteScript(PATH_DRAMA_SCRIPT & NextDrama, DramaLine("NA", Column.TXT, "after"), DramaLine("EN"))
         Forms.frmDrama.FormLoad2(Nothing, "0", False)
         WaitFor(Function() Forms.frmCampe.WindowState = FormWindowState.Maximized)
         Assert.Equal("Go Next", Forms.frmCampe.btnGoNext.Text)

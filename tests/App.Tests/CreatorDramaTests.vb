@@ -1,5 +1,3 @@
-Imports F = SimuTukuReru.clsDramaScriptFile
-
 <Collection("UI")>
 Public Class CreatorDramaTests
     Inherits ProgramTest
@@ -46,12 +44,12 @@ Public Class CreatorDramaTests
             .Close()
         End With
         Dim Lines() As String = IO.File.ReadAllLines(Part)
-        Assert.Equal({"VO A", "VO B", "NA N"}, Lines.Take(3).Select(Function(L) Fields(L)(F.KBN) & " " & Fields(L)(F.TXT)))
-        Assert.Equal("Alice", Fields(Lines(0))(F.NAME))
+        Assert.Equal({"VO A", "VO B", "NA N"}, Lines.Take(3).Select(Function(L) Fields(L)(Column.KBN) & " " & Fields(L)(Column.TXT)))
+        Assert.Equal("Alice", Fields(Lines(0))(Column.NAME))
         ' The end line leads to the next part, part 2 in novel mode.
         Assert.Equal(4, Lines.Length)
         Assert.Equal(56, Fields(Lines(3)).Length)
-        Assert.Equal({"EN", "DO", MakeScriptFileName("DO", "9", "1", "2")}, {Fields(Lines(3))(F.KBN), Fields(Lines(3))(F.NEXT_FORM), Fields(Lines(3))(F.NEXT_SCRIPT_FILE)})
+        Assert.Equal({"EN", "DO", MakeScriptFileName("DO", "9", "1", "2")}, {Fields(Lines(3))(Column.KBN), Fields(Lines(3))(Column.NEXT_FORM), Fields(Lines(3))(Column.NEXT_SCRIPT_FILE)})
         ' The scenario screen, redrawn on closing, marks the part as made.
         Assert.Equal("○", Forms.C_frmScenarioMain.lv_List.Items(0).SubItems(1).Text)
         Forms.C_frmScenarioMain.Close()
@@ -76,14 +74,14 @@ Public Class CreatorDramaTests
             Assert.False(.chkEndGame.Checked)
             .Close()
         End With
-        Assert.Equal(SelectPart, Fields(IO.File.ReadAllLines(Part)(1))(F.NEXT_SCRIPT_FILE))
+        Assert.Equal(SelectPart, Fields(IO.File.ReadAllLines(Part)(1))(Column.NEXT_SCRIPT_FILE))
         With OpenPart()
             .chkEndGame.Checked = True
             Assert.False(.chkGoOther.Checked)
             .Close()
         End With
         Dim EndLine() As String = Fields(IO.File.ReadAllLines(Part)(1))
-        Assert.Equal({"EN", "", ""}, {EndLine(F.KBN), EndLine(F.NEXT_FORM), EndLine(F.NEXT_SCRIPT_FILE)})
+        Assert.Equal({"EN", "", ""}, {EndLine(Column.KBN), EndLine(Column.NEXT_FORM), EndLine(Column.NEXT_SCRIPT_FILE)})
         Forms.C_frmScenarioMain.Close()
     End Sub
 
@@ -93,7 +91,7 @@ Public Class CreatorDramaTests
         Dim Editor As C_frmDrama = OpenPart()
         ' A key/value master, bubble layouts, narration layouts, units, skills, consumable and
         ' equipment items (no slot given).
-        For Each Case1 In {Tuple.Create("btnChangeSex_Click", Editor.lblChangeSexID, Editor.lblChangeSexData),
+        For Each Picker In {Tuple.Create("btnChangeSex_Click", Editor.lblChangeSexID, Editor.lblChangeSexData),
                            Tuple.Create("btnConfVoiceID_Click", Editor.lblConfVoiceID, Editor.lblConfVoiceIDName),
                            Tuple.Create("btnConfNoteID_Click", Editor.lblConfNoteID, Editor.lblConfNoteIDName),
                            Tuple.Create("btnChangeUnitID_Click", Editor.lblChangeUnitID, Editor.lblChangeUnitName),
@@ -101,7 +99,7 @@ Public Class CreatorDramaTests
                            Tuple.Create("btnAddItemC_Click", Editor.lblAddItemCID, Editor.lblAddItemCName),
                            Tuple.Create("btnAddItemCAmount_Click", Editor.lblAddItemEID, Editor.lblAddItemEName)}
             ' Most buttons sit on tabs not shown, where PerformClick does nothing: their handlers run.
-            GetType(C_frmDrama).GetMethod(Case1.Item1, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+            GetType(C_frmDrama).GetMethod(Picker.Item1, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
                 .Invoke(Editor, {Nothing, EventArgs.Empty})
             With Forms.C_frmMasterList
                 Assert.NotEqual(0, .lv_List.Items.Count)
@@ -109,9 +107,9 @@ Public Class CreatorDramaTests
                 Row.Focused = True
                 Row.Selected = True
                 .Button1.PerformClick()
-                Assert.Equal(Row.Text, Case1.Item2.Text)
-                Assert.Equal(Row.SubItems(1).Text, Case1.Item3.Text)
-                Assert.NotEqual("", Case1.Item2.Text)
+                Assert.Equal(Row.Text, Picker.Item2.Text)
+                Assert.Equal(Row.SubItems(1).Text, Picker.Item3.Text)
+                Assert.NotEqual("", Picker.Item2.Text)
             End With
         Next
         Assert.Equal("E002", Editor.lblAddItemEID.Text)

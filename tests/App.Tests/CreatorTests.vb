@@ -7,17 +7,17 @@ Public Class CreatorTests
     ''' colour dialogs) the answer, so that none blocks the test.
     ''' </summary>
     Private Sub Answering(ByVal Answer As DialogResult, ByVal Act As Action)
-        Dim T As New Timer With {.Interval = 300}
-        AddHandler T.Tick, Sub()
+        Dim Answerer As New Timer With {.Interval = 300}
+        AddHandler Answerer.Tick, Sub()
                                For Each Dialog As Form In Application.OpenForms
                                    If Dialog.Modal Then Dialog.DialogResult = Answer : Exit For
                                Next
                            End Sub
-        T.Start()
+        Answerer.Start()
         Try
             Act()
         Finally
-            T.Dispose()
+            Answerer.Dispose()
         End Try
     End Sub
 

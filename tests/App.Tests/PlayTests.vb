@@ -1,5 +1,3 @@
-Imports F = SimuTukuReru.clsDramaScriptFile
-
 <Collection("UI")>
 Public Class PlayTests
     Inherits ProgramTest
@@ -38,9 +36,9 @@ Public Class PlayTests
         Dim Amount As Integer = clsItemCPlayres.Amount(clsItemCPlayres.getIndexFromID("I001"))
         sNextScriptFile = MakeScriptFileName("DO", "4", "1", "1")
         WriteScript(PATH_DRAMA_SCRIPT & sNextScriptFile,
-                    DramaLine("NA", F.CHANGE_UNIT_ID, "U999", F.CHANGE_LV, "100"),
-                    DramaLine("NA", F.CHANGE_UNIT_ID, "U001", F.CHANGE_LV, "1", F.ADD_MONEY, "500",
-                              F.ADD_ITEM_C, "I001", F.ADD_ITEM_C_AMOUNT, "2", F.ADD_UNIT, "U002"),
+                    DramaLine("NA", Column.CHANGE_UNIT_ID, "U999", Column.CHANGE_LV, "100"),
+                    DramaLine("NA", Column.CHANGE_UNIT_ID, "U001", Column.CHANGE_LV, "1", Column.ADD_MONEY, "500",
+                              Column.ADD_ITEM_C, "I001", Column.ADD_ITEM_C_AMOUNT, "2", Column.ADD_UNIT, "U002"),
                     DramaLine("EN"))
         Forms.frmDrama.FormLoad2(Nothing, "0", False)
         clsUnitPlayres.HashToFile(Units)
@@ -56,10 +54,10 @@ Public Class PlayTests
 
     <Fact>
     Public Sub SelectButtonAndMovieLeadToTheNextPart()
-        Dim SelectFile As String = MakeScriptFileName("SE", "1", "1", "2")
+        Dim SelectPart As String = MakeScriptFileName("SE", "1", "1", "2")
         sNextScriptFile = MakeScriptFileName("DO", "5", "1", "1")
-        WriteScript(PATH_DRAMA_SCRIPT & sNextScriptFile, DramaLine("EN", F.NEXT_FORM, "SE", F.NEXT_SCRIPT_FILE, SelectFile))
-        WriteScript(PATH_SELECT_SCRIPT & SelectFile,
+        WriteScript(PATH_DRAMA_SCRIPT & sNextScriptFile, DramaLine("EN", Column.NEXT_FORM, "SE", Column.NEXT_SCRIPT_FILE, SelectPart))
+        WriteScript(PATH_SELECT_SCRIPT & SelectPart,
                     "FO" & vbTab & vbTab & vbTab,
                     String.Join(vbTab, "BU", "", "", "", "", "", "", "", "", "To the movie", "DO", Drama("3"), "movie.avi"))
         WriteScript(PATH_DRAMA_SCRIPT & Drama("3"), DramaLine("TI"), DramaLine("EN"))

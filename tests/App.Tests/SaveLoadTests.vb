@@ -1,5 +1,3 @@
-Imports F = SimuTukuReru.clsDramaScriptFile
-
 <Collection("UI")>
 Public Class SaveLoadTests
     Inherits ProgramTest
@@ -11,8 +9,8 @@ Public Class SaveLoadTests
     <Fact>
     Public Sub ASaveLoadsBackTheMoneyTheItemsAndTheLine()
         Dim Script As String = MakeScriptFileName("DO", "2", "1", "1")
-        WriteScript(PATH_DRAMA_SCRIPT & Script, DramaLine("NA", F.TXT, "one"), DramaLine("NA", F.TXT, "two"),
-                    DramaLine("NA", F.TXT, "three"), DramaLine("EN"))
+        WriteScript(PATH_DRAMA_SCRIPT & Script, DramaLine("NA", Column.TXT, "one"), DramaLine("NA", Column.TXT, "two"),
+                    DramaLine("NA", Column.TXT, "three"), DramaLine("EN"))
         sNextScriptFile = Script
         Forms.frmDrama.FormLoad2(Nothing, "0", False)
         Forms.frmDrama.DrawForm2()

@@ -16,8 +16,8 @@ Public Module UI
 
     ''' <summary>Pumps the program's messages until the condition holds, ten seconds at most.</summary>
     Public Sub WaitFor(ByVal Condition As Func(Of Boolean))
-        Dim Until As Date = Now.AddSeconds(10)
-        Do Until Condition() OrElse Now > Until
+        Dim Deadline As Date = Now.AddSeconds(10)
+        Do Until Condition() OrElse Now > Deadline
             Application.DoEvents()
             Threading.Thread.Sleep(20)
         Loop
