@@ -50,8 +50,8 @@ Public Class MDIParent1
         ''非表示にすると、formLoadイベントが反応しないVistaの不具合を回避するためにtimerをつかって反応するようにした。
         Timer1.Enabled = True
         
-        ' Each screen is shown and then minimized, so its Load event runs while frmTitle stays in
-        ' front.
+        ' Each screen is shown and then minimized, so its Load event runs; Timer1 then brings up
+        ' frmTitle.
         IniFrm(frmCampe)
         IniFrm(frmDrama)
         IniFrm(frmEquipment)
@@ -61,18 +61,18 @@ Public Class MDIParent1
         IniFrm(frmVideo2)
 
         ' This matches the cap enforced in SizeChanged.
-        Me.Width = 1024
-        Me.Height = 900
+        Me.Width = WINDOW_WIDTH
+        Me.Height = WINDOW_HEIGHT
         Me.Text = "SimuTak    Copyright(C) 2011 Sample Games. All rights reserved. "
         Me.MaximizeBox = False
 
-        SimuTukuReru.Lib_frmBGM.tmrBGM.Enabled = True
+        Lib_frmBGM.tmrBGM.Enabled = True
 
         ' Converts seconds to milliseconds, so 3 becomes 3000. toNum turns a missing, non-numeric
         ' or under-1 value into 0, which Timer.Interval rejects, so such a value keeps the drama
         ' screen's own wait.
         If toNum(clsSystemInit.Data("SecondsAuto")) >= 1 Then
-            SimuTukuReru.frmDrama.Timer1.Interval = toNum(clsSystemInit.Data("SecondsAuto")) * 1000
+            frmDrama.Timer1.Interval = toNum(clsSystemInit.Data("SecondsAuto")) * 1000
         End If
 
     End Sub
@@ -94,12 +94,12 @@ Public Class MDIParent1
 
     Private Sub MDIParent1_SizeChanged(sender As Object, e As System.EventArgs) Handles Me.SizeChanged
 
-        ' If either side grows too large, both sides are reset to 1024 x 900.
-        If Me.Height > 900 Or Me.Width > 1024 Then
-            Dim Size As Size
-            Size.Width = 1024
-            Size.Height = 900
-            Me.Size = Size
+        ' If either side grows too large, both sides are reset to WINDOW_WIDTH x WINDOW_HEIGHT.
+        If Me.Height > WINDOW_HEIGHT Or Me.Width > WINDOW_WIDTH Then
+            Dim MaxSize As Size
+            MaxSize.Width = WINDOW_WIDTH
+            MaxSize.Height = WINDOW_HEIGHT
+            Me.Size = MaxSize
         End If
 
     End Sub

@@ -69,7 +69,7 @@ Public Class frmCampe
             frmSaveLoad.SaveFiles(PATH_FILE_SAVED_AUTO, "CA", sNextScriptFile, "")
         End If
         ' The script named by the shared sNextScriptFile decides everything DrawForm builds.
-        oScriptFile = New clsDramaScriptFile(PATH_CAMPE_SCRIPT & sNextScriptFile, 42)
+        oScriptFile = New clsDramaScriptFile(PATH_CAMPE_SCRIPT & sNextScriptFile, MAX_LINE_ON_CAMPE_SCRIPT_FILE)
 
         DrawForm()
         DrowNextDramaScript(lblNextScriptFile)
@@ -108,9 +108,8 @@ Public Class frmCampe
 
         lblNote.TextAlign = ContentAlignment.TopLeft
 
-        ' Set after DrowConf, so this colour wins. The setting is read as a number and used as an
-        ' ARGB value.
-        lblConf.ForeColor = Color.FromArgb(Convert.ToInt32(toNum(clsSystemInit.Data.Item("MenuTextColor"))))
+        ' The setting is read as a number and used as an ARGB value.
+        lblConf.ForeColor = Color.FromArgb(toNum(clsSystemInit.Data.Item("MenuTextColor")))
 
     End Sub
 
@@ -154,7 +153,7 @@ Public Class frmCampe
                     lblNote.Font = getFont(Line(FONT_SIZE))
 
                     ' <BR> in the script text becomes a line break.
-                    lblNote.Text = Replace(Line(TXT), "<BR>", vbCrLf)
+                    lblNote.Text = Replace(Line(TXT), KAIGYO_CODE, vbCrLf)
 
                     With clsMasterConfNote
                         sConfNoteID = Line(CONF_NOTE_ID)
@@ -444,7 +443,7 @@ Public Class frmCampe
     ''' </summary>
     Private Sub set_btn(ByRef oBtn As Button)
         SetBGI(oBtn, PATH_BUTTON, Line(BGI))
-        oBtn.Text = Replace(Line(TXT), "<BR>", vbCrLf)
+        oBtn.Text = Replace(Line(TXT), KAIGYO_CODE, vbCrLf)
     End Sub
 
 

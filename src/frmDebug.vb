@@ -1,7 +1,7 @@
 Namespace SimuTukuReru
 ''' <summary>
 ''' A read-only window of the player's current data: next script, money, units with their sally
-''' mark and item amounts. Camp and drama open it.
+''' mark and item amounts. The camp screen opens it.
 ''' </summary>
 Public Class frmDebug
 

@@ -38,7 +38,7 @@ Public Class frmDrama
             Else
                 oScriptFilePrev = oScriptFile
             End If
-            oScriptFile = New clsDramaScriptFile(PATH_DRAMA_SCRIPT & sNextScriptFile, 9999)
+            oScriptFile = New clsDramaScriptFile(PATH_DRAMA_SCRIPT & sNextScriptFile, MAX_LINE_ON_DRAMA_SCRIPT_FILE)
             isPrevDrama = False
             ' The start line arrives as a string, for example from a save.
             oScriptFile.inx = toNum(StartIndex)
@@ -255,7 +255,7 @@ Public Class frmDrama
         oScriptFile.inx = oScriptFile.inx + 1
 
         '条件指定の見出し
-        If SplitLine(0) = "EN" Then
+        If SplitLine(clsDramaScriptFile.KBN) = "EN" Then
             ' The current script is marked as read before sNextScriptFile is overwritten from
             ' field 14. Swapping these steps would record the next script instead.
             If clsReadedScriptFileList.Data.Contains(sNextScriptFile) = True Then
@@ -263,16 +263,16 @@ Public Class frmDrama
                 clsReadedScriptFileList.Data.Add(sNextScriptFile, "")
             End If
 
-            If EndGame(SplitLine(13), SplitLine(14), Me) = True Then
+            If EndGame(SplitLine(clsDramaScriptFile.NEXT_FORM), SplitLine(clsDramaScriptFile.NEXT_SCRIPT_FILE), Me) = True Then
                 Me.ResumeLayout()
                 Exit Sub
             End If
-            sNextScriptFile = Trim(SplitLine(14))
+            sNextScriptFile = Trim(SplitLine(clsDramaScriptFile.NEXT_SCRIPT_FILE))
 
-            If Trim(SplitLine(13)) = "DO" And Trim(SplitLine(15)) = "" Then
+            If Trim(SplitLine(clsDramaScriptFile.NEXT_FORM)) = "DO" And Trim(SplitLine(clsDramaScriptFile.NEXT_ANIME)) = "" Then
                 Call FormLoad2(Nothing, "0", False)
             Else
-                Call ChangeFrm(SplitLine(13), Me, SplitLine(15))
+                Call ChangeFrm(SplitLine(clsDramaScriptFile.NEXT_FORM), Me, SplitLine(clsDramaScriptFile.NEXT_ANIME))
             End If
             Me.ResumeLayout()
             Exit Sub
@@ -284,90 +284,90 @@ Public Class frmDrama
 
         'BGM
         If isPrevDrama = True Then
-            Lib_frmBGM.PlayBGMPrev(SplitLine(3))
+            Lib_frmBGM.PlayBGMPrev(SplitLine(clsDramaScriptFile.BGM))
         Else
-            Lib_frmBGM.PlayBGM(SplitLine(3))
+            Lib_frmBGM.PlayBGM(SplitLine(clsDramaScriptFile.BGM))
         End If
 
 
         'SE
-        Call PlaySE(SplitLine(4))
+        Call PlaySE(SplitLine(clsDramaScriptFile.SE))
         '音声
-        Call PlaySoundVoice(SplitLine(5))
+        Call PlaySoundVoice(SplitLine(clsDramaScriptFile.SV))
 
-        UnitIndex = clsUnitPlayres.getIndexFromID(SplitLine(16))
+        UnitIndex = clsUnitPlayres.getIndexFromID(SplitLine(clsDramaScriptFile.CHANGE_UNIT_ID))
         ' A negative index skips the whole unit update.
         If UnitIndex >= 0 Then
             With clsUnitPlayres
-                .Job(UnitIndex) = SplitLine(22)
-                .UnitType(UnitIndex) = SplitLine(38)
-                .Name(UnitIndex) = SplitLine(17)
-                .Position(UnitIndex) = SplitLine(18)
-                .Note(UnitIndex) = SplitLine(19)
-                .Img(UnitIndex) = SplitLine(20)
-                .Sex(UnitIndex) = SplitLine(21)
-                .ImgPiece(UnitIndex) = SplitLine(39)
+                .Job(UnitIndex) = SplitLine(clsDramaScriptFile.CHANGE_JOB)
+                .UnitType(UnitIndex) = SplitLine(clsDramaScriptFile.CHANGE_UNIT_TYPE)
+                .Name(UnitIndex) = SplitLine(clsDramaScriptFile.CHANGE_NAME)
+                .Position(UnitIndex) = SplitLine(clsDramaScriptFile.CHANGE_POSITION)
+                .Note(UnitIndex) = SplitLine(clsDramaScriptFile.CHANGE_NOTE)
+                .Img(UnitIndex) = SplitLine(clsDramaScriptFile.CHANGE_IMG)
+                .Sex(UnitIndex) = SplitLine(clsDramaScriptFile.CHANGE_SEX)
+                .ImgPiece(UnitIndex) = SplitLine(clsDramaScriptFile.CHANGE_IMG_PIECE)
                 ' Fields 24 to 37 are added to the unit's stats, not assigned, so every pass over
                 ' this line adds them again. Fields 17 to 22, 38 and 39 overwrite the unit's
                 ' values.
-                .LV(UnitIndex) += toNum(SplitLine(24))
-                .Experience(UnitIndex) += toNum(SplitLine(25))
-                .MaxHP(UnitIndex) += toNum(SplitLine(26))
-                .MaxMP(UnitIndex) += toNum(SplitLine(27))
-                .Powor(UnitIndex) += toNum(SplitLine(28))
-                .MagicPowor(UnitIndex) += toNum(SplitLine(29))
-                .Guard(UnitIndex) += toNum(SplitLine(30))
-                .MagicGuard(UnitIndex) += toNum(SplitLine(31))
-                .Instantaneous(UnitIndex) += toNum(SplitLine(32))
-                .Tecnic(UnitIndex) += toNum(SplitLine(33))
-                .Reflexes(UnitIndex) += toNum(SplitLine(34))
-                .Charm(UnitIndex) += toNum(SplitLine(35))
-                .MovingRange(UnitIndex) += toNum(SplitLine(36))
-                .MaxRound(UnitIndex) += toNum(SplitLine(37))
+                .LV(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_LV))
+                .Experience(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_EXPERIENCE))
+                .MaxHP(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_MAX_HP))
+                .MaxMP(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_MAX_MP))
+                .Powor(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_POWOR))
+                .MagicPowor(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_MAGIC_POWOR))
+                .Guard(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_GUARD))
+                .MagicGuard(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_MAGIC_GUARD))
+                .Instantaneous(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_INSTANTANEOUS))
+                .Tecnic(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_TECNIC))
+                .Reflexes(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_REFLEXES))
+                .Charm(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_CHARM))
+                .MovingRange(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_MOVING_RANGE))
+                .MaxRound(UnitIndex) += toNum(SplitLine(clsDramaScriptFile.CHANGE_MAX_ROUND))
                 ' This runs after every stat field has been changed, so it works on the updated
                 ' values.
                 Call .SumStatus1(UnitIndex)
             End With
         End If
 
-        Index = clsMatterAttack.getIndexFromID(SplitLine(40))
+        Index = clsMatterAttack.getIndexFromID(SplitLine(clsDramaScriptFile.MATTER_ATTACK_ID))
         If Index >= 0 Then
-            clsMatterAttack.AbleToUse(Index) = SplitLine(41)
+            clsMatterAttack.AbleToUse(Index) = SplitLine(clsDramaScriptFile.ABLE_TO_USE__MATTER_ATTACK)
         End If
-        Index = clsMagicAttack.getIndexFromID(SplitLine(42))
+        Index = clsMagicAttack.getIndexFromID(SplitLine(clsDramaScriptFile.MAGIC_ATTACK_ID))
         If Index >= 0 Then
-            clsMagicAttack.AbleToUse(Index) = SplitLine(43)
+            clsMagicAttack.AbleToUse(Index) = SplitLine(clsDramaScriptFile.ABLE_TO_USE__MAGIC_ATTACK)
         End If
-        Index = clsMagicRecovery.getIndexFromID(SplitLine(44))
+        Index = clsMagicRecovery.getIndexFromID(SplitLine(clsDramaScriptFile.MAGIC_RECOVERY_ID))
         If Index >= 0 Then
-            clsMagicRecovery.AbleToUse(Index) = SplitLine(45)
+            clsMagicRecovery.AbleToUse(Index) = SplitLine(clsDramaScriptFile.ABLE_TO_USE__MAGIC_RECOVERY)
         End If
 
-        If SplitLine(46) <> "" Then
-            clsMoneyPlayres.Money += toNum(SplitLine(46))
+        If SplitLine(clsDramaScriptFile.ADD_MONEY) <> "" Then
+            clsMoneyPlayres.Money += toNum(SplitLine(clsDramaScriptFile.ADD_MONEY))
         End If
 
-        If SplitLine(47) <> "" Then
-            clsItemCPlayres.AddAmount(SplitLine(47), SplitLine(48))
+        If SplitLine(clsDramaScriptFile.ADD_ITEM_C) <> "" Then
+            clsItemCPlayres.AddAmount(SplitLine(clsDramaScriptFile.ADD_ITEM_C), SplitLine(clsDramaScriptFile.ADD_ITEM_C_AMOUNT))
         End If
 
-        If SplitLine(49) <> "" Then
-            clsItemEPlayres.AddAmount(SplitLine(49), SplitLine(50))
+        If SplitLine(clsDramaScriptFile.ADD_ITEM_E) <> "" Then
+            clsItemEPlayres.AddAmount(SplitLine(clsDramaScriptFile.ADD_ITEM_E), SplitLine(clsDramaScriptFile.ADD_ITEM_E_AMOUNT))
         End If
 
-        If SplitLine(51) <> "" Then
-            clsUnitPlayres.AddRecord(SplitLine(51))
+        If SplitLine(clsDramaScriptFile.ADD_UNIT) <> "" Then
+            clsUnitPlayres.AddRecord(SplitLine(clsDramaScriptFile.ADD_UNIT))
         End If
 
         '背景画像の描画
         If isPrevDrama = True Then
-            ' Preview mode sets the background directly and does not touch BGIPrev.
-            Call SetBGI(Me, PATH_BGI, SplitLine(1))
+            ' Preview mode sets the background directly, without the fade.
+            Call SetBGI(Me, PATH_BGI, SplitLine(clsDramaScriptFile.BGI))
         Else
             ' A new background hides every control while it fades in, and the end of this method
             ' shows them again. An unchanged background skips the fade, so consecutive lines on
             ' one scene don't flicker.
-            If BGIPrev <> SplitLine(1) Then
+            If BGIPrev <> SplitLine(clsDramaScriptFile.BGI) Then
                 lblFowordImg.Hide()
                 lblFowordImgL.Hide()
                 lblFowordImgR.Hide()
@@ -386,18 +386,18 @@ Public Class frmDrama
                 lblShowDramaText.Hide()
                 lblGoNext.Hide()
 
-                FadeForm.FadeIn(PATH_BGI, SplitLine(1))
+                FadeForm.FadeIn(PATH_BGI, SplitLine(clsDramaScriptFile.BGI))
             End If
         End If
 
         '文字色
-        Col = GetColor(SplitLine(52))
+        Col = GetColor(SplitLine(clsDramaScriptFile.TEXT_COLOR))
         lblForwardFukidasi.ForeColor = Col
         lblName.ForeColor = Col
         lblNarration.ForeColor = Col
 
         '分岐別設定
-        Select Case SplitLine(0)
+        Select Case SplitLine(clsDramaScriptFile.KBN)
             Case "TI"
                 '情景は最初だけ
                 lblForwardFukidasi.Hide()
@@ -409,14 +409,14 @@ Public Class frmDrama
                 lblName.Hide()
             Case "VO"
                 '顔画像表示
-                If SplitLine(6) = "" Then
+                If SplitLine(clsDramaScriptFile.FACE) = "" Then
                     picFace.Hide()
                 Else
                     picFace.Show()
-                    Call SetBGI(Me.picFace, PATH_FACE, SplitLine(6))
+                    Call SetBGI(Me.picFace, PATH_FACE, SplitLine(clsDramaScriptFile.FACE))
                 End If
                 With clsMasterConfVoice
-                    ImgID = SplitLine(8)
+                    ImgID = SplitLine(clsDramaScriptFile.CONF_VOICE_ID)
                     If .ID.Contains(ImgID) Then
                         Call SetBGI(Me.lblFukidasi, PATH_FUKIDASI, .ImgFukidasi.Item(ImgID))
                         Call SetBGI(Me.lblName, PATH_IMG_NAME, .ImgName.Item(ImgID))
@@ -441,8 +441,8 @@ Public Class frmDrama
                     End If
                 End With
 
-                Me.lblForwardName.Text = SplitLine(7)
-                If Trim(SplitLine(11)) = "MC" Then
+                Me.lblForwardName.Text = SplitLine(clsDramaScriptFile.NAME)
+                If Trim(SplitLine(clsDramaScriptFile.TEXT_ALIGN)) = "MC" Then
                     Me.lblForwardFukidasi.TextAlign = ContentAlignment.MiddleCenter
                 Else
                     Me.lblForwardFukidasi.TextAlign = ContentAlignment.TopLeft
@@ -450,9 +450,9 @@ Public Class frmDrama
 
 
                 '以下に字体の処理
-                Me.lblForwardFukidasi.Font = getFont(SplitLine(10))
+                Me.lblForwardFukidasi.Font = getFont(SplitLine(clsDramaScriptFile.FONT_SIZE))
                 ' <BR> in the script text becomes a line break.
-                Me.lblForwardFukidasi.Text = Replace(SplitLine(12), "<BR>", vbCrLf)
+                Me.lblForwardFukidasi.Text = Replace(SplitLine(clsDramaScriptFile.TXT), KAIGYO_CODE, vbCrLf)
 
 
                 Me.lblNarration.Hide()
@@ -466,17 +466,17 @@ Public Class frmDrama
 
                 ' An NA line with blank text hides the narration and still hides the speech
                 ' controls.
-                If Trim(SplitLine(12)) = "" Then
+                If Trim(SplitLine(clsDramaScriptFile.TXT)) = "" Then
                     'ナレーション描画なし
                     Me.lblNarration.Hide()
                     Me.lblNarrationBase.Hide()
                 Else
                     ' ナレーションを描画
-                    Me.lblNarration.Font = getFont(SplitLine(10))
+                    Me.lblNarration.Font = getFont(SplitLine(clsDramaScriptFile.FONT_SIZE))
                     ' <BR> in the script text becomes a line break.
-                    Me.lblNarration.Text = Replace(SplitLine(12), "<BR>", vbCrLf)
+                    Me.lblNarration.Text = Replace(SplitLine(clsDramaScriptFile.TXT), KAIGYO_CODE, vbCrLf)
                     With clsMasterConfNarration
-                        ImgID = SplitLine(9)
+                        ImgID = SplitLine(clsDramaScriptFile.CONF_NOTE_ID)
                         If .ID.Contains(ImgID) Then
                             Call SetBGI(Me.lblNarration, PATH_NARRATION, .ImgForward.Item(ImgID))
                             Call SetBGI(Me.lblNarrationBase, PATH_NARRATION, .Img.Item(ImgID))
@@ -500,7 +500,7 @@ Public Class frmDrama
                 Me.lblFukidasi.Hide()
                 Me.lblName.Hide()
             Case Else
-                Call ErrMsg("division in ScriptFile is wrong. division：" & SplitLine(0), sNextScriptFile)
+                Call ErrMsg("division in ScriptFile is wrong. division：" & SplitLine(clsDramaScriptFile.KBN), sNextScriptFile)
                 Me.ResumeLayout()
                 Exit Sub
         End Select
@@ -511,14 +511,14 @@ Public Class frmDrama
         Me.lblFowordImgR.Show()
 
         '前景表示
-        Call SetBGI(Me.lblFowordImg, PATH_FOWORD_IMG, SplitLine(2))
-        Call SetBGI(Me.lblFowordImgL, PATH_FOWORD_IMG, SplitLine(53))
-        Call SetBGI(Me.lblFowordImgR, PATH_FOWORD_IMG, SplitLine(54))
+        Call SetBGI(Me.lblFowordImg, PATH_FOWORD_IMG, SplitLine(clsDramaScriptFile.FOWORD_IMG))
+        Call SetBGI(Me.lblFowordImgL, PATH_FOWORD_IMG, SplitLine(clsDramaScriptFile.FOWORD_IMG_L))
+        Call SetBGI(Me.lblFowordImgR, PATH_FOWORD_IMG, SplitLine(clsDramaScriptFile.FOWORD_IMG_R))
 
         ' C moves the side images inward. L goes from x 9 to 115 and R from 669 to 565. With a
         ' width of 330, the default L covers 9 to 339 and R covers 669 to 999, edge to edge with
         ' the centre image at 339 to 669.
-        If SplitLine(55) = "C" Then
+        If SplitLine(clsDramaScriptFile.FOWORD_IMG_LR_ALIGN) = "C" Then
             lblFowordImgL.Location = New Point(115, 26)
             lblFowordImgR.Location = New Point(565, 26)
         Else
@@ -547,7 +547,7 @@ Public Class frmDrama
 
         ' This is recorded only after the line is drawn, so the next call compares against what is
         ' on screen now.
-        BGIPrev = SplitLine(1)
+        BGIPrev = SplitLine(clsDramaScriptFile.BGI)
 
         '顔画像を最新表示
         picFace.Location = FACE_LOCATION
@@ -557,7 +557,7 @@ Public Class frmDrama
         If isAuto = True Then
             Timer1.Enabled = True
         End If
-        If SplitLine(0) = "EN" Then
+        If SplitLine(clsDramaScriptFile.KBN) = "EN" Then
             Timer1.Enabled = False
         End If
 
@@ -697,7 +697,7 @@ Public Class frmDrama
     End Sub
 
     ''' <summary>
-    ''' Each tick draws one line, every 3000 ms as set in the designer.
+    ''' Each tick draws one line, at the interval that MDIParent1 and the settings screen set.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Call DrawForm2()

@@ -1,6 +1,3 @@
-Imports System.Console
-Imports Microsoft.VisualBasic
-
 Namespace SimuTukuReru
 Public Class frmDramaText
     Dim oScriptFilePrev As clsDramaScriptFile
@@ -8,7 +5,6 @@ Public Class frmDramaText
 
 
     Private Sub frmDramaText_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim i As Integer
         Dim cLine As String
         Dim Cols() As String
         Dim buf As String
@@ -27,13 +23,13 @@ Public Class frmDramaText
                     cLine = .Line(iinx)
                     Cols = Split(cLine, vbTab)
                     ' VO and NA lines need at least 13 tab fields; other types are skipped.
-                    Select Case Cols(0)
+                    Select Case Cols(clsDramaScriptFile.KBN)
                         Case "VO"
                             ' Encoding keeps names and text containing < or & from being read as
                             ' markup.
-                            buf = buf + "[" + System.Net.WebUtility.HtmlEncode(Cols(7)) + "]<BR>" + System.Net.WebUtility.HtmlEncode(Cols(12)) + "<BR><HR>"
+                            buf = buf + "[" + System.Net.WebUtility.HtmlEncode(Cols(clsDramaScriptFile.NAME)) + "]<BR>" + System.Net.WebUtility.HtmlEncode(Cols(clsDramaScriptFile.TXT)) + "<BR><HR>"
                         Case "NA"
-                            buf = buf + System.Net.WebUtility.HtmlEncode(Cols(12)) + "<BR><HR>"
+                            buf = buf + System.Net.WebUtility.HtmlEncode(Cols(clsDramaScriptFile.TXT)) + "<BR><HR>"
                     End Select
                 Next
             End With
@@ -44,11 +40,11 @@ Public Class frmDramaText
             For iinx = 0 To .inx - 1 Step 1
                 cLine = .Line(iinx)
                 Cols = Split(cLine, vbTab)
-                Select Case Cols(0)
+                Select Case Cols(clsDramaScriptFile.KBN)
                     Case "VO"
-                        buf = buf + "[" + System.Net.WebUtility.HtmlEncode(Cols(7)) + "]<BR>" + System.Net.WebUtility.HtmlEncode(Cols(12)) + "<BR><HR>"
+                        buf = buf + "[" + System.Net.WebUtility.HtmlEncode(Cols(clsDramaScriptFile.NAME)) + "]<BR>" + System.Net.WebUtility.HtmlEncode(Cols(clsDramaScriptFile.TXT)) + "<BR><HR>"
                     Case "NA"
-                        buf = buf + System.Net.WebUtility.HtmlEncode(Cols(12)) + "<BR><HR>"
+                        buf = buf + System.Net.WebUtility.HtmlEncode(Cols(clsDramaScriptFile.TXT)) + "<BR><HR>"
                 End Select
             Next
         End With

@@ -77,7 +77,7 @@ Public Class frmSaveLoad
 
 #Region "init script file"
 
-        Me.oScriptFile = New clsDramaScriptFile(FILE_SAVE_LOAD_SCRIPT, 5)
+        Me.oScriptFile = New clsDramaScriptFile(FILE_SAVE_LOAD_SCRIPT, MAX_LINE_ON_SAVE_LOAD_FILE)
 
         With Me.oScriptFile
             ' The loop variable is the script object's own inx, which DrawForm reads to pick the
@@ -372,7 +372,7 @@ Public Class frmSaveLoad
             FileOpen(fileSystemStatus, path & FILE_SYSTEM_STATUS, OpenMode.Input)
             sSystemStatus = LineInput(fileSystemStatus)
             val = Split(sSystemStatus, vbTab)
-            sConsumed = val(0)
+            sConsumed = val(PLAY_TIME)
 
             ' The file is closed here so the same path can be reopened for writing below.
             FileClose(fileSystemStatus)

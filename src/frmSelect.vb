@@ -50,7 +50,7 @@ Public Class frmSelect
 
         WindowState = FormWindowState.Maximized
 
-        oScriptFile = New clsDramaScriptFile(PATH_SELECT_SCRIPT & sNextScriptFile, 7)
+        oScriptFile = New clsDramaScriptFile(PATH_SELECT_SCRIPT & sNextScriptFile, MAX_LINE_ON_SELECT_SCRIPT_FILE)
 
         DrawForm()
 
@@ -150,7 +150,7 @@ Public Class frmSelect
 
         ' FromArgb(Int32) reads a packed ARGB value, so the alpha sits in the high byte. Example:
         ' -16777216 (&HFF000000) is opaque black.
-        FCol = Color.FromArgb(Convert.ToInt32(toNum(clsSystemInit.Data("MenuTextColor"))))
+        FCol = Color.FromArgb(toNum(clsSystemInit.Data("MenuTextColor")))
 
         lblSaveLoad.ForeColor = FCol
         lblConf.ForeColor = FCol
@@ -165,7 +165,7 @@ Public Class frmSelect
         Me.SetStyle(ControlStyles.UserPaint, True)
         Me.SetStyle(ControlStyles.AllPaintingInWmPaint, True)
 
-        Dim sStr As String
+        Dim sConfNoteID As String
         Dim sAry(13) As String
         For i As Integer = 0 To 12
             sAry(i) = ""
@@ -212,20 +212,20 @@ Public Class frmSelect
                 ' are blank, the panel is hidden.
                 If Trim(sAry(9)) <> "" Or Trim(sAry(1)) <> "" Then
                     lblNote.Font = getFont(sAry(7))
-                    lblNote.Text = Replace(sAry(9), "<BR>", vbNewLine)
+                    lblNote.Text = Replace(sAry(9), KAIGYO_CODE, vbNewLine)
                     ' A note an earlier script hid is shown again.
                     lblNote.Show()
                     With clsMasterConfNote
-                        sStr = sAry(8)
+                        sConfNoteID = sAry(8)
                         ' An ID not found in clsMasterConfNote still sets the text and font, but
                         ' leaves the images, size and position unchanged.
-                        If .ID.Contains(sStr) = True Then
-                            SetBGI(lblNote, PATH_NOTE, .ImgForward(sStr))
-                            SetBGI(lblNoteBase, PATH_NOTE, .Img(sStr))
+                        If .ID.Contains(sConfNoteID) = True Then
+                            SetBGI(lblNote, PATH_NOTE, .ImgForward(sConfNoteID))
+                            SetBGI(lblNoteBase, PATH_NOTE, .Img(sConfNoteID))
                             ChangeSize()
-                            setSize(lblNote, .Width(sStr), .Height(sStr))
-                            LocX = .LocationX(sStr)
-                            LocY = .LocationY(sStr)
+                            setSize(lblNote, .Width(sConfNoteID), .Height(sConfNoteID))
+                            LocX = .LocationX(sConfNoteID)
+                            LocY = .LocationY(sConfNoteID)
                             ' The position is applied on the first timer tick, not here. LocX and
                             ' LocY hold the values until then.
                             Timer1.Enabled = True
@@ -247,7 +247,7 @@ Public Class frmSelect
 
                 SetBGI(Buttons.oBtn(Buttons.inx), PATH_BUTTON, sAry(1))
                 Buttons.oBtn(Buttons.inx).Font = getFont(sAry(7))
-                Buttons.oBtn(Buttons.inx).Text = Replace(sAry(9), "<BR>", vbNewLine)
+                Buttons.oBtn(Buttons.inx).Text = Replace(sAry(9), KAIGYO_CODE, vbNewLine)
                 Buttons.oBtn(Buttons.inx).Visible = True
 
                 Buttons.SE(Buttons.inx) = sAry(3)

@@ -24,17 +24,15 @@ Public Class frmTitle
         Me.btnShutDown.Text = clsTitleScript.Data("TextShutDown")
 
         ' One font object is shared by all three buttons.
-        Dim font = getFont(clsTitleScript.Data("FontSize"))
+        Dim FontForButton = getFont(clsTitleScript.Data("FontSize"))
 
-        Me.btnNewGame.Font = font
-        Me.btnLoad.Font = font
-        Me.btnShutDown.Font = font
+        Me.btnNewGame.Font = FontForButton
+        Me.btnLoad.Font = FontForButton
+        Me.btnShutDown.Font = FontForButton
 
         SetBGI(Me, PATH_BGI, clsTitleScript.Data("BGIForm"))
 
-        Dim v = clsTitleScript.Data("BGMForm")
-
-        Lib_frmBGM.PlayBGM(v)
+        Lib_frmBGM.PlayBGM(clsTitleScript.Data("BGMForm"))
 
         PlaySE(clsTitleScript.Data("SoundEfectForm"))
 
