@@ -185,7 +185,7 @@ Partial Class C_frmDrama
         Me.TabPage3 = New System.Windows.Forms.TabPage
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.btnClearAddItemE = New System.Windows.Forms.Button
-        Me.btnAddItemCAmount = New System.Windows.Forms.Button
+        Me.btnAddItemE = New System.Windows.Forms.Button
         Me.lblAddItemEName = New System.Windows.Forms.Label
         Me.lblAddItemEID = New System.Windows.Forms.Label
         Me.btnClearAddItemC = New System.Windows.Forms.Button
@@ -2022,7 +2022,7 @@ Partial Class C_frmDrama
         'GroupBox3
         '
         Me.GroupBox3.Controls.Add(Me.btnClearAddItemE)
-        Me.GroupBox3.Controls.Add(Me.btnAddItemCAmount)
+        Me.GroupBox3.Controls.Add(Me.btnAddItemE)
         Me.GroupBox3.Controls.Add(Me.lblAddItemEName)
         Me.GroupBox3.Controls.Add(Me.lblAddItemEID)
         Me.GroupBox3.Controls.Add(Me.btnClearAddItemC)
@@ -2053,14 +2053,14 @@ Partial Class C_frmDrama
         Me.btnClearAddItemE.Text = "クリア"
         Me.btnClearAddItemE.UseVisualStyleBackColor = True
         '
-        'btnAddItemCAmount
+        'btnAddItemE
         '
-        Me.btnAddItemCAmount.Location = New System.Drawing.Point(397, 118)
-        Me.btnAddItemCAmount.Name = "btnAddItemCAmount"
-        Me.btnAddItemCAmount.Size = New System.Drawing.Size(100, 19)
-        Me.btnAddItemCAmount.TabIndex = 500
-        Me.btnAddItemCAmount.Text = "アイテム選択"
-        Me.btnAddItemCAmount.UseVisualStyleBackColor = True
+        Me.btnAddItemE.Location = New System.Drawing.Point(397, 118)
+        Me.btnAddItemE.Name = "btnAddItemE"
+        Me.btnAddItemE.Size = New System.Drawing.Size(100, 19)
+        Me.btnAddItemE.TabIndex = 500
+        Me.btnAddItemE.Text = "アイテム選択"
+        Me.btnAddItemE.UseVisualStyleBackColor = True
         '
         'lblAddItemEName
         '

@@ -2,7 +2,6 @@ Option Explicit On
 
 Namespace SimuTukuReru
 Partial Public Class C_frmDrama
-    Inherits System.Windows.Forms.Form
 
     '******************************************************************************
     '機能：選択された一覧項目から、各項目へ表示する
@@ -21,63 +20,63 @@ Partial Public Class C_frmDrama
         dataSplit = Split(oScriptFile.Line(LvInx), vbTab)
 
         '各項目へ表示する
-        lblKbn.Text = dataSplit(0)
-        lblBGI.Text = dataSplit(1)
-        lblFowordImg.Text = dataSplit(2)
-        lblBGM.Text = dataSplit(3)
-        lblSE.Text = dataSplit(4)
-        lblSV.Text = dataSplit(5)
-        lblFace.Text = dataSplit(6)
-        txtName.Text = dataSplit(7)
-        lblConfVoiceID.Text = dataSplit(8)
-        lblConfNoteID.Text = dataSplit(9)
-        txtFontSize.Text = dataSplit(10)
-        lblTextAlign.Text = dataSplit(11)
+        lblKbn.Text = dataSplit(clsDramaScriptFile.KBN)
+        lblBGI.Text = dataSplit(clsDramaScriptFile.BGI)
+        lblFowordImg.Text = dataSplit(clsDramaScriptFile.FOWORD_IMG)
+        lblBGM.Text = dataSplit(clsDramaScriptFile.BGM)
+        lblSE.Text = dataSplit(clsDramaScriptFile.SE)
+        lblSV.Text = dataSplit(clsDramaScriptFile.SV)
+        lblFace.Text = dataSplit(clsDramaScriptFile.FACE)
+        txtName.Text = dataSplit(clsDramaScriptFile.NAME)
+        lblConfVoiceID.Text = dataSplit(clsDramaScriptFile.CONF_VOICE_ID)
+        lblConfNoteID.Text = dataSplit(clsDramaScriptFile.CONF_NOTE_ID)
+        txtFontSize.Text = dataSplit(clsDramaScriptFile.FONT_SIZE)
+        lblTextAlign.Text = dataSplit(clsDramaScriptFile.TEXT_ALIGN)
         ' A stored line cannot hold a raw line break, because it is one row of a line-based list,
         ' so the "<BR>" marker is turned back into CRLF for editing. Field 19 is handled the same
         ' way.
-        txtTxt.Text = Replace(dataSplit(12), "<BR>", vbCrLf)
-        lblNextAnime.Text = dataSplit(15)
-        lblChangeUnitID.Text = dataSplit(16)
-        txtChangeName.Text = dataSplit(17)
-        txtChangePosition.Text = dataSplit(18)
-        txtChangeNote.Text = Replace(dataSplit(19), "<BR>", vbCrLf)
-        lblChangeImg.Text = dataSplit(20)
-        lblChangeSexID.Text = dataSplit(21)
-        lblChangeJobID.Text = dataSplit(22)
-        lblChangeHealthID.Text = dataSplit(23)
-        txtChangeLV.Text = dataSplit(24)
-        txtChangeExperience.Text = dataSplit(25)
-        txtChangeMaxHP.Text = dataSplit(26)
-        txtChangeMaxMP.Text = dataSplit(27)
-        txtChangePowor.Text = dataSplit(28)
-        txtChangeMagicPowor.Text = dataSplit(29)
-        txtChangeGuard.Text = dataSplit(30)
-        txtChangeMagicGuard.Text = dataSplit(31)
-        txtChangeInstantaneous.Text = dataSplit(32)
-        txtChangeTecnic.Text = dataSplit(33)
-        txtChangeReflexes.Text = dataSplit(34)
-        txtChangeCharm.Text = dataSplit(35)
-        txtChangeMovingRange.Text = dataSplit(36)
-        txtChangeMaxRound.Text = dataSplit(37)
-        lblChangeUnitTypeID.Text = dataSplit(38)
-        lblChangeImgPiece.Text = dataSplit(39)
-        lblMatterAttackID.Text = dataSplit(40)
-        lblAbleToUse_MatterAttack.Text = dataSplit(41)
-        lblMagicAttackID.Text = dataSplit(42)
-        lblAbleToUse_MagicAttack.Text = dataSplit(43)
-        lblMagicRecoveryID.Text = dataSplit(44)
-        lblAbleToUse_MagicRecovery.Text = dataSplit(45)
-        txtAddMoney.Text = dataSplit(46)
-        lblAddItemCID.Text = dataSplit(47)
-        txtAddItemCAmount.Text = dataSplit(48)
-        lblAddItemEID.Text = dataSplit(49)
-        txtAddItemEAmount.Text = dataSplit(50)
-        lblAddUnitID.Text = dataSplit(51)
-        lblTextColor.Text = dataSplit(52)
-        lblFowordImgL.Text = dataSplit(53)
-        lblFowordImgR.Text = dataSplit(54)
-        lblFowordImgLRAlign.Text = dataSplit(55)
+        txtTxt.Text = Replace(dataSplit(clsDramaScriptFile.TXT), KAIGYO_CODE, vbCrLf)
+        lblNextAnime.Text = dataSplit(clsDramaScriptFile.NEXT_ANIME)
+        lblChangeUnitID.Text = dataSplit(clsDramaScriptFile.CHANGE_UNIT_ID)
+        txtChangeName.Text = dataSplit(clsDramaScriptFile.CHANGE_NAME)
+        txtChangePosition.Text = dataSplit(clsDramaScriptFile.CHANGE_POSITION)
+        txtChangeNote.Text = Replace(dataSplit(clsDramaScriptFile.CHANGE_NOTE), KAIGYO_CODE, vbCrLf)
+        lblChangeImg.Text = dataSplit(clsDramaScriptFile.CHANGE_IMG)
+        lblChangeSexID.Text = dataSplit(clsDramaScriptFile.CHANGE_SEX)
+        lblChangeJobID.Text = dataSplit(clsDramaScriptFile.CHANGE_JOB)
+        lblChangeHealthID.Text = dataSplit(clsDramaScriptFile.CHANGE_HEALTH)
+        txtChangeLV.Text = dataSplit(clsDramaScriptFile.CHANGE_LV)
+        txtChangeExperience.Text = dataSplit(clsDramaScriptFile.CHANGE_EXPERIENCE)
+        txtChangeMaxHP.Text = dataSplit(clsDramaScriptFile.CHANGE_MAX_HP)
+        txtChangeMaxMP.Text = dataSplit(clsDramaScriptFile.CHANGE_MAX_MP)
+        txtChangePowor.Text = dataSplit(clsDramaScriptFile.CHANGE_POWOR)
+        txtChangeMagicPowor.Text = dataSplit(clsDramaScriptFile.CHANGE_MAGIC_POWOR)
+        txtChangeGuard.Text = dataSplit(clsDramaScriptFile.CHANGE_GUARD)
+        txtChangeMagicGuard.Text = dataSplit(clsDramaScriptFile.CHANGE_MAGIC_GUARD)
+        txtChangeInstantaneous.Text = dataSplit(clsDramaScriptFile.CHANGE_INSTANTANEOUS)
+        txtChangeTecnic.Text = dataSplit(clsDramaScriptFile.CHANGE_TECNIC)
+        txtChangeReflexes.Text = dataSplit(clsDramaScriptFile.CHANGE_REFLEXES)
+        txtChangeCharm.Text = dataSplit(clsDramaScriptFile.CHANGE_CHARM)
+        txtChangeMovingRange.Text = dataSplit(clsDramaScriptFile.CHANGE_MOVING_RANGE)
+        txtChangeMaxRound.Text = dataSplit(clsDramaScriptFile.CHANGE_MAX_ROUND)
+        lblChangeUnitTypeID.Text = dataSplit(clsDramaScriptFile.CHANGE_UNIT_TYPE)
+        lblChangeImgPiece.Text = dataSplit(clsDramaScriptFile.CHANGE_IMG_PIECE)
+        lblMatterAttackID.Text = dataSplit(clsDramaScriptFile.MATTER_ATTACK_ID)
+        lblAbleToUse_MatterAttack.Text = dataSplit(clsDramaScriptFile.ABLE_TO_USE__MATTER_ATTACK)
+        lblMagicAttackID.Text = dataSplit(clsDramaScriptFile.MAGIC_ATTACK_ID)
+        lblAbleToUse_MagicAttack.Text = dataSplit(clsDramaScriptFile.ABLE_TO_USE__MAGIC_ATTACK)
+        lblMagicRecoveryID.Text = dataSplit(clsDramaScriptFile.MAGIC_RECOVERY_ID)
+        lblAbleToUse_MagicRecovery.Text = dataSplit(clsDramaScriptFile.ABLE_TO_USE__MAGIC_RECOVERY)
+        txtAddMoney.Text = dataSplit(clsDramaScriptFile.ADD_MONEY)
+        lblAddItemCID.Text = dataSplit(clsDramaScriptFile.ADD_ITEM_C)
+        txtAddItemCAmount.Text = dataSplit(clsDramaScriptFile.ADD_ITEM_C_AMOUNT)
+        lblAddItemEID.Text = dataSplit(clsDramaScriptFile.ADD_ITEM_E)
+        txtAddItemEAmount.Text = dataSplit(clsDramaScriptFile.ADD_ITEM_E_AMOUNT)
+        lblAddUnitID.Text = dataSplit(clsDramaScriptFile.ADD_UNIT)
+        lblTextColor.Text = dataSplit(clsDramaScriptFile.TEXT_COLOR)
+        lblFowordImgL.Text = dataSplit(clsDramaScriptFile.FOWORD_IMG_L)
+        lblFowordImgR.Text = dataSplit(clsDramaScriptFile.FOWORD_IMG_R)
+        lblFowordImgLRAlign.Text = dataSplit(clsDramaScriptFile.FOWORD_IMG_LR_ALIGN)
 
         '管理項目へも表示
         txtInsLine.Text = LvInx
@@ -132,8 +131,8 @@ Partial Public Class C_frmDrama
     '******************************************************************************
     Private Sub txtTxt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
 
-        ' This handler has no Handles clause, so it runs only if it is attached with AddHandler
-        ' elsewhere. The same is true of txtChangeNote_KeyDown.
+        ' This handler has no Handles clause and nothing attaches it, so it never runs. The same is
+        ' true of txtChangeNote_KeyDown.
         CtrlA(txtTxt, e)
 
     End Sub
@@ -455,10 +454,8 @@ Partial Public Class C_frmDrama
         C_frmMasterList.Show()
 
     End Sub
-    Private Sub btnAddItemCAmount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddItemCAmount.Click
+    Private Sub btnAddItemE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddItemE.Click
 
-        ' Despite the handler's name, this opens the equipment item master and fills the equipment
-        ' ID and name labels.
         C_frmMasterList.parameterClsMaster = clsItemEquipmentMaster
         C_frmMasterList.parameterObjID = lblAddItemEID
         C_frmMasterList.parameterObjData = lblAddItemEName
@@ -576,7 +573,7 @@ Partial Public Class C_frmDrama
     Private Sub txtGoOtherScenario_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtGoOtherScenario.LostFocus
 
         ' The value is checked only when focus leaves the box. Values put in by code, such as
-        ' those from DrowDetail, are not checked until the user visits the box.
+        ' those set at load, are not checked until the user visits the box.
         ChkNum(txtGoOtherScenario)
 
     End Sub

@@ -1,6 +1,5 @@
 Namespace SimuTukuReru
 Partial Public Class C_frmDrama
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' 「右立ち絵画像をインポート」ボタン押下時
@@ -108,7 +107,7 @@ Partial Public Class C_frmDrama
     ''' 「すべて設定」ボタン押下時
     ''' </summary>
     Private Sub btnSetBGI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnSetBGI.Click
-        Dim bBGI As String = ""
+        Dim oldBGI As String = ""
 
         'OKを押したとき
         If MsgBox("すべての背景画像に一括でファイル名を設定します。※背景画像が空の場合は1つ前の背景画像と同じ背景画像ファイルが設定されます。", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
@@ -118,21 +117,21 @@ Partial Public Class C_frmDrama
                 ' Row 0 is only displayed and never written back. If it is empty, the rows after
                 ' it stay empty until a filled one appears.
                 If i <= 0 Then
-                    bBGI = ""
+                    oldBGI = ""
 
                     'i番目の行を出力
                     DrowDetail(i)
                 Else
 
                     '画面に出力しているBGI名を保存
-                    bBGI = lblBGI.Text
+                    oldBGI = lblBGI.Text
 
                     'i番目の行を出力
                     DrowDetail(i)
 
                     '画面上のBGIが空の場合、保存していたBGIを設定
                     If lblBGI.Text = "" Then
-                        lblBGI.Text = bBGI
+                        lblBGI.Text = oldBGI
                     End If
 
                     '一覧のi番目情報を更新

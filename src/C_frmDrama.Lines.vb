@@ -1,6 +1,5 @@
 Namespace SimuTukuReru
 Partial Public Class C_frmDrama
-    Inherits System.Windows.Forms.Form
 
     Private Sub C_frmDrama_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim sGoOtherKbn As String
@@ -18,25 +17,25 @@ Partial Public Class C_frmDrama
         End If
         Dim sGoOtherScenario As String
         Dim sGoOtherEpisode As String
-        Dim sWork_1 As String = txtGoOtherScenario.Text
-        If Not isNum(sWork_1) Then
+        Dim sWork As String = txtGoOtherScenario.Text
+        If Not isNum(sWork) Then
             sGoOtherScenario = "1"
         Else
             ' Scenario must be a number from 1 to 99; anything else falls back to "1".
-            If toNum(sWork_1) < 1 Or toNum(sWork_1) > 99 Then
+            If toNum(sWork) < 1 Or toNum(sWork) > 99 Then
                 sGoOtherScenario = "1"
             Else
-                sGoOtherScenario = sWork_1
+                sGoOtherScenario = sWork
             End If
         End If
-        sWork_1 = txtGoOtherEpisode.Text
-        If Not isNum(sWork_1) Then
+        sWork = txtGoOtherEpisode.Text
+        If Not isNum(sWork) Then
             sGoOtherEpisode = "1"
         Else
-            If toNum(sWork_1) < 1 Or toNum(sWork_1) > 99 Then
+            If toNum(sWork) < 1 Or toNum(sWork) > 99 Then
                 sGoOtherEpisode = "1"
             Else
-                sGoOtherEpisode = sWork_1
+                sGoOtherEpisode = sWork
             End If
         End If
         With oScriptFile
@@ -152,18 +151,18 @@ Partial Public Class C_frmDrama
 
         ' A missing file is created with one empty line so clsDramaScriptFile has a file to read.
         If Dir(sPathFile) = "" Then
-            Dim iFileNo2 As Integer = FreeFile()
-            FileOpen(iFileNo2, sPathFile, OpenMode.Output)
-            Print(iFileNo2, "")
-            FileClose(iFileNo2)
+            Dim iFileNo As Integer = FreeFile()
+            FileOpen(iFileNo, sPathFile, OpenMode.Output)
+            Print(iFileNo, "")
+            FileClose(iFileNo)
         End If
 
-        oScriptFile = New clsDramaScriptFile(sPathFile, 9999)
+        oScriptFile = New clsDramaScriptFile(sPathFile, MAX_LINE_ON_DRAMA_SCRIPT_FILE)
         With oScriptFile
             If .LastIndex >= 0 Then
                 ' Field 14 of the end line holds the next script file; an empty value is how
                 ' FormClosing records that the game ends after this part.
-                Dim sBuf As String = Split(.Line(.LastIndex), vbTab)(14)
+                Dim sBuf As String = Split(.Line(.LastIndex), vbTab)(clsDramaScriptFile.NEXT_SCRIPT_FILE)
                 If sBuf = "" Then
                     chkEndGame.Checked = True
                 End If
@@ -175,12 +174,10 @@ Partial Public Class C_frmDrama
                 If sBuf = "" Or sBuf = sNextScriptFile Then
                 Else
                     chkGoOther.Checked = True
-                    Dim sGoOtherScenario As String = GetScenarioFromScriptFile(sBuf)
-                    Dim sGoOtherEpisode As String = GetEpisodeFromScriptFile(sBuf)
                     Dim sGoOtherNo As String = GetNoFromScriptFile(sBuf)
                     Dim sGoOtherKbn As String = GetKbnFromScriptFile(sBuf)
-                    txtGoOtherScenario.Text = sGoOtherScenario
-                    txtGoOtherEpisode.Text = sGoOtherEpisode
+                    txtGoOtherScenario.Text = GetScenarioFromScriptFile(sBuf)
+                    txtGoOtherEpisode.Text = GetEpisodeFromScriptFile(sBuf)
                     With cmbGoOther
                         ' Entries are matched by their kind-and-number prefix, not by position,
                         ' because the CA01 entry exists only when SIMU_TAK_NOVEL is False.
@@ -283,9 +280,9 @@ Partial Public Class C_frmDrama
                 oOneItem = New ListViewItem
                 ' The item text is the line index; selecting the row passes it back to DrowDetail.
                 oOneItem.Text = i
-                oOneItem.SubItems.Add(sWork(0))
-                oOneItem.SubItems.Add(sWork(7))
-                oOneItem.SubItems.Add(sWork(12))
+                oOneItem.SubItems.Add(sWork(clsDramaScriptFile.KBN))
+                oOneItem.SubItems.Add(sWork(clsDramaScriptFile.NAME))
+                oOneItem.SubItems.Add(sWork(clsDramaScriptFile.TXT))
                 .Items.Add(oOneItem)
             Next
         End With
@@ -300,9 +297,9 @@ Partial Public Class C_frmDrama
     End Sub
 
     Private Function isOverMaxLine() As Boolean
-        ' Adding stops once the last index reaches 9998, one below the 9999 passed when loading.
-        ' FormClosing still appends its end line after that.
-        If oScriptFile.LastIndex >= (9999 - 1) Then
+        ' Adding stops once the last index reaches one below the MAX_LINE_ON_DRAMA_SCRIPT_FILE
+        ' passed when loading. FormClosing still appends its end line after that.
+        If oScriptFile.LastIndex >= (MAX_LINE_ON_DRAMA_SCRIPT_FILE - 1) Then
             MsgBox("作成可能な行数を超えました。これ以上作成できません。続きは次のパートに作成してください。")
             Return True
         End If
@@ -316,7 +313,7 @@ Partial Public Class C_frmDrama
             End If
 
             ' The new line is held in memory only; the file is written on closing or by the next
-            ' delete.
+            ' delete or insert.
             .LastIndex = .LastIndex + 1
             .Line(.LastIndex) = MakeLine()
         End With
@@ -333,93 +330,92 @@ Partial Public Class C_frmDrama
     End Sub
     '
     Private Function MakeLine() As String
-        Dim sWork2 As String = ""
+        Dim sWork As String = ""
 
         ' Field positions are fixed: 0 kind, 7 name, 12 text (the ones DrowList shows) and 52 text
         ' color. Each kind case below adds exactly seven fields (6 to 12), so later fields keep
         ' their positions.
-        sWork2 = sWork2 & lblKbn.Text & vbTab
-        sWork2 = sWork2 & lblBGI.Text & vbTab
-        sWork2 = sWork2 & lblFowordImg.Text & vbTab
-        sWork2 = sWork2 & lblBGM.Text & vbTab
-        sWork2 = sWork2 & lblSE.Text & vbTab
-        sWork2 = sWork2 & lblSV.Text & vbTab
+        sWork = sWork & lblKbn.Text & vbTab
+        sWork = sWork & lblBGI.Text & vbTab
+        sWork = sWork & lblFowordImg.Text & vbTab
+        sWork = sWork & lblBGM.Text & vbTab
+        sWork = sWork & lblSE.Text & vbTab
+        sWork = sWork & lblSV.Text & vbTab
         Select Case lblKbn.Text
             Case "VO"
-                sWork2 = sWork2 & lblFace.Text & vbTab
-                sWork2 = sWork2 & txtName.Text & vbTab
-                sWork2 = sWork2 & lblConfVoiceID.Text & vbTab
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & txtFontSize.Text & vbTab
-                sWork2 = sWork2 & lblTextAlign.Text & vbTab
+                sWork = sWork & lblFace.Text & vbTab
+                sWork = sWork & txtName.Text & vbTab
+                sWork = sWork & lblConfVoiceID.Text & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & txtFontSize.Text & vbTab
+                sWork = sWork & lblTextAlign.Text & vbTab
                 ' Line breaks are stored as "<BR>" so the text stays on one line of the file.
-                sWork2 = sWork2 & Replace(txtTxt.Text, vbCrLf, "<BR>") & vbTab
+                sWork = sWork & Replace(txtTxt.Text, vbCrLf, KAIGYO_CODE) & vbTab
             Case "NA"
-                sWork2 = sWork2 & lblFace.Text & vbTab
-                sWork2 = sWork2 & txtName.Text & vbTab
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & lblConfNoteID.Text & vbTab
-                sWork2 = sWork2 & txtFontSize.Text & vbTab
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & Replace(txtTxt.Text, vbCrLf, "<BR>") & vbTab
+                sWork = sWork & lblFace.Text & vbTab
+                sWork = sWork & txtName.Text & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & lblConfNoteID.Text & vbTab
+                sWork = sWork & txtFontSize.Text & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & Replace(txtTxt.Text, vbCrLf, KAIGYO_CODE) & vbTab
             Case "TI"
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & vbTab
-                sWork2 = sWork2 & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & vbTab
+                sWork = sWork & vbTab
         End Select
         ' Fields 13 to 15 stay empty here; only the end line written on closing fills them.
-        sWork2 = sWork2 & vbTab
-        sWork2 = sWork2 & vbTab
-        sWork2 = sWork2 & vbTab
-        sWork2 = sWork2 & lblChangeUnitID.Text & vbTab
-        sWork2 = sWork2 & txtChangeName.Text & vbTab
-        sWork2 = sWork2 & txtChangePosition.Text & vbTab
-        sWork2 = sWork2 & Replace(txtChangeNote.Text, vbCrLf, "<BR>") & vbTab
-        sWork2 = sWork2 & lblChangeImg.Text & vbTab
-        sWork2 = sWork2 & lblChangeSexID.Text & vbTab
-        sWork2 = sWork2 & lblChangeJobID.Text & vbTab
-        sWork2 = sWork2 & lblChangeHealthID.Text & vbTab
-        sWork2 = sWork2 & txtChangeLV.Text & vbTab
-        sWork2 = sWork2 & txtChangeExperience.Text & vbTab
-        sWork2 = sWork2 & txtChangeMaxHP.Text & vbTab
-        sWork2 = sWork2 & txtChangeMaxMP.Text & vbTab
-        sWork2 = sWork2 & txtChangePowor.Text & vbTab
-        sWork2 = sWork2 & txtChangeMagicPowor.Text & vbTab
-        sWork2 = sWork2 & txtChangeGuard.Text & vbTab
-        sWork2 = sWork2 & txtChangeMagicGuard.Text & vbTab
-        sWork2 = sWork2 & txtChangeInstantaneous.Text & vbTab
-        sWork2 = sWork2 & txtChangeTecnic.Text & vbTab
-        sWork2 = sWork2 & txtChangeReflexes.Text & vbTab
-        sWork2 = sWork2 & txtChangeCharm.Text & vbTab
-        sWork2 = sWork2 & txtChangeMovingRange.Text & vbTab
-        sWork2 = sWork2 & txtChangeMaxRound.Text & vbTab
-        sWork2 = sWork2 & lblChangeUnitTypeID.Text & vbTab
-        sWork2 = sWork2 & lblChangeImgPiece.Text & vbTab
-        sWork2 = sWork2 & lblMatterAttackID.Text & vbTab
-        sWork2 = sWork2 & lblAbleToUse_MatterAttack.Text & vbTab
-        sWork2 = sWork2 & lblMagicAttackID.Text & vbTab
-        sWork2 = sWork2 & lblAbleToUse_MagicAttack.Text & vbTab
-        sWork2 = sWork2 & lblMagicRecoveryID.Text & vbTab
-        sWork2 = sWork2 & lblAbleToUse_MagicRecovery.Text & vbTab
-        sWork2 = sWork2 & txtAddMoney.Text & vbTab
-        sWork2 = sWork2 & lblAddItemCID.Text & vbTab
-        sWork2 = sWork2 & txtAddItemCAmount.Text & vbTab
-        sWork2 = sWork2 & lblAddItemEID.Text & vbTab
-        sWork2 = sWork2 & txtAddItemEAmount.Text & vbTab
-        sWork2 = sWork2 & lblAddUnitID.Text & vbTab
-        sWork2 = sWork2 & lblTextColor.Text & vbTab
-        sWork2 = sWork2 & lblFowordImgL.Text & vbTab
-        sWork2 = sWork2 & lblFowordImgR.Text & vbTab
-        sWork2 = sWork2 & lblFowordImgLRAlign.Text
-        Return sWork2
+        sWork = sWork & vbTab
+        sWork = sWork & vbTab
+        sWork = sWork & vbTab
+        sWork = sWork & lblChangeUnitID.Text & vbTab
+        sWork = sWork & txtChangeName.Text & vbTab
+        sWork = sWork & txtChangePosition.Text & vbTab
+        sWork = sWork & Replace(txtChangeNote.Text, vbCrLf, KAIGYO_CODE) & vbTab
+        sWork = sWork & lblChangeImg.Text & vbTab
+        sWork = sWork & lblChangeSexID.Text & vbTab
+        sWork = sWork & lblChangeJobID.Text & vbTab
+        sWork = sWork & lblChangeHealthID.Text & vbTab
+        sWork = sWork & txtChangeLV.Text & vbTab
+        sWork = sWork & txtChangeExperience.Text & vbTab
+        sWork = sWork & txtChangeMaxHP.Text & vbTab
+        sWork = sWork & txtChangeMaxMP.Text & vbTab
+        sWork = sWork & txtChangePowor.Text & vbTab
+        sWork = sWork & txtChangeMagicPowor.Text & vbTab
+        sWork = sWork & txtChangeGuard.Text & vbTab
+        sWork = sWork & txtChangeMagicGuard.Text & vbTab
+        sWork = sWork & txtChangeInstantaneous.Text & vbTab
+        sWork = sWork & txtChangeTecnic.Text & vbTab
+        sWork = sWork & txtChangeReflexes.Text & vbTab
+        sWork = sWork & txtChangeCharm.Text & vbTab
+        sWork = sWork & txtChangeMovingRange.Text & vbTab
+        sWork = sWork & txtChangeMaxRound.Text & vbTab
+        sWork = sWork & lblChangeUnitTypeID.Text & vbTab
+        sWork = sWork & lblChangeImgPiece.Text & vbTab
+        sWork = sWork & lblMatterAttackID.Text & vbTab
+        sWork = sWork & lblAbleToUse_MatterAttack.Text & vbTab
+        sWork = sWork & lblMagicAttackID.Text & vbTab
+        sWork = sWork & lblAbleToUse_MagicAttack.Text & vbTab
+        sWork = sWork & lblMagicRecoveryID.Text & vbTab
+        sWork = sWork & lblAbleToUse_MagicRecovery.Text & vbTab
+        sWork = sWork & txtAddMoney.Text & vbTab
+        sWork = sWork & lblAddItemCID.Text & vbTab
+        sWork = sWork & txtAddItemCAmount.Text & vbTab
+        sWork = sWork & lblAddItemEID.Text & vbTab
+        sWork = sWork & txtAddItemEAmount.Text & vbTab
+        sWork = sWork & lblAddUnitID.Text & vbTab
+        sWork = sWork & lblTextColor.Text & vbTab
+        sWork = sWork & lblFowordImgL.Text & vbTab
+        sWork = sWork & lblFowordImgR.Text & vbTab
+        sWork = sWork & lblFowordImgLRAlign.Text
+        Return sWork
     End Function
 
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
-        Dim sOneLine As String = ""
         With oScriptFile
             If lblDelLine.Text = "" Then
                 MsgBox("削除対象を一覧で選択してください。")
@@ -433,12 +429,12 @@ Partial Public Class C_frmDrama
             End If
             ' The line is blanked rather than removed. The file is then written and read back, so
             ' the lines, LastIndex and lv_List follow what is stored.
-            .Line(lblDelLine.Text) = sOneLine
+            .Line(lblDelLine.Text) = ""
         End With
         'ファイルへ書き込む
         oScriptFile.Write(sPathFile)
         'まずはファイルここまでを読み込む
-        oScriptFile = New clsDramaScriptFile(sPathFile, 9999)
+        oScriptFile = New clsDramaScriptFile(sPathFile, MAX_LINE_ON_DRAMA_SCRIPT_FILE)
 
         DrowList()
 
@@ -475,7 +471,7 @@ Partial Public Class C_frmDrama
         End With
 
         'まずはファイルここまでを読み込む
-        oScriptFile = New clsDramaScriptFile(sPathFile, 9999)
+        oScriptFile = New clsDramaScriptFile(sPathFile, MAX_LINE_ON_DRAMA_SCRIPT_FILE)
 
         DrowList()
 

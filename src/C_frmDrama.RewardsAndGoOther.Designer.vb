@@ -1,6 +1,5 @@
 Namespace SimuTukuReru
 Partial Class C_frmDrama
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents Label27 As System.Windows.Forms.Label
@@ -8,7 +7,7 @@ Partial Class C_frmDrama
     Friend WithEvents Label29 As System.Windows.Forms.Label
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents btnClearAddItemE As System.Windows.Forms.Button
-    Friend WithEvents btnAddItemCAmount As System.Windows.Forms.Button
+    Friend WithEvents btnAddItemE As System.Windows.Forms.Button
     Friend WithEvents lblAddItemEName As System.Windows.Forms.Label
     Friend WithEvents lblAddItemEID As System.Windows.Forms.Label
     Friend WithEvents btnClearAddItemC As System.Windows.Forms.Button

@@ -1,6 +1,5 @@
 Namespace SimuTukuReru
 Partial Class C_frmDrama
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label

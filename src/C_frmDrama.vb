@@ -1,7 +1,6 @@
 Namespace SimuTukuReru
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class C_frmDrama
-    Inherits System.Windows.Forms.Form
 
     'Windows フォーム デザイナーで必要です。
     Private components As System.ComponentModel.IContainer

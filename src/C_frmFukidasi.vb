@@ -132,59 +132,59 @@ Public Class C_frmFukidasi
         ' write into a box fires its TextChanged, so the preview and the fields show the defaults
         ' before anything is stored.
         If txtLocationFukidasiX.Text = "" Then
-            txtLocationFukidasiX.Text = CStr(279)
+            txtLocationFukidasiX.Text = "279"
         End If
         If txtLocationFukidasiY.Text = "" Then
-            txtLocationFukidasiY.Text = CStr(641)
+            txtLocationFukidasiY.Text = "641"
         End If
 
         If txtLocationForwardFukidasiX.Text = "" Then
-            txtLocationForwardFukidasiX.Text = CStr(339)
+            txtLocationForwardFukidasiX.Text = "339"
         End If
         If txtLocationForwardFukidasiY.Text = "" Then
-            txtLocationForwardFukidasiY.Text = CStr(666)
+            txtLocationForwardFukidasiY.Text = "666"
         End If
 
         If txtLocationNameX.Text = "" Then
-            txtLocationNameX.Text = CStr(279)
+            txtLocationNameX.Text = "279"
         End If
         If txtLocationNameY.Text = "" Then
-            txtLocationNameY.Text = CStr(584)
+            txtLocationNameY.Text = "584"
         End If
 
         If txtLocationForwardNameX.Text = "" Then
-            txtLocationForwardNameX.Text = CStr(339)
+            txtLocationForwardNameX.Text = "339"
         End If
         If txtLocationForwardNameY.Text = "" Then
-            txtLocationForwardNameY.Text = CStr(597)
+            txtLocationForwardNameY.Text = "597"
         End If
 
         If txtFukidasiWidth.Text = "" Then
-            txtFukidasiWidth.Text = CStr(730)
+            txtFukidasiWidth.Text = "730"
         End If
         If txtFukidasiHeight.Text = "" Then
-            txtFukidasiHeight.Text = CStr(223)
+            txtFukidasiHeight.Text = "223"
         End If
 
         If txtForwardFukidasiWidth.Text = "" Then
-            txtForwardFukidasiWidth.Text = CStr(634)
+            txtForwardFukidasiWidth.Text = "634"
         End If
         If txtForwardFukidasiHeight.Text = "" Then
-            txtForwardFukidasiHeight.Text = CStr(176)
+            txtForwardFukidasiHeight.Text = "176"
         End If
 
         If txtNameWidth.Text = "" Then
-            txtNameWidth.Text = CStr(730)
+            txtNameWidth.Text = "730"
         End If
         If txtNameHeight.Text = "" Then
-            txtNameHeight.Text = CStr(58)
+            txtNameHeight.Text = "58"
         End If
 
         If txtForwardNameWidth.Text = "" Then
-            txtForwardNameWidth.Text = CStr(634)
+            txtForwardNameWidth.Text = "634"
         End If
         If txtForwardNameHeight.Text = "" Then
-            txtForwardNameHeight.Text = CStr(32)
+            txtForwardNameHeight.Text = "32"
         End If
 
         ' lblTextAlign is set only by the L and C buttons or by loading an entry, so it holds "L",

@@ -18,7 +18,6 @@ Public Class C_frmMasterList
         Dim itmX As ListViewItem
 
         Dim i As Integer
-        Dim L_intLastIndex As Integer
 
         With Me.lv_List
             .View = View.Details
@@ -45,10 +44,8 @@ Public Class C_frmMasterList
             '===================================
             'アイテムを編集する場合
             If TypeOf Me.parameterClsMaster Is clsItemE Then
-                L_intLastIndex = 0
-
                 ' getLastIndex is an inclusive upper bound, so a result below zero gives no rows.
-                For i = L_intLastIndex To Me.parameterClsMaster.getLastIndex()
+                For i = 0 To Me.parameterClsMaster.getLastIndex()
 
 
                     ' With a position given, only entries whose slot matches it after trimming
@@ -71,9 +68,7 @@ Public Class C_frmMasterList
             If TypeOf Me.parameterClsMaster Is clsUnit2 Or _
                TypeOf Me.parameterClsMaster Is clsMagic2 Or _
                TypeOf Me.parameterClsMaster Is clsItemC Then
-                L_intLastIndex = 0
-
-                For i = L_intLastIndex To Me.parameterClsMaster.getLastIndex()
+                For i = 0 To Me.parameterClsMaster.getLastIndex()
                     itmX = New ListViewItem()
                     '列自動挿入
                     itmX.Text = Me.parameterClsMaster.ID(i)

@@ -21,7 +21,7 @@ Public Class C_frmNoteNarration
     '-------------------------------------------------------------------------------
     ' * *      ロード処理          1:ノート　2:ナレーション       * *
     '-------------------------------------------------------------------------------
-    Private Sub C_frmNote_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub C_frmNoteNarration_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Select Case parameterKbn
             Case 1         'Note
                 Me.lblNote.Visible = True
@@ -116,7 +116,7 @@ Public Class C_frmNoteNarration
     '-------------------------------------------------------------------------------
     ' * *      Closeイベント           * *
     '-------------------------------------------------------------------------------
-    Private Sub C_frmNote_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub C_frmNoteNarration_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         'NoteフォームのクローズでもNoteの背景フォームをクローズする
         C_frmNarration.Close()
         ' Closing this form always closes C_frmNarration and returns to the menu, in both modes.

@@ -35,7 +35,7 @@ Public Class frmCampeMsg
     ''' <summary>
     ''' parameterMsg is read only once here, so it must be set before the form is shown.
     ''' </summary>
-    Private Sub frmMsg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCampeMsg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim strKey As String
         Dim strBackGroundImage As String

@@ -97,7 +97,7 @@ Public Class CreatorDramaTests
                            Tuple.Create("btnChangeUnitID_Click", Editor.lblChangeUnitID, Editor.lblChangeUnitName),
                            Tuple.Create("btnMatterAttackID_Click", Editor.lblMatterAttackID, Editor.lblMatterAttackName),
                            Tuple.Create("btnAddItemC_Click", Editor.lblAddItemCID, Editor.lblAddItemCName),
-                           Tuple.Create("btnAddItemCAmount_Click", Editor.lblAddItemEID, Editor.lblAddItemEName)}
+                           Tuple.Create("btnAddItemE_Click", Editor.lblAddItemEID, Editor.lblAddItemEName)}
             ' Most buttons sit on tabs not shown, where PerformClick does nothing: their handlers run.
             GetType(C_frmDrama).GetMethod(Picker.Item1, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
                 .Invoke(Editor, {Nothing, EventArgs.Empty})
