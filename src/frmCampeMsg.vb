@@ -91,14 +91,14 @@ Public Class frmCampeMsg
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         Dim strKey As String
-        Dim strBackGroundImage As String
+        Dim strSoundEffect As String
 
         ' OKボタンサウンド
         strKey = "BtnSoundEfect"
-        strBackGroundImage = clsCampMsg.Name(strKey)
+        strSoundEffect = clsCampMsg.Name(strKey)
 
         ' The sound starts first. Close then raises FormClosing, which shows frmUnit.
-        PlaySE(strBackGroundImage)
+        PlaySE(strSoundEffect)
 
         Me.Close()
 
